@@ -1,0 +1,34 @@
+namespace Valrador
+{
+	public partial class frmUserRights : global::System.Windows.Forms.Form
+	{
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("mnuTradingAc")]
+		private global::System.Windows.Forms.ToolStripMenuItem _mnuTradingAc;
+		
+		internal virtual global::System.Windows.Forms.ToolStripMenuItem mnuTradingAc
+		{
+			[global::System.Diagnostics.DebuggerNonUserCode]
+			get
+			{
+				return this._mnuTradingAc;
+			}
+			// The setter is synchronized, so assignments to this field lock the form instance.
+			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+			[global::System.Diagnostics.DebuggerNonUserCode]
+			set
+			{
+				this._mnuTradingAc = value;
+			}
+		}
+
+		private void frmUserRights_Load(object sender, global::System.EventArgs e)
+		{
+			// Runs before the chosen user's rights load, since the default administrator's rights
+			// are the template.
+			loadFirstUser("select * from tblUserRights where UserId='U00001'");
+			// Quotes in the user id are doubled so the id stays inside the SQL string literal; a
+			// null id becomes an empty string through the concatenation with "".
+			loadNewUser("select * from tblUserRights where UserId='" + (ModFunction.UserIdForRights + "").Replace("'", "''") + "'");
+		}
+	}
+}
