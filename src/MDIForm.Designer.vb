@@ -2,6 +2,16 @@ Namespace Valrador
 Partial Class MDIForm
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1195,5 +1205,144 @@ Partial Class MDIForm
         Me.PerformLayout()
 
     End Sub
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAdmission As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCashBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFee As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeCollection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeDues As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPreviousBalance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRoutineEntry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExamination As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMarksEntry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAttendanceEntry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemarksEntry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHealthEntry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMarksReady As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMarksExportImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNameFill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployee As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployeeAttendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSalaryPreparation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSchoolLeavingCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCharacterCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDateOfBirthCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExperienceCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLiabrary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookCirculation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookReservation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLetterHead As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPhotoInsert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeStructure As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGeneralMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSubject As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClassSub As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccountMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPrintingMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmailMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUserMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccountsAndReports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDayBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAcFee As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeNotice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHeadWiseFeeCollection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdmNoWiseFeeDetails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNewAdmissionFeeRevised As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAcExamination As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdmitCard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCrossList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMarksPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClassTeacherSignatureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToppersList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRecord As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStudentDetails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuICard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLedger As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBalanceSheet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLibraryR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookCirculationR As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookStock As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookMaxUse As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBookUserWiseCirculation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuServiceCharge As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPasswordReset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackupOnline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackupPenDrive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuImportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImportFromExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteAllData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpdation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeHead As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuControlRoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCompanyInformation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCloseYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCompanyProfile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGoToWebsite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuVersion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDownload As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdmin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSoftwareUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents lblScroll As System.Windows.Forms.Label
+    Friend WithEvents lnkFirm As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkTime As System.Windows.Forms.LinkLabel
+    Friend WithEvents TimerBackup As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TimerTimeOver As System.Windows.Forms.Timer
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TimerScroll As System.Windows.Forms.Timer
+    Friend WithEvents lblScroll1 As System.Windows.Forms.Label
+    Friend WithEvents dtpFYear2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpFYear1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpToday As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents PanelExpire As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdActivationNow As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblDays As System.Windows.Forms.Label
+    Friend WithEvents cmdGeneral As System.Windows.Forms.Button
+    Friend WithEvents cmdAdmission As System.Windows.Forms.Button
+    Friend WithEvents cmdFeeCollection As System.Windows.Forms.Button
+    Friend WithEvents cmdProduct As System.Windows.Forms.Button
+    Friend WithEvents cmdStock As System.Windows.Forms.Button
+    Friend WithEvents cmdDayBook As System.Windows.Forms.Button
+    Friend WithEvents cmdCashBook As System.Windows.Forms.Button
+    Friend WithEvents cmdCreditNote As System.Windows.Forms.Button
+    Friend WithEvents cmdDebitNote As System.Windows.Forms.Button
+    Friend WithEvents cmdLetterHead As System.Windows.Forms.Button
+    Friend WithEvents cmdUser As System.Windows.Forms.Button
+    Friend WithEvents cmdLedger As System.Windows.Forms.Button
+    Friend WithEvents cmdOutstanding As System.Windows.Forms.Button
+    Friend WithEvents cmdRegister As System.Windows.Forms.Button
+
 End Class
 End Namespace

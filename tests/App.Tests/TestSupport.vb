@@ -1,0 +1,74 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+' What the tests share: a fresh program folder state, the program's own default form instances,
+' and a watcher that answers the modal dialogs (message boxes, dialogs) a job opens.
+Public Module TestSupport
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Handlers As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Public MessageAnswer As DialogResult = DialogResult.Yes
+    Private WithEvents Watcher As Windows.Forms.Timer
+
+    ' The regional format the program is made for (see My Project/ApplicationEvents.vb), a new
+    ' start database and no company file, as on a fresh install.
+    Public Sub FreshInstall()
+        Dim Regional As CultureInfo = CType(CultureInfo.InvariantCulture.Clone(), CultureInfo)
+        Regional.DateTimeFormat.ShortDatePattern = "dd-MMM-yy"
+        Thread.CurrentThread.CurrentCulture = Regional
+        For Each con In {Valrador.ModConnectivity.conSoftStart, Valrador.ModConnectivity.conSoft, Valrador.ModConnectivity.conSoftReports}
+            If con IsNot Nothing Then con.Close()
+        Next
+        For Each f In Directory.GetFiles(Application.StartupPath & "/Database", "*.Accdb*")
+            File.Delete(f)
+        Next
+        Messages.Clear()
+        Handlers.Clear()
+        MessageAnswer = DialogResult.Yes
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        If Watcher Is Nothing Then
+            Watcher = New Windows.Forms.Timer With {.Interval = 50}
+            Watcher.Start()
+        End If
+    End Sub
+
+    ' The program's default instance of a form (what the code names as "frmLogin").
+    Public Function DefaultForm(Of T As Form)() As T
+        Dim forms = GetType(Valrador.frmLogin).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ' Sets the next modal form of type T to be handled by Act once it is shown.
+    Public Sub WhenShown(Of T As Form)(ByVal Act As Action(Of T))
+        Handlers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Act(CType(f, T))))
+    End Sub
+
+    ' A private member of one of the program's objects, such as a form's handler.
+    Public Function Invoke(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
+        Dim m = Target.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static)
+        Return m.Invoke(Target, Args)
+    End Function
+
+    Public Function LastMessage() As String
+        Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+    End Function
+
+    Private Sub Watcher_Tick(sender As Object, e As EventArgs) Handles Watcher.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Messages.Add(CStr(text))
+                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = MessageAnswer), MessageAnswer, DialogResult.OK)
+                f.Close()
+            ElseIf Handlers.Count > 0 AndAlso f.Visible AndAlso Handlers.Peek().Key Is f.GetType() Then
+                ' Run after this tick returns: the handler may open a modal form of its own.
+                Dim Act = Handlers.Dequeue().Value
+                Dim Shown = f
+                f.BeginInvoke(New MethodInvoker(Sub() Act(Shown)))
+            End If
+        Next
+    End Sub
+End Module
