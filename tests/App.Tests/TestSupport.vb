@@ -72,3 +72,21 @@ Public Module TestSupport
         Next
     End Sub
 End Module
+
+Public Module CompanySupport
+    ' A fresh install with the company "Soft1 2026" made from its schema and logged in to, as
+    ' after the company dialog and a login: the start and company connections open.
+    Public Sub FreshCompany()
+        FreshInstall()
+        Valrador.StartingConnection()
+        Valrador.DBLocation = Application.StartupPath & "/Database/"
+        Valrador.dbname = "Soft1 2026"
+        Valrador.SoftCode = "Soft1"
+        Valrador.YearCode = "2026"
+        Valrador.FYear = "2026"
+        Valrador.AppPath = Application.StartupPath
+        Valrador.CreateDatabase(Valrador.DBLocation & Valrador.dbname & ".Accdb", "Company.sql")
+        Valrador.StartingConnection1()
+        Valrador.getSQLResult("Insert into tblCompany (FirmName,SoftCode,YearCode) values ('Green Valley School','Soft1','2026')")
+    End Sub
+End Module
