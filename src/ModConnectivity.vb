@@ -15,6 +15,7 @@ Public Module ModConnectivity
     Public Sub StartingConnection()
         Dim StartDb As String = Application.StartupPath & "/Database/Start.Accdb"
         If File.Exists(StartDb) = False Then CreateDatabase(StartDb, "Start.sql")
+        If conSoftStart IsNot Nothing Then conSoftStart.Close()
         conSoftStart = New OleDbConnection(Provider & StartDb)
         conSoftStart.Open()
     End Sub

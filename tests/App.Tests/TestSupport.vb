@@ -26,6 +26,7 @@ Public Module TestSupport
         Messages.Clear()
         Handlers.Clear()
         MessageAnswer = DialogResult.Yes
+        Valrador.MdiShow = False
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
@@ -46,6 +47,11 @@ Public Module TestSupport
         Handlers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Act(CType(f, T))))
     End Sub
 
+    ' Drops the handlers whose form was never shown.
+    Public Sub ForgetPending()
+        Handlers.Clear()
+    End Sub
+
     ' A private member of one of the program's objects, such as a form's handler.
     Public Function Invoke(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
         Dim m = Target.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static)
@@ -61,8 +67,11 @@ Public Module TestSupport
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                 Messages.Add(CStr(text))
-                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = MessageAnswer), MessageAnswer, DialogResult.OK)
-                f.Close()
+                ' The button that gives MessageAnswer (Yes, No…), or the only one (OK).
+                Dim Buttons = f.Controls.OfType(Of Button).ToList()
+                Dim Chosen = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = MessageAnswer.ToString())
+                If Chosen Is Nothing Then Chosen = Buttons.First()
+                Chosen.PerformClick()
             ElseIf Handlers.Count > 0 AndAlso f.Visible AndAlso Handlers.Peek().Key Is f.GetType() Then
                 ' Run after this tick returns: the handler may open a modal form of its own.
                 Dim Act = Handlers.Dequeue().Value
