@@ -58,6 +58,24 @@ Public Module ModFunction
         Grid.TableStyles.Add(ts)
     End Sub
 
+    ' The print formats set for the page in Pages (and DF) into PrintNo1..PrintNo3; "" where none.
+    Public Sub LoadPrintingSetting()
+        Dim cmd As New OleDbCommand("Select PrintNo1,PrintNo2,PrintNo3 from tblPrinting where Pages=? and DF=?", conSoft)
+        cmd.Parameters.AddWithValue("@p0", Pages)
+        cmd.Parameters.AddWithValue("@p1", DF)
+        Dim dt As New DataTable
+        Dim da As New OleDbDataAdapter(cmd)
+        da.Fill(dt)
+        PrintNo1 = ""
+        PrintNo2 = ""
+        PrintNo3 = ""
+        If dt.Rows.Count > 0 Then
+            PrintNo1 = dt.Rows(0).Item("PrintNo1").ToString
+            PrintNo2 = dt.Rows(0).Item("PrintNo2").ToString
+            PrintNo3 = dt.Rows(0).Item("PrintNo3").ToString
+        End If
+    End Sub
+
     Public Sub MsgExitWindow()
         Answer = MessageBox.Show("Do you want to exit ?", "Exit", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     End Sub

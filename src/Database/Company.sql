@@ -8,3 +8,8 @@ CREATE TABLE tblControl (ExitAlert TEXT, FeeCollectionReadOnly TEXT, HostelHead 
   FeeDuesMiscHead TEXT COLLATE NOCASE, FeeDuesMiscAuto TEXT, PreviousAuto TEXT, SMSFacility TEXT,
   SMSURL TEXT, SMSHindi TEXT, SMSTypeNo TEXT, SMSCredit TEXT);
 INSERT INTO tblControl VALUES ('True', 'True', 'None', 'None', 'False', 'True', 'False', '', 'False', '1', '0');
+-- Printing (LoadPrintingSetting): the print formats offered for each page that prints, by Pages
+-- and DF; one format means no choice.
+CREATE TABLE tblPrinting (Pages TEXT COLLATE NOCASE, DF TEXT COLLATE NOCASE, PrintNo1 TEXT, PrintNo2 TEXT, PrintNo3 TEXT);
+INSERT INTO tblPrinting VALUES ('Fee Collection', '', '1', '', '');
+INSERT INTO tblPrinting VALUES ('Fee Notice', '', '1', '', '');
