@@ -7,4 +7,7 @@ CREATE TABLE tblCompany (FirmName TEXT COLLATE NOCASE, FAddress1 TEXT COLLATE NO
 CREATE TABLE tblControl (ExitAlert TEXT, FeeCollectionReadOnly TEXT, HostelHead TEXT COLLATE NOCASE,
   FeeDuesMiscHead TEXT COLLATE NOCASE, FeeDuesMiscAuto TEXT, PreviousAuto TEXT, SMSFacility TEXT,
   SMSURL TEXT, SMSHindi TEXT, SMSTypeNo TEXT, SMSCredit TEXT);
-INSERT INTO tblControl VALUES ('True', 'True', 'None', 'None', 'False', 'True', 'False', '', 'False', '1', '0');
+INSERT INTO tblControl VALUES ('True', 'True', 'None', 'None', 'False', 'True', 'False', 'http://127.0.0.1:5055/send', 'False', '1', '0');
+-- SMS (ModSMS): whether each page that sends SMS (SMSPages) sends through the gateway (SMS 'True').
+CREATE TABLE tblSMSPages (Pages TEXT COLLATE NOCASE, SMS TEXT);
+INSERT INTO tblSMSPages VALUES ('Fee Collection', 'True'), ('Fee Notice', 'True'), ('Visitors', 'True'), ('Information', 'True');
