@@ -66,6 +66,10 @@ Partial Class MDIForm
         Next
     End Sub
 
+    Private Sub mnuFeeStructure_Click(sender As Object, e As EventArgs) Handles mnuFeeStructure.Click
+        ShowChild(frmFeeStructure)
+    End Sub
+
     ' Opens a form as a child of this window.
     Private Sub ShowChild(ByVal ChildForm As Form)
         ChildForm.MdiParent = Me

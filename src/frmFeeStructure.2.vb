@@ -2,6 +2,119 @@ Namespace Valrador
 Partial Public Class frmFeeStructure
     Inherits System.Windows.Forms.Form
 
+#Region "Variable Definition"
+    Dim flagInsert As Boolean = False
+#End Region
+
+#Region "Form Load"
+    Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadHead("SELECT * FROM tblFeeHead")
+        Visible()
+        ' The last entry is shown.
+        loadindividual("select * from tblFeeStructure order by EntryNo desc")
+        cmdSave.Enabled = False
+        flagInsert = False
+        gridView.Visible = False
+        cmdClose.Visible = False
+        lblMsg.Text = ""
+    End Sub
+#End Region
+
+#Region "AutoCode"
+    Private Function AutoCode() As String
+        mytable = getSQLResult("Select max(EntryNo) from tblFeeStructure", False)
+        txtEntryNo.Text = Val(mytable.Rows(0)(0).ToString) + 1
+        Return txtEntryNo.Text
+    End Function
+#End Region
+
+#Region "Save"
+    Private Sub Save()
+        Try
+            If flagInsert Then
+                AutoCode()
+                strQuery = "insert into tblFeeStructure(Class,Session1,Head01,Head02,Head03,Head04,Head05,Head06,Head07,Head08,Head09,Head10,Head11,Head12,Head13,Head14,Head15,Head16,Head17,Head18,Head19,Head20,Head21,Head22,Head23,Head24,Head25,Head26,Head27,Head28,Head29,Head30,EntryNo) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+            Else
+                strQuery = "update tblFeeStructure set Class=?,Session1=?,Head01=?,Head02=?,Head03=?,Head04=?,Head05=?,Head06=?,Head07=?,Head08=?,Head09=?,Head10=?,Head11=?,Head12=?,Head13=?,Head14=?,Head15=?,Head16=?,Head17=?,Head18=?,Head19=?,Head20=?,Head21=?,Head22=?,Head23=?,Head24=?,Head25=?,Head26=?,Head27=?,Head28=?,Head29=?,Head30=? where EntryNo=?"
+            End If
+            ' Both statements take the same values: class, session, the thirty amounts, entry no.
+            ExecuteWithValuesOn(conSoft, strQuery, cboClass.Text, cboSession1.Text,
+                Val(txtHead01.Text), Val(txtHead02.Text), Val(txtHead03.Text), Val(txtHead04.Text), Val(txtHead05.Text), Val(txtHead06.Text),
+                Val(txtHead07.Text), Val(txtHead08.Text), Val(txtHead09.Text), Val(txtHead10.Text), Val(txtHead11.Text), Val(txtHead12.Text),
+                Val(txtHead13.Text), Val(txtHead14.Text), Val(txtHead15.Text), Val(txtHead16.Text), Val(txtHead17.Text), Val(txtHead18.Text),
+                Val(txtHead19.Text), Val(txtHead20.Text), Val(txtHead21.Text), Val(txtHead22.Text), Val(txtHead23.Text), Val(txtHead24.Text),
+                Val(txtHead25.Text), Val(txtHead26.Text), Val(txtHead27.Text), Val(txtHead28.Text), Val(txtHead29.Text), Val(txtHead30.Text),
+                Val(txtEntryNo.Text))
+
+            cmdNew.Enabled = True
+            cmdUpdate.Enabled = True
+            cmdDelete.Enabled = True
+            cmdGrid.Enabled = True
+            cmdSave.Enabled = False
+
+            gridView.Visible = False
+            cmdClose.Visible = False
+
+            If flagInsert Then
+                lblMsg.Text = "Save Successfully."
+                cmdNew.Focus()
+            Else
+                lblMsg.Text = "Update Successfully."
+                cmdUpdate.Focus()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Delete"
+    Private Sub delete()
+        Try
+            Dim msg As Object
+            msg = MessageBox.Show("Do you want to delete the record ?", "Soft", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If msg = vbNo Then Exit Sub
+            ExecuteWithValuesOn(conSoft, "Delete * from tblFeeStructure where EntryNo=?", Val(txtEntryNo.Text))
+            loadindividual("select * from tblFeeStructure order by EntryNo desc")
+            lblMsg.Text = "Delete successfully."
+            cmdDelete.Focus()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Fill Grid"
+    Private Sub fillgrid()
+        Try
+            strQuery = "select * from tblFeeStructure order by EntryNo"
+            mytable = getSQLResult(strQuery, False)
+            gridView.DataSource = mytable
+            Dim w() As Integer = {60, 80, 120}
+            SetGridColWidth(mytable, gridView, w, "Jordan")
+            gridView.ReadOnly = True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Grid Click"
+    Private Sub GridClick()
+        If gridView.VisibleRowCount > 0 Then
+            Dim k As Integer = gridView.CurrentRowIndex
+            loadindividual("select * from tblFeeStructure where EntryNo=" & Val(gridView.Item(k, 0)))
+            flagInsert = False
+        End If
+    End Sub
+#End Region
+
+#Region "Combo Search"
+    Private Sub cboUpdate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboUpdate.SelectedIndexChanged
+        loadindividual("select * from tblFeeStructure where EntryNo=" & Val(cboUpdate.Text))
+    End Sub
+#End Region
+
     Private Sub NotNull()
         ' Each of the thirty heads gets the same rule. An empty box becomes "0.00", and anything
         ' else is parsed with CDec and rewritten with two decimals, so "7" becomes "7.00" and
@@ -619,7 +732,7 @@ Partial Public Class frmFeeStructure
     ''' New and Update use the same lock: every action except Save is disabled until cmdOut2_Click
     ''' re-enables them. The user cannot start a second entry or delete while one is pending.
     ''' </summary>
-    Private Sub CmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         cmdNew.Enabled = False
         cmdUpdate.Enabled = False
         cmdDelete.Enabled = False
@@ -640,18 +753,18 @@ Partial Public Class frmFeeStructure
     End Sub
 
 
-    Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Save()
     End Sub
     ''' <summary>
     ''' Dispose follows Close, so the form instance cannot be shown again after Exit.
     ''' </summary>
-    Private Sub CmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
         Me.Dispose()
     End Sub
 
-    Private Sub CmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         delete()
     End Sub
 
@@ -659,7 +772,7 @@ Partial Public Class frmFeeStructure
     ''' Unlike New, nothing is cleared or reloaded here. The values already on screen are what Save
     ''' will work with.
     ''' </summary>
-    Private Sub CmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         flagInsert = False
         cmdNew.Enabled = False
         cmdUpdate.Enabled = False
@@ -673,7 +786,7 @@ Partial Public Class frmFeeStructure
     ''' While the grid is open, Esc is bound to cmdClose, so it hides the grid instead of exiting
     ''' the form. cmdClose_Click gives Esc back to cmdExit.
     ''' </summary>
-    Private Sub cmdGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGrid.Click
         gridView.Visible = True
         cmdClose.Visible = True
         Me.CancelButton = cmdClose
@@ -688,14 +801,14 @@ Partial Public Class frmFeeStructure
     ''' Clicking a cell and moving the current cell both go to GridClick. Keyboard navigation
     ''' therefore selects an entry the same way a mouse click does.
     ''' </summary>
-    Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click
         GridClick()
     End Sub
-    Private Sub gridView_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub gridView_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.CurrentCellChanged
         GridClick()
     End Sub
 
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.CancelButton = cmdExit
         gridView.Visible = False
         cmdClose.Visible = False
@@ -705,7 +818,7 @@ Partial Public Class frmFeeStructure
     ''' Restores the normal button set only while a New or Update is pending, which is when Save is
     ''' enabled. Otherwise the current button state is left as it is.
     ''' </summary>
-    Private Sub cmdOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
         If cmdSave.Enabled Then
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
@@ -719,7 +832,7 @@ Partial Public Class frmFeeStructure
     ''' The list is rebuilt on every focus, so entry numbers saved during this session appear.
     ''' Descending order puts the highest EntryNo first, and the list drops open straight away.
     ''' </summary>
-    Private Sub cboUpdate_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboUpdate_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.GotFocus
         Call FillCombo(cboUpdate, conSoft, "select EntryNo from tblFeeStructure  order by EntryNo desc ", "EntryNo", "")
         cboUpdate.DroppedDown = True
     End Sub

@@ -2,6 +2,22 @@ Namespace Valrador
 Partial Public Class frmFeeStructure
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1584,5 +1600,126 @@ Partial Public Class frmFeeStructure
 
     End Sub
 
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cboSession1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPM30 As System.Windows.Forms.Label
+    Friend WithEvents lblPM28 As System.Windows.Forms.Label
+    Friend WithEvents lblPM26 As System.Windows.Forms.Label
+    Friend WithEvents lblPM24 As System.Windows.Forms.Label
+    Friend WithEvents lblPM22 As System.Windows.Forms.Label
+    Friend WithEvents lblPM20 As System.Windows.Forms.Label
+    Friend WithEvents lblPM18 As System.Windows.Forms.Label
+    Friend WithEvents lblPM06 As System.Windows.Forms.Label
+    Friend WithEvents lblPM04 As System.Windows.Forms.Label
+    Friend WithEvents lblPM16 As System.Windows.Forms.Label
+    Friend WithEvents lblPM14 As System.Windows.Forms.Label
+    Friend WithEvents lblPM12 As System.Windows.Forms.Label
+    Friend WithEvents lblPM10 As System.Windows.Forms.Label
+    Friend WithEvents lblPM02 As System.Windows.Forms.Label
+    Friend WithEvents lblPM08 As System.Windows.Forms.Label
+    Friend WithEvents lblPM03 As System.Windows.Forms.Label
+    Friend WithEvents lblPM01 As System.Windows.Forms.Label
+    Friend WithEvents lblPM29 As System.Windows.Forms.Label
+    Friend WithEvents lblPM27 As System.Windows.Forms.Label
+    Friend WithEvents lblPM25 As System.Windows.Forms.Label
+    Friend WithEvents lblPM23 As System.Windows.Forms.Label
+    Friend WithEvents lblPM21 As System.Windows.Forms.Label
+    Friend WithEvents lblPM19 As System.Windows.Forms.Label
+    Friend WithEvents lblPM17 As System.Windows.Forms.Label
+    Friend WithEvents lblPM15 As System.Windows.Forms.Label
+    Friend WithEvents lblPM13 As System.Windows.Forms.Label
+    Friend WithEvents lblPM11 As System.Windows.Forms.Label
+    Friend WithEvents lblPM09 As System.Windows.Forms.Label
+    Friend WithEvents lblPM07 As System.Windows.Forms.Label
+    Friend WithEvents lblPM05 As System.Windows.Forms.Label
+    Friend WithEvents txtHead30 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead30 As System.Windows.Forms.Label
+    Friend WithEvents txtHead28 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead28 As System.Windows.Forms.Label
+    Friend WithEvents txtHead26 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead26 As System.Windows.Forms.Label
+    Friend WithEvents txtHead24 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead24 As System.Windows.Forms.Label
+    Friend WithEvents txtHead22 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead22 As System.Windows.Forms.Label
+    Friend WithEvents txtHead29 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead29 As System.Windows.Forms.Label
+    Friend WithEvents txtHead20 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead20 As System.Windows.Forms.Label
+    Friend WithEvents txtHead27 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead27 As System.Windows.Forms.Label
+    Friend WithEvents txtHead25 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead25 As System.Windows.Forms.Label
+    Friend WithEvents txtHead23 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead23 As System.Windows.Forms.Label
+    Friend WithEvents txtHead21 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead21 As System.Windows.Forms.Label
+    Friend WithEvents txtHead19 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead19 As System.Windows.Forms.Label
+    Friend WithEvents txtHead18 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead18 As System.Windows.Forms.Label
+    Friend WithEvents lblHead06 As System.Windows.Forms.Label
+    Friend WithEvents txtHead06 As System.Windows.Forms.TextBox
+    Friend WithEvents txtHead04 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead04 As System.Windows.Forms.Label
+    Friend WithEvents txtHead16 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead16 As System.Windows.Forms.Label
+    Friend WithEvents txtHead14 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead14 As System.Windows.Forms.Label
+    Friend WithEvents txtHead12 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead12 As System.Windows.Forms.Label
+    Friend WithEvents txtHead10 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead10 As System.Windows.Forms.Label
+    Friend WithEvents txtHead02 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead02 As System.Windows.Forms.Label
+    Friend WithEvents txtHead17 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead17 As System.Windows.Forms.Label
+    Friend WithEvents txtHead08 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead08 As System.Windows.Forms.Label
+    Friend WithEvents txtHead15 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead15 As System.Windows.Forms.Label
+    Friend WithEvents txtHead13 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead13 As System.Windows.Forms.Label
+    Friend WithEvents txtHead11 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead11 As System.Windows.Forms.Label
+    Friend WithEvents txtHead09 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead09 As System.Windows.Forms.Label
+    Friend WithEvents txtHead03 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead03 As System.Windows.Forms.Label
+    Friend WithEvents txtHead01 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead01 As System.Windows.Forms.Label
+    Friend WithEvents txtHead07 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead07 As System.Windows.Forms.Label
+    Friend WithEvents txtHead05 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead05 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents cboClass As System.Windows.Forms.ComboBox
+    Friend WithEvents txtEntryNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtDonation As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdGrid As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents cmdOut2 As System.Windows.Forms.Button
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cboUpdate As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents txtLibraryNew As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtSports As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtMedical As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtElectric As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents cmdUpdate2 As System.Windows.Forms.Button
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
 End Class
 End Namespace

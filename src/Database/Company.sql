@@ -8,3 +8,30 @@ CREATE TABLE tblControl (ExitAlert TEXT, FeeCollectionReadOnly TEXT, HostelHead 
   FeeDuesMiscHead TEXT COLLATE NOCASE, FeeDuesMiscAuto TEXT, PreviousAuto TEXT, SMSFacility TEXT,
   SMSURL TEXT, SMSHindi TEXT, SMSTypeNo TEXT, SMSCredit TEXT);
 INSERT INTO tblControl VALUES ('True', 'True', 'None', 'None', 'False', 'True', 'False', '', 'False', '1', '0');
+-- Fee Structure (frmFeeStructure): the fee heads with their pay modes (one row; an unnamed head is
+-- not used) and each class's amounts per session. Fee collection and fee notice read both.
+CREATE TABLE tblFeeHead (
+  Head01 TEXT COLLATE NOCASE, Head02 TEXT COLLATE NOCASE, Head03 TEXT COLLATE NOCASE,
+  Head04 TEXT COLLATE NOCASE, Head05 TEXT COLLATE NOCASE, Head06 TEXT COLLATE NOCASE,
+  Head07 TEXT COLLATE NOCASE, Head08 TEXT COLLATE NOCASE, Head09 TEXT COLLATE NOCASE,
+  Head10 TEXT COLLATE NOCASE, Head11 TEXT COLLATE NOCASE, Head12 TEXT COLLATE NOCASE,
+  Head13 TEXT COLLATE NOCASE, Head14 TEXT COLLATE NOCASE, Head15 TEXT COLLATE NOCASE,
+  Head16 TEXT COLLATE NOCASE, Head17 TEXT COLLATE NOCASE, Head18 TEXT COLLATE NOCASE,
+  Head19 TEXT COLLATE NOCASE, Head20 TEXT COLLATE NOCASE, Head21 TEXT COLLATE NOCASE,
+  Head22 TEXT COLLATE NOCASE, Head23 TEXT COLLATE NOCASE, Head24 TEXT COLLATE NOCASE,
+  Head25 TEXT COLLATE NOCASE, Head26 TEXT COLLATE NOCASE, Head27 TEXT COLLATE NOCASE,
+  Head28 TEXT COLLATE NOCASE, Head29 TEXT COLLATE NOCASE, Head30 TEXT COLLATE NOCASE,
+  PayMode01 TEXT, PayMode02 TEXT, PayMode03 TEXT, PayMode04 TEXT, PayMode05 TEXT, PayMode06 TEXT,
+  PayMode07 TEXT, PayMode08 TEXT, PayMode09 TEXT, PayMode10 TEXT, PayMode11 TEXT, PayMode12 TEXT,
+  PayMode13 TEXT, PayMode14 TEXT, PayMode15 TEXT, PayMode16 TEXT, PayMode17 TEXT, PayMode18 TEXT,
+  PayMode19 TEXT, PayMode20 TEXT, PayMode21 TEXT, PayMode22 TEXT, PayMode23 TEXT, PayMode24 TEXT,
+  PayMode25 TEXT, PayMode26 TEXT, PayMode27 TEXT, PayMode28 TEXT, PayMode29 TEXT, PayMode30 TEXT);
+INSERT INTO tblFeeHead (Head01, PayMode01, Head02, PayMode02, Head03, PayMode03, Head04, PayMode04,
+  Head05, PayMode05) VALUES ('Tuition Fee', 'Monthly', 'Computer Fee', 'Monthly', 'Transport Fee',
+  'Monthly', 'Admission Fee', 'Apr', 'Late Fine', 'Optional');
+CREATE TABLE tblFeeStructure (EntryNo INTEGER, Class TEXT COLLATE NOCASE, Session1 TEXT COLLATE NOCASE,
+  Head01 DOUBLE, Head02 DOUBLE, Head03 DOUBLE, Head04 DOUBLE, Head05 DOUBLE, Head06 DOUBLE,
+  Head07 DOUBLE, Head08 DOUBLE, Head09 DOUBLE, Head10 DOUBLE, Head11 DOUBLE, Head12 DOUBLE,
+  Head13 DOUBLE, Head14 DOUBLE, Head15 DOUBLE, Head16 DOUBLE, Head17 DOUBLE, Head18 DOUBLE,
+  Head19 DOUBLE, Head20 DOUBLE, Head21 DOUBLE, Head22 DOUBLE, Head23 DOUBLE, Head24 DOUBLE,
+  Head25 DOUBLE, Head26 DOUBLE, Head27 DOUBLE, Head28 DOUBLE, Head29 DOUBLE, Head30 DOUBLE);
