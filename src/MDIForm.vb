@@ -66,6 +66,10 @@ Partial Class MDIForm
         Next
     End Sub
 
+    Private Sub mnuAdmission_Click(sender As Object, e As EventArgs) Handles mnuAdmission.Click, cmdAdmission.Click
+        ShowChild(frmAdmissionMaster)
+    End Sub
+
     ' Opens a form as a child of this window.
     Private Sub ShowChild(ByVal ChildForm As Form)
         ChildForm.MdiParent = Me
