@@ -58,6 +58,22 @@ Public Module ModFunction
         Grid.TableStyles.Add(ts)
     End Sub
 
+    ' Writes the table to a new workbook at ExcelFileName, its column names as the header row.
+    Public Sub ExportToExcelNew(ByRef dt As DataTable)
+        Using wb As New ClosedXML.Excel.XLWorkbook
+            wb.Worksheets.Add(dt, "Sheet1")
+            wb.SaveAs(ExcelFileName)
+        End Using
+    End Sub
+
+    ' Brings tblAccountMaster up to date before its full export: an account's state code is the
+    ' first two digits of its GSTIN.
+    Public Sub UpdateAccount()
+        For Each row As DataRow In getSQLResult("select distinct GSTIN from tblAccountMaster where GSTIN <> ''", False).Rows
+            ExecuteWithValuesOn(conSoft, "update tblAccountMaster set StateCode = ? where GSTIN = ?", Left(row.Item("GSTIN").ToString, 2), row.Item("GSTIN").ToString)
+        Next
+    End Sub
+
     Public Sub MsgExitWindow()
         Answer = MessageBox.Show("Do you want to exit ?", "Exit", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     End Sub

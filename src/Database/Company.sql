@@ -8,3 +8,7 @@ CREATE TABLE tblControl (ExitAlert TEXT, FeeCollectionReadOnly TEXT, HostelHead 
   FeeDuesMiscHead TEXT COLLATE NOCASE, FeeDuesMiscAuto TEXT, PreviousAuto TEXT, SMSFacility TEXT,
   SMSURL TEXT, SMSHindi TEXT, SMSTypeNo TEXT, SMSCredit TEXT);
 INSERT INTO tblControl VALUES ('True', 'True', 'None', 'None', 'False', 'True', 'False', '', 'False', '1', '0');
+-- frmAccountMaster: the accounts it lists and exports.
+CREATE TABLE tblAccountMaster (Groupp TEXT COLLATE NOCASE, AccountName TEXT COLLATE NOCASE,
+  Address1 TEXT COLLATE NOCASE, ContactNo1 TEXT COLLATE NOCASE, GSTIN TEXT COLLATE NOCASE,
+  State TEXT COLLATE NOCASE, StateCode TEXT COLLATE NOCASE);
