@@ -66,6 +66,18 @@ Partial Class MDIForm
         Next
     End Sub
 
+    Private Sub mnuAccountMaster_Click(sender As Object, e As EventArgs) Handles mnuAccountMaster.Click
+        ShowCSharpForm("frmAccountMaster")
+    End Sub
+
+    Private Sub mnuUserMaster_Click(sender As Object, e As EventArgs) Handles mnuUserMaster.Click, cmdUser.Click
+        ShowCSharpForm("frmUserRights")
+    End Sub
+
+    Private Sub cmdCreditNote_Click(sender As Object, e As EventArgs) Handles cmdCreditNote.Click
+        ShowCSharpForm("frmCreditNoteControl")
+    End Sub
+
     ' Opens a form as a child of this window.
     Private Sub ShowChild(ByVal ChildForm As Form)
         ChildForm.MdiParent = Me

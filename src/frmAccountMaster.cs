@@ -41,6 +41,12 @@ namespace Valrador
             Process.Start(ModFunction.ExcelFileName);
         }
 
+        // The account list.
+        private void frmAccountMaster_Load(object sender, EventArgs e)
+        {
+            gridView.DataSource = ModFunction.getSQLResult("select * from tblAccountMaster order by AccountName ", false);
+        }
+
         private void gridView_Navigate(object sender, NavigateEventArgs ne)
         {
         }

@@ -30,5 +30,32 @@ namespace Valrador
 			// null id becomes an empty string through the concatenation with "".
 			loadNewUser("select * from tblUserRights where UserId='" + (ModFunction.UserIdForRights + "").Replace("'", "''") + "'");
 		}
+
+		// The template: each right ticked as the row's column of its name says (none without a row).
+		private void loadFirstUser(string sql)
+		{
+			global::System.Data.DataTable dt = ModFunction.getSQLResult(sql, false);
+			foreach (global::System.Windows.Forms.ToolStripMenuItem part in MenuStrip1.Items)
+			{
+				foreach (global::System.Windows.Forms.ToolStripMenuItem item in part.DropDownItems)
+				{
+					item.Checked = dt.Rows.Count > 0 && dt.Rows[0][item.Name] is bool right && right;
+				}
+			}
+		}
+
+		// The chosen user's row over the template: a column left empty keeps the template's tick.
+		private void loadNewUser(string sql)
+		{
+			global::System.Data.DataTable dt = ModFunction.getSQLResult(sql, false);
+			if (dt.Rows.Count == 0) return;
+			foreach (global::System.Windows.Forms.ToolStripMenuItem part in MenuStrip1.Items)
+			{
+				foreach (global::System.Windows.Forms.ToolStripMenuItem item in part.DropDownItems)
+				{
+					if (dt.Rows[0][item.Name] is bool right) item.Checked = right;
+				}
+			}
+		}
 	}
 }
