@@ -9,6 +9,9 @@ Namespace My
             Regional.DateTimeFormat.ShortDatePattern = "dd-MMM-yy"
             CultureInfo.DefaultThreadCurrentCulture = Regional
             Thread.CurrentThread.CurrentCulture = Regional
+            ' As .NET on Windows does, an error in a handler is shown and the program goes on
+            ' (under Mono it would otherwise leave the window's message loop).
+            AddHandler System.Windows.Forms.Application.ThreadException, Sub(s, ev) MsgBox(ev.Exception.Message)
         End Sub
     End Class
 End Namespace
