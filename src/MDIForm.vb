@@ -74,6 +74,10 @@ Partial Class MDIForm
         ShowChild(frmAdmissionMaster)
     End Sub
 
+    Private Sub mnuDayBook_Click(sender As Object, e As EventArgs) Handles mnuDayBook.Click, cmdDayBook.Click
+        ShowChild(frmDaySheetClassWise)
+    End Sub
+
     Private Sub mnuAccountMaster_Click(sender As Object, e As EventArgs) Handles mnuAccountMaster.Click
         ShowCSharpForm("frmAccountMaster")
     End Sub

@@ -72,7 +72,6 @@ Namespace Valrador
         Me.DtpDate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DtpDate1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DtpDate1.Location = New System.Drawing.Point(361, 67)
-        Me.DtpDate1.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
         Me.DtpDate1.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.DtpDate1.Name = "DtpDate1"
         Me.DtpDate1.Size = New System.Drawing.Size(116, 23)
@@ -159,7 +158,6 @@ Namespace Valrador
         Me.dtpDate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate2.Location = New System.Drawing.Point(497, 67)
-        Me.dtpDate2.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
         Me.dtpDate2.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.dtpDate2.Name = "dtpDate2"
         Me.dtpDate2.Size = New System.Drawing.Size(105, 23)
@@ -186,7 +184,6 @@ Namespace Valrador
         Me.cmdSMS.TabIndex = 615
         Me.cmdSMS.Text = "SMS to Admin"
         Me.cmdSMS.UseVisualStyleBackColor = True
-        Me.cmdSMS.Visible = False
         '
         'rdoAll
         '

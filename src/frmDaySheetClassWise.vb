@@ -8,6 +8,7 @@ Public Class frmDaySheetClassWise
     Dim flagDrAmount As Boolean = False
     Dim FlagcomboInvNo As Boolean = False
     Dim reportdaStudent As OleDb.OleDbDataAdapter
+    Dim report1, report2 As OleDb.OleDbDataAdapter
     Dim FullPaid As String
 
     Dim DuplicateValue, Var As String
@@ -20,8 +21,8 @@ Public Class frmDaySheetClassWise
         LnkBalance.Text = ""
         LnkPaidAmount.Text = ""
         LnkPaybleAmount.Text = ""
-        ' Setting Value throws ArgumentOutOfRangeException if today falls outside the MinDate and
-        ' MaxDate set on both pickers in the designer.
+        ' Setting Value throws ArgumentOutOfRangeException if today falls before the MinDate set
+        ' on both pickers in the designer.
         DtpDate1.Value = Today
         dtpDate2.Value = Today
         cboClass.Focus()
