@@ -74,6 +74,10 @@ Partial Class MDIForm
         ShowChild(frmAdmissionMaster)
     End Sub
 
+    Private Sub mnuFeeCollection_Click(sender As Object, e As EventArgs) Handles mnuFeeCollection.Click, cmdFeeCollection.Click
+        ShowChild(frmFeeCollection)
+    End Sub
+
     Private Sub mnuAccountMaster_Click(sender As Object, e As EventArgs) Handles mnuAccountMaster.Click
         ShowCSharpForm("frmAccountMaster")
     End Sub

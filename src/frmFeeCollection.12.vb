@@ -452,43 +452,43 @@ Partial Public Class frmFeeCollection
     Private Sub txtHead16_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead16.LostFocus
         Total()
     End Sub
-    Private Sub txtHead17_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead17_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead17.LostFocus
         Total()
     End Sub
-    Private Sub txtHead18_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead18_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead18.LostFocus
         Total()
     End Sub
-    Private Sub txtHead19_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead19_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead19.LostFocus
         Total()
     End Sub
-    Private Sub txtHead20_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead20_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead20.LostFocus
         Total()
     End Sub
-    Private Sub txtHead21_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead21_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead21.LostFocus
         Total()
     End Sub
-    Private Sub txtHead22_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead22_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead22.LostFocus
         Total()
     End Sub
-    Private Sub txtHead23_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead23_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead23.LostFocus
         Total()
     End Sub
-    Private Sub txtHead24_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead24_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead24.LostFocus
         Total()
     End Sub
-    Private Sub txtHead25_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead25_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead25.LostFocus
         Total()
     End Sub
-    Private Sub txtHead26_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead26_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead26.LostFocus
         Total()
     End Sub
-    Private Sub txtHead27_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead27_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead27.LostFocus
         Total()
     End Sub
-    Private Sub txtHead28_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead28_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead28.LostFocus
         Total()
     End Sub
-    Private Sub txtHead29_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHead29_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead29.LostFocus
         Total()
     End Sub
     Private Sub txtHead30_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHead30.LostFocus
@@ -497,13 +497,13 @@ Partial Public Class frmFeeCollection
 #End Region
 
 #Region "BackPay"
-    Private Sub txtBackPay_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtBackPay_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBackPay.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtRemarks.Focus()
         End If
     End Sub
-    Private Sub txtBackPay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtBackPay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBackPay.LostFocus
         Total()
     End Sub
 #End Region

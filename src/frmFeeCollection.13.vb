@@ -84,7 +84,7 @@ Partial Public Class frmFeeCollection
             txtHead15.Focus()
         End If
     End Sub
-    Private Sub txtHead17_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtHead17_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead17.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtHead18.Focus()
@@ -92,7 +92,7 @@ Partial Public Class frmFeeCollection
             txtHead16.Focus()
         End If
     End Sub
-    Private Sub txtHead18_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtHead18_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead18.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtHead19.Focus()
@@ -100,7 +100,7 @@ Partial Public Class frmFeeCollection
             txtHead17.Focus()
         End If
     End Sub
-    Private Sub txtHead19_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtHead19_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead19.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtHead20.Focus()
@@ -108,7 +108,7 @@ Partial Public Class frmFeeCollection
             txtHead18.Focus()
         End If
     End Sub
-    Private Sub txtHead20_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtHead20_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead20.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtHead21.Focus()
@@ -116,7 +116,7 @@ Partial Public Class frmFeeCollection
             txtHead19.Focus()
         End If
     End Sub
-    Private Sub txtHead21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtHead21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead21.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
             txtHead22.Focus()
@@ -124,7 +124,7 @@ Partial Public Class frmFeeCollection
             txtHead20.Focus()
         End If
     End Sub
-    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         lblMsg.Text = ""
         If txtSearch.Text = "" Then
             MsgBox("Please enter Receipt No.")
@@ -216,33 +216,33 @@ Partial Public Class frmFeeCollection
         Return t
     End Function
 
-    Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
         lblMsg.Text = ""
         MinCode()
         strQuery = "select * from tblFeeCollection where EntryNo='" & txtEntryNo.Text & "' and AdmissionStatus='" & AdmissionStatus & "'"
         loadindividual(strQuery)
     End Sub
-    Private Sub cmdPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrev.Click
         lblMsg.Text = ""
         PrevCode()
         loadindividual("select * from tblFeeCollection where EntryNo='" & txtEntryNo.Text & "' and AdmissionStatus='" & AdmissionStatus & "'")
     End Sub
-    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         lblMsg.Text = ""
         NextCode()
         loadindividual("select * from tblFeeCollection where EntryNo='" & txtEntryNo.Text & "' and AdmissionStatus='" & AdmissionStatus & "'")
     End Sub
-    Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
         lblMsg.Text = ""
         MaxCode()
         loadindividual("select * from tblFeeCollection where EntryNo='" & txtEntryNo.Text & "' and AdmissionStatus='" & AdmissionStatus & "'")
     End Sub
-    Private Sub txtSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmdSearch_Click(Me, e)
         End If
     End Sub
-    Private Sub cmdPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPhoto.Click
 
         dbSqlCommand = New OleDb.OleDbCommand
         dbSqlCommand.CommandText = "SELECT Photo1 FROM tblAdmission WHERE AdmNo = ?"
@@ -265,7 +265,7 @@ Partial Public Class frmFeeCollection
         PictureBox11.Visible = True
     End Sub
 
-    Private Sub chkHead01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkHead01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHead01.CheckedChanged
         If chkHead01.Checked = True Then
             txtHead01.Text = Head01
         Else
@@ -289,7 +289,7 @@ Partial Public Class frmFeeCollection
         End If
         Total()
     End Sub
-    Private Sub chkHead04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkHead04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHead04.CheckedChanged
         If chkHead04.Checked = True Then
             txtHead04.Text = Head04
         Else
@@ -313,7 +313,7 @@ Partial Public Class frmFeeCollection
         End If
         Total()
     End Sub
-    Private Sub chkHead07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkHead07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHead07.CheckedChanged
         If chkHead07.Checked = True Then
             txtHead07.Text = Head07
         Else
@@ -337,7 +337,7 @@ Partial Public Class frmFeeCollection
         End If
         Total()
     End Sub
-    Private Sub chkHead10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkHead10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHead10.CheckedChanged
         If chkHead10.Checked = True Then
             txtHead10.Text = Head10
         Else

@@ -103,3 +103,40 @@ INSERT INTO tblUserRights VALUES ('U00001',
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1,
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1,
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1);
+-- Fee Collection (frmFeeCollection): the receipts (the 90-column insert, then the Print, SMS and
+-- delete marks), each student's paid/dues status per month, annual and exam fee and previous
+-- year, the transport areas with their charges (C1 old, C2 new admission) and misc dues.
+CREATE TABLE tblFeeCollection (UIdNew TEXT COLLATE NOCASE, UNameNew TEXT COLLATE NOCASE,
+  EntryNo TEXT COLLATE NOCASE, Sl1 INTEGER, Sl2 TEXT COLLATE NOCASE, Dated DATETIME,
+  AdmNo TEXT COLLATE NOCASE, Name TEXT COLLATE NOCASE, Father TEXT COLLATE NOCASE,
+  Class1 TEXT COLLATE NOCASE, Section1 TEXT COLLATE NOCASE, RollNo TEXT COLLATE NOCASE,
+  Category TEXT COLLATE NOCASE, M1 TEXT COLLATE NOCASE, M2 TEXT COLLATE NOCASE, Prev TEXT COLLATE NOCASE,
+  Ann TEXT COLLATE NOCASE, Exa1 TEXT COLLATE NOCASE, Exa2 TEXT COLLATE NOCASE, Exa3 TEXT COLLATE NOCASE,
+  Against TEXT COLLATE NOCASE,
+  FHead01 DOUBLE, FHead02 DOUBLE, FHead03 DOUBLE, FHead04 DOUBLE, FHead05 DOUBLE, FHead06 DOUBLE,
+  FHead07 DOUBLE, FHead08 DOUBLE, FHead09 DOUBLE, FHead10 DOUBLE, FHead11 DOUBLE, FHead12 DOUBLE,
+  FHead13 DOUBLE, FHead14 DOUBLE, FHead15 DOUBLE, FHead16 DOUBLE, FHead17 DOUBLE, FHead18 DOUBLE,
+  FHead19 DOUBLE, FHead20 DOUBLE, FHead21 DOUBLE, FHead22 DOUBLE, FHead23 DOUBLE, FHead24 DOUBLE,
+  FHead25 DOUBLE, FHead26 DOUBLE, FHead27 DOUBLE, FHead28 DOUBLE, FHead29 DOUBLE, FHead30 DOUBLE,
+  BackPay DOUBLE, Paid DOUBLE, Dues DOUBLE, Total DOUBLE, InWords TEXT, Remarks TEXT COLLATE NOCASE,
+  Heading01 TEXT, Heading02 TEXT, Heading03 TEXT, Heading04 TEXT, Heading05 TEXT, Heading06 TEXT,
+  Heading07 TEXT, Heading08 TEXT, Heading09 TEXT, Heading10 TEXT, Heading11 TEXT, Heading12 TEXT,
+  Heading13 TEXT, Heading14 TEXT, Heading15 TEXT, Heading16 TEXT, Heading17 TEXT, Heading18 TEXT,
+  Heading19 TEXT, Heading20 TEXT, Heading21 TEXT, Heading22 TEXT, Heading23 TEXT, Heading24 TEXT,
+  Heading25 TEXT, Heading26 TEXT, Heading27 TEXT, Heading28 TEXT, Heading29 TEXT, Heading30 TEXT,
+  ServiceCharge DOUBLE, SMS TEXT, AdmissionStatus TEXT COLLATE NOCASE, Print TEXT,
+  DeleteMode TEXT, DateTime1 DATETIME);
+CREATE TABLE tblFeeStatus (AdmNo TEXT COLLATE NOCASE,
+  PaidApr TEXT DEFAULT 'Dues', PaidMay TEXT DEFAULT 'Dues', PaidJun TEXT DEFAULT 'Dues',
+  PaidJul TEXT DEFAULT 'Dues', PaidAug TEXT DEFAULT 'Dues', PaidSep TEXT DEFAULT 'Dues',
+  PaidOct TEXT DEFAULT 'Dues', PaidNov TEXT DEFAULT 'Dues', PaidDec TEXT DEFAULT 'Dues',
+  PaidJan TEXT DEFAULT 'Dues', PaidFeb TEXT DEFAULT 'Dues', PaidMar TEXT DEFAULT 'Dues',
+  PaidAnn TEXT DEFAULT 'Dues', PaidExa1 TEXT DEFAULT 'Dues', PaidExa2 TEXT DEFAULT 'Dues',
+  PaidExa3 TEXT DEFAULT 'Dues', PaidPrev TEXT DEFAULT 'Dues', Previous DOUBLE DEFAULT 0);
+-- No form here writes a student's status row: each admitted student gets one, all dues.
+CREATE TRIGGER trgFeeStatus AFTER INSERT ON tblAdmission
+  WHEN NOT EXISTS (SELECT 1 FROM tblFeeStatus WHERE AdmNo = NEW.AdmNo)
+  BEGIN INSERT INTO tblFeeStatus (AdmNo) VALUES (NEW.AdmNo); END;
+CREATE TABLE tblGeneralMaster (Name TEXT COLLATE NOCASE, C1 DOUBLE, C2 DOUBLE);
+INSERT INTO tblGeneralMaster VALUES ('Town', 300, 300);
+CREATE TABLE tblFeeDues (AdmNo TEXT COLLATE NOCASE, Amount DOUBLE);
