@@ -80,7 +80,9 @@ Partial Public Class frmFeeCollection
             If dsnewindividual.Tables("tblFeeCollection").Rows.Count > 0 Then
                 drow = dsnewindividual.Tables("tblFeeCollection").Rows(0)
                 txtEntryNo.Text = drow.Item("EntryNo").ToString()
-                dtpDated.Text = drow.Item("Dated").ToString()
+                ' Mono's DateTimePicker reads Text only in its own "dd-MMM-yy" format, so the stored date
+                ' (with its time) is given as a Date.
+                dtpDated.Value = drow.Item("Dated")
                 txtAdmNo.Text = drow.Item("AdmNo").ToString()
                 txtClass.Text = drow.Item("Class1").ToString()
                 txtSection.Text = drow.Item("Section1").ToString()

@@ -41,8 +41,8 @@ Partial Public Class frmFeeCollection
         ' The column name is built from cboM1.Text ("Apr" becomes PaidApr), so the combo items
         ' must match the Paid column suffixes exactly. Only the admission number has its single
         ' quotes doubled for the SQL literal; the month text goes in as it is.
-        ExistedValue = ("select count(Paid" & cboM1.Text & ") from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and Paid" & cboM1.Text & "=" & "'Y' ")
-        ' A true result from isidexist means the month is already marked 'Y', so collection is
+        ExistedValue = ("select count(Paid" & cboM1.Text & ") from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and Paid" & cboM1.Text & "=" & "'Paid' ")
+        ' A true result from isidexist means the month is already marked 'Paid', so collection is
         ' refused.
         If isidexist(ExistedValue) Then
             MsgBox("Payment of month has been already received.")
@@ -55,24 +55,24 @@ Partial Public Class frmFeeCollection
         ' the checks below rejects it.
         Mon1 = cboM1.Text
         ' The year runs April to March. Each branch checks every earlier month from April on,
-        ' stopping at the first one still marked 'N'. "Apr" has no branch because nothing comes
-        ' before it. Any text not listed here also skips these checks. Only the value 'N' blocks;
+        ' stopping at the first one still marked 'Dues'. "Apr" has no branch because nothing comes
+        ' before it. Any text not listed here also skips these checks. Only the value 'Dues' blocks;
         ' any other value in an earlier Paid column lets the selected month through.
         If Mon1 = "May" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Jun" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
@@ -81,386 +81,387 @@ Partial Public Class frmFeeCollection
         ElseIf Mon1 = "Jul" Then
             ' Branches differ only in how many earlier months they check. Adding or renaming a
             ' month means editing every later branch too.
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
+                flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Aug" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Sep" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Oct" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Nov" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'N' ") Then
+            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'Dues' ") Then
                 MsgBox("Payment of Oct is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Dec" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'N' ") Then
+            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'Dues' ") Then
                 MsgBox("Payment of Oct is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'N' ") Then
+            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'Dues' ") Then
                 MsgBox("Payment of Nov is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Jan" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'N' ") Then
+            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'Dues' ") Then
                 MsgBox("Payment of Oct is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'N' ") Then
+            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'Dues' ") Then
                 MsgBox("Payment of Nov is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'N' ") Then
+            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'Dues' ") Then
                 MsgBox("Payment of Dec is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Feb" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'N' ") Then
+            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'Dues' ") Then
                 MsgBox("Payment of Oct is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'N' ") Then
+            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'Dues' ") Then
                 MsgBox("Payment of Nov is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'N' ") Then
+            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'Dues' ") Then
                 MsgBox("Payment of Dec is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJan=" & "'N' ") Then
+            If isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJan=" & "'Dues' ") Then
                 MsgBox("Payment of Jan is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
         ElseIf Mon1 = "Mar" Then
-            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'N' ") Then
+            If isidexist("select count(PaidApr) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidApr=" & "'Dues' ") Then
                 MsgBox("Payment of April is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'N' ") Then
+            If isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidMay=" & "'Dues' ") Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'N' ") Then
+            If isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJun=" & "'Dues' ") Then
                 MsgBox("Payment of Jun is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'N' ") Then
+            If isidexist("select count(PaidJul) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJul=" & "'Dues' ") Then
                 MsgBox("Payment of Jul is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'N' ") Then
+            If isidexist("select count(PaidAug) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidAug=" & "'Dues' ") Then
                 MsgBox("Payment of Aug is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'N' ") Then
+            If isidexist("select count(PaidSep) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidSep=" & "'Dues' ") Then
                 MsgBox("Payment of Sep is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'N' ") Then
+            If isidexist("select count(PaidOct) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidOct=" & "'Dues' ") Then
                 MsgBox("Payment of Oct is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'N' ") Then
+            If isidexist("select count(PaidNov) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidNov=" & "'Dues' ") Then
                 MsgBox("Payment of Nov is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'N' ") Then
+            If isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidDec=" & "'Dues' ") Then
                 MsgBox("Payment of Dec is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJan=" & "'N' ") Then
+            If isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidJan=" & "'Dues' ") Then
                 MsgBox("Payment of Jan is not clear.")
                 cboM1.Focus()
                 flagExit = True
                 Exit Sub
             End If
-            If isidexist("select count(PaidFeb) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidFeb=" & "'N' ") Then
+            If isidexist("select count(PaidFeb) from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and PaidFeb=" & "'Dues' ") Then
                 MsgBox("Payment of Feb is not clear.")
                 cboM1.Focus()
                 flagExit = True

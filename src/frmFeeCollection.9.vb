@@ -182,6 +182,8 @@ Partial Public Class frmFeeCollection
                     cmdUpdate.Focus()
                 End If
                 cmdNew.Focus()
+                ' The receipt is written: a second Enter in Remarks must not insert it again.
+                flagInsert = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
