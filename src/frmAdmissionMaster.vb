@@ -145,6 +145,8 @@ Public Class frmAdmissionMaster
                 AutoCode()
                 strQuery = "insert into tblAdmission (AdmNo," & Fields & ") values (" & String.Join(",", Enumerable.Repeat("?", Split(Fields, ",").Length + 1)) & ")"
                 ExecuteWithValuesOn(conSoft, strQuery, New Object() {txtAdmNo.Text}.Concat(Values()).ToArray())
+                ' The new student's fee status, every month due, which fee collection marks paid.
+                ExecuteWithValuesOn(conSoft, "insert into tblFeeStatus (AdmNo) values (?)", txtAdmNo.Text)
             Else
                 strQuery = "update tblAdmission set " & Replace(Fields, ",", "=?,") & "=? where AdmNo=?"
                 ExecuteWithValuesOn(conSoft, strQuery, Values().Concat(New Object() {txtAdmNo.Text}).ToArray())

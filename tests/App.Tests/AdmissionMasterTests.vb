@@ -60,6 +60,7 @@ Public Class AdmissionMasterTests
         Assert.Equal("Ravi Kumar", row("Name"))
         Assert.Equal("New Admission", row("AdmissionStatus"))
         Assert.Equal("Continue", row("Status"))
+        Assert.Equal("Dues", getSQLResult("Select PaidApr from tblFeeStatus where AdmNo='A0000001'").Rows(0)(0))
         Dim rebate = getSQLResult("select Rebate,Area,RebateHostel,RebateTransport from tblAdmission where AdmNo='A0000002' ").Rows(0)
         Assert.Equal("150", rebate(0).ToString)
         Assert.Equal("North", rebate(1))
