@@ -70,6 +70,10 @@ Partial Class MDIForm
         ShowChild(frmFeeStructure)
     End Sub
 
+    Private Sub mnuFeeNotice_Click(sender As Object, e As EventArgs) Handles mnuFeeNotice.Click
+        ShowChild(frmFeeNotice)
+    End Sub
+
     Private Sub mnuAdmission_Click(sender As Object, e As EventArgs) Handles mnuAdmission.Click, cmdAdmission.Click
         ShowChild(frmAdmissionMaster)
     End Sub

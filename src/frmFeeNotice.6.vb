@@ -176,7 +176,7 @@ Partial Public Class frmFeeNotice
             MsgBox(Err.Description)
         End Try
     End Sub
-    Private Sub cmdGo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdGo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdGo.Click
         If cboMonth.Text = "" Then
             MsgBox("Please select Month")
             cboMonth.Focus()
@@ -229,7 +229,7 @@ Partial Public Class frmFeeNotice
         End If
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Pages = "Fee Notice"
         DF = ""
         LoadPrintingSetting()
@@ -254,20 +254,20 @@ Partial Public Class frmFeeNotice
         Print()
     End Sub
 
-    Private Sub cmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
         Me.Dispose()
     End Sub
 
-    Private Sub cboClass_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboClass_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClass.GotFocus
         ' Opening the list on focus lets keyboard users pick a class without an extra click.
         cboClass.DroppedDown = True
     End Sub
-    Private Sub cboMonth_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboMonth_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMonth.GotFocus
         cboMonth.DroppedDown = True
     End Sub
 
-    Private Sub cboClass_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboClass_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClass.SelectedIndexChanged
     End Sub
 
     Private Sub cboCategory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCategory.GotFocus

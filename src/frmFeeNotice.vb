@@ -17,7 +17,7 @@ Partial Public Class frmFeeNotice
     Friend WithEvents rdoOldAdmission As System.Windows.Forms.RadioButton
     Friend WithEvents rdoNewAdmission As System.Windows.Forms.RadioButton
 
-    Private Sub frmFeeDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmFeeDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "MMM" gives the current culture's short month name, such as "Jan", so the month list
         ' must use the same form for the text to match an item.
         cboMonth.Text = Format(Today, "MMM")
