@@ -232,7 +232,7 @@ Partial Public Class frmFeeNotice
                     If Not Val(Total) = "0" Then
                         ' N2 to N5 take FHead08 to FHead11 without quotes, so those fields must
                         ' always hold numeric text. ClearText's "0.00" meets that rule.
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,N1,T6,T7,C1,C2,C3,C4,C5,C6,C7,C8,C9,T8,N2,N3,N4,N5,T9) values( '" & SqlText(AdmNo) & "','" & SqlText(Name) & "','" & SqlText(Father) & "','" & SqlText(cboClass.Text) & "','" & SqlText(Sec) & "','" & SqlText(Roll) & "','" & SqlText(Address) & "','" & SqlText(Against) & "','" & FHead01 & "','" & FHead02 & "','" & FHead03 & "','" & FHead04 & "','" & FHead05 & "','" & FHead06 & "','" & FHead07 & "','" & BackPay & "','" & Total & "','" & InWords & "'," & FHead08 & "," & FHead09 & "," & FHead10 & "," & FHead11 & ",'" & FHead12 & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,N1,T6,T7,C1,C2,C3,C4,C5,C6,C7,C8,C9,T8,N2,N3,N4,N5,T9) values( '" & SqlText(AdmNo) & "','" & SqlText(Name) & "','" & SqlText(Father) & "','" & SqlText(Class1) & "','" & SqlText(Sec) & "','" & SqlText(Roll) & "','" & SqlText(Address) & "','" & SqlText(Against) & "','" & FHead01 & "','" & FHead02 & "','" & FHead03 & "','" & FHead04 & "','" & FHead05 & "','" & FHead06 & "','" & FHead07 & "','" & BackPay & "','" & Total & "','" & InWords & "'," & FHead08 & "," & FHead09 & "," & FHead10 & "," & FHead11 & ",'" & FHead12 & "')"
                         getSQLResultReports(strQuery, False)
                         If chkSMS.Checked = True And SMSFacility = "True" Then
                             SMS()
@@ -434,11 +434,11 @@ Partial Public Class frmFeeNotice
             M1 = "Nov"
         ElseIf isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidDec='Dues' ") Then
             M1 = "Dec"
-        ElseIf isidexist("select count(PaidDec) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidJan='Dues' ") Then
+        ElseIf isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidJan='Dues' ") Then
             M1 = "Jan"
-        ElseIf isidexist("select count(PaidJan) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidFeb='Dues' ") Then
+        ElseIf isidexist("select count(PaidFeb) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidFeb='Dues' ") Then
             M1 = "Feb"
-        ElseIf isidexist("select count(PaidFeb) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidMar='Dues' ") Then
+        ElseIf isidexist("select count(PaidMar) from tblFeeStatus where  AdmNo = '" & SqlText(AdmNo) & "'  and PaidMar='Dues' ") Then
             M1 = "Mar"
         End If
         ' The end month always comes from the month selector, whatever the fee status shows.
