@@ -106,12 +106,6 @@ INSERT INTO tblUserRights VALUES ('U00001',
 -- Day Book (frmDaySheetClassWise): the cash book's entries (no form here writes them); the day
 -- book sums their debits and credits before and within a period.
 CREATE TABLE tblCashBook (Dated DATETIME, Mode TEXT COLLATE NOCASE, Debit DOUBLE, Credit DOUBLE);
--- needed by the day book, owned by fee notice (issue 10)
-CREATE TABLE IF NOT EXISTS tblReports (T1 TEXT COLLATE NOCASE, T2 TEXT COLLATE NOCASE,
-  T3 TEXT COLLATE NOCASE, T4 TEXT COLLATE NOCASE, T5 TEXT COLLATE NOCASE, T6 TEXT COLLATE NOCASE,
-  T7 TEXT COLLATE NOCASE, T8 TEXT COLLATE NOCASE, T9 TEXT COLLATE NOCASE, D1 DATETIME,
-  N1 DOUBLE, N2 DOUBLE, N3 DOUBLE, N4 DOUBLE, N5 DOUBLE, C1 DOUBLE, C2 DOUBLE, C3 DOUBLE, C4 DOUBLE,
-  C5 DOUBLE, C6 DOUBLE, C7 DOUBLE, C8 DOUBLE, C9 DOUBLE);
 -- Fee Collection (frmFeeCollection): the receipts (the 90-column insert, then the Print, SMS and
 -- delete marks), each student's paid/dues status per month, annual and exam fee and previous
 -- year, the transport areas with their charges (C1 old, C2 new admission) and misc dues.
@@ -145,3 +139,10 @@ CREATE TABLE tblFeeStatus (AdmNo TEXT COLLATE NOCASE,
 CREATE TABLE tblGeneralMaster (Name TEXT COLLATE NOCASE, C1 DOUBLE, C2 DOUBLE);
 INSERT INTO tblGeneralMaster VALUES ('Town', 300, 300);
 CREATE TABLE tblFeeDues (AdmNo TEXT COLLATE NOCASE, Amount DOUBLE);
+-- frmFeeNotice (and the day book): the report rows each job rebuilds before it shows or prints
+-- them; T text, N numbers (N1 the roll number), C amounts, D1 a date.
+CREATE TABLE tblReports (T1 TEXT COLLATE NOCASE, T2 TEXT COLLATE NOCASE, T3 TEXT COLLATE NOCASE,
+  T4 TEXT COLLATE NOCASE, T5 TEXT COLLATE NOCASE, T6 TEXT COLLATE NOCASE, T7 TEXT COLLATE NOCASE,
+  T8 TEXT COLLATE NOCASE, T9 TEXT COLLATE NOCASE, N1 DOUBLE, N2 DOUBLE, N3 DOUBLE, N4 DOUBLE, N5 DOUBLE,
+  C1 DOUBLE, C2 DOUBLE, C3 DOUBLE, C4 DOUBLE, C5 DOUBLE, C6 DOUBLE, C7 DOUBLE, C8 DOUBLE, C9 DOUBLE,
+  D1 DATETIME);
