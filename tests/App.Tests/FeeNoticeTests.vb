@@ -21,7 +21,7 @@ Public Class FeeNoticeTests
         getSQLResult("Insert into tblFeeStatus (AdmNo,Previous,PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar) values " &
                      "('A0000001',0,'Paid','Paid','Paid','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues')," &
                      "('A0000002',300,'Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues','Dues')")
-        getSQLResult("Insert into tblFeeStatus (AdmNo,Previous,PaidJan,PaidFeb,PaidMar) values ('A0000003',0,'Dues','Dues','Dues')")
+        getSQLResult("Insert into tblFeeStatus (AdmNo,Previous,PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec) values ('A0000003',0,'Paid','Paid','Paid','Paid','Paid','Paid','Paid','Paid','Paid')")
         Dim f = DefaultForm(Of frmFeeNotice)()
         f.Show()
         Return f
@@ -109,8 +109,8 @@ Public Class FeeNoticeTests
         Assert.Equal("1", f.LnkPaybleAmount.Text)
     End Sub
 
-    ' The notice runs from the first month marked due (the status row of a student admitted late in
-    ' the session holds only the months left) to the chosen month; a chosen month before the first
+    ' The notice runs from the first month marked due (a student admitted late in the session has
+    ' the months before marked paid; a month with no mark is not due) to the chosen month; a chosen month before the first
     ' due one gives no notice.
     <Fact>
     Public Sub NoticeRunsFromTheFirstDueMonthToTheChosenMonth()
