@@ -103,3 +103,11 @@ INSERT INTO tblUserRights VALUES ('U00001',
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1,
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1,
   1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1);
+-- Visitors (frmVisitors): each enquiry (Id 'V#####', Status 'None' while open, 'Close' when
+-- closed; SMS 'N' until the thank-you SMS is sent; Times the number of follow-ups) and its follow-ups.
+CREATE TABLE tblVisitors (Id TEXT COLLATE NOCASE, Dated DATETIME, Time1 TEXT, Name TEXT COLLATE NOCASE,
+  Address TEXT COLLATE NOCASE, MobileNo TEXT, EmailId TEXT COLLATE NOCASE, Class1 TEXT COLLATE NOCASE,
+  EnquiryFor TEXT COLLATE NOCASE, Remarks TEXT COLLATE NOCASE, Times TEXT, Status TEXT COLLATE NOCASE,
+  NextDate DATETIME, SMS TEXT COLLATE NOCASE);
+CREATE TABLE tblFollowUp (Id INTEGER PRIMARY KEY AUTOINCREMENT, CId TEXT COLLATE NOCASE, Dated DATETIME,
+  NextDate DATETIME, Comments TEXT COLLATE NOCASE);
