@@ -208,7 +208,8 @@ Public Class frmVisitors
             If DbsqData.Tables("tblVisitors").Rows.Count > 0 Then
                 DsRows = DbsqData.Tables("tblVisitors").Rows(0)
                 txtId.Text = DsRows("Id").ToString()
-                dtpDated.Text = DsRows("Dated").ToString()
+                ' The dates go in as values: Mono's picker reads Text only in its own custom format.
+                dtpDated.Value = DsRows("Dated")
                 txtTime.Text = DsRows("Time1").ToString()
                 txtName.Text = DsRows("Name").ToString()
                 txtAddress.Text = DsRows("Address").ToString()
@@ -217,7 +218,7 @@ Public Class frmVisitors
                 txtClass.Text = DsRows("Class1").ToString()
                 cboEnquiryFor.Text = DsRows("EnquiryFor").ToString()
                 txtRemarks.Text = DsRows("Remarks").ToString()
-                dtpNextDate2.Text = DsRows("NextDate").ToString()
+                dtpNextDate2.Value = DsRows("NextDate")
                 DbsqAdapter.Dispose()
                 DbsqData.Dispose()
             Else
@@ -387,7 +388,7 @@ Public Class frmVisitors
 
 #Region "Remarks"
     Private Sub txtRemarks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks.KeyDown
-        If e.KeyCode = Keys.F11 Then CmdSubmit_Click(Me, e)
+        If e.KeyCode = Keys.F11 Then cmdSubmit.PerformClick()
     End Sub
 #End Region
 
