@@ -56,10 +56,10 @@ CREATE TABLE tblAdmission (AdmNo TEXT COLLATE NOCASE, AdmNo2 TEXT COLLATE NOCASE
   TransportFacility TEXT COLLATE NOCASE, Area TEXT COLLATE NOCASE, Status TEXT COLLATE NOCASE,
   AdmissionStatus TEXT COLLATE NOCASE, Photo1 BLOB);
 -- The classes (no form here writes them): the admission, fee notice and day book forms list them.
-CREATE TABLE IF NOT EXISTS tblClass (Id INTEGER, Class TEXT COLLATE NOCASE);
-INSERT INTO tblClass (Id, Class) SELECT * FROM (VALUES (1, 'LKG'), (2, 'UKG'), (3, 'I'), (4, 'II'),
+CREATE TABLE tblClass (Id INTEGER, Class TEXT COLLATE NOCASE);
+INSERT INTO tblClass (Id, Class) VALUES (1, 'LKG'), (2, 'UKG'), (3, 'I'), (4, 'II'),
   (5, 'III'), (6, 'IV'), (7, 'V'), (8, 'VI'), (9, 'VII'), (10, 'VIII'), (11, 'IX'), (12, 'X'), (13, 'XI'),
-  (14, 'XII')) WHERE NOT EXISTS (SELECT 1 FROM tblClass);
+  (14, 'XII');
 -- frmAccountMaster: the accounts it lists and exports.
 CREATE TABLE tblAccountMaster (Groupp TEXT COLLATE NOCASE, AccountName TEXT COLLATE NOCASE,
   Address1 TEXT COLLATE NOCASE, ContactNo1 TEXT COLLATE NOCASE, GSTIN TEXT COLLATE NOCASE,
