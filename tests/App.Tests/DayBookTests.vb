@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net
 Imports Valrador
 
 ' Day Book (frmDaySheetClassWise): the fee receipts of a period, by class and admission, into
@@ -110,32 +109,10 @@ Public Class DayBookTests
         Dim f = OpenWithReceipts()
         getSQLResult("Update tblCompany set FMobileNo2='9876500000'")
         getSQLResult("Insert into tblCashBook (Dated,Mode,Debit,Credit) values ('11-Apr-26','Cash',300,0), ('11-Apr-26','Cash',0,450), ('01-Mar-26','Cash',70,0)")
-        Dim Free As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        Free.Start()
-        Dim Port = CType(Free.LocalEndpoint, IPEndPoint).Port
-        Free.Stop()
-        getSQLResult("Update tblControl set SMSURL='http://127.0.0.1:" & Port & "/send'")
-        Dim Listener As New HttpListener
-        Listener.Prefixes.Add("http://127.0.0.1:" & Port & "/")
-        Listener.Start()
-        Try
-            Dim Received = Threading.Tasks.Task.Run(Function()
-                                                         Dim ctx = Listener.GetContext()
-                                                         Dim Body As String
-                                                         Using r As New StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
-                                                             Body = r.ReadToEnd()
-                                                         End Using
-                                                         ctx.Response.Close()
-                                                         Return Body
-                                                     End Function)
-            SMSFacility = "True"
-            f.cmdSMS.PerformClick()
-            Assert.True(Received.Wait(10000), "nothing reached the gateway")
-            Assert.Equal("number=9876500000&text=" & Uri.EscapeDataString("Transaction from 10-Apr-26 to 12-Apr-26 " & vbCrLf & vbCrLf & "Fee Collect Rs. 3700.00" & vbCrLf & "Expense Rs. 300.00" & vbCrLf & "Income Rs. 450.00"), Received.Result)
-            Assert.Equal("SMS send successfully", LastMessage())
-        Finally
-            Listener.Close()
-        End Try
+        SMSFacility = "True"
+        Dim Got = GatewayMessages(1, Sub() f.cmdSMS.PerformClick())
+        Assert.Equal("9876500000|Transaction from 10-Apr-26 to 12-Apr-26 " & vbCrLf & vbCrLf & "Fee Collect Rs. 3700.00" & vbCrLf & "Expense Rs. 300.00" & vbCrLf & "Income Rs. 450.00", Got(0))
+        Assert.Equal("SMS send successfully", LastMessage())
 
         ' SMS off, then no admin number: nothing is sent.
         SMSFacility = "False"

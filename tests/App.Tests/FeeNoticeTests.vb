@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net
 Imports Valrador
 
 ' Fee Notice (frmFeeNotice): each student's dues up to a month, by category, into tblReports, the
@@ -132,35 +131,13 @@ Public Class FeeNoticeTests
     <Fact>
     Public Sub TickedSMSTextsEachGuardianTheDueOnce()
         Dim f = OpenForm()
-        Dim Free As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        Free.Start()
-        Dim Port = CType(Free.LocalEndpoint, IPEndPoint).Port
-        Free.Stop()
-        getSQLResult("Update tblControl set SMSURL='http://127.0.0.1:" & Port & "/send'")
         SMSFacility = "True"
-        Dim Listener As New HttpListener
-        Listener.Prefixes.Add("http://127.0.0.1:" & Port & "/")
-        Listener.Start()
-        Try
-            Dim Received = Threading.Tasks.Task.Run(Function()
-                                                         Dim ctx = Listener.GetContext()
-                                                         Dim Body As String
-                                                         Using r As New StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
-                                                             Body = Uri.UnescapeDataString(r.ReadToEnd().Replace("+", " "))
-                                                         End Using
-                                                         ctx.Response.Close()
-                                                         Return Body
-                                                     End Function)
-            f.txtAdmNo.Text = "2"
-            f.chkSMS.Checked = True
-            Go(f, "Admission No Wise", "Mar")
-            Assert.True(Received.Wait(10000), "nothing reached the gateway")
-            Assert.StartsWith("number=9876500002&text=Dear Parents, ", Received.Result)
-            Assert.Contains("due of your child Sita Devi is Rs.26300.00 month Apr - Mar", Received.Result)
-        Finally
-            Listener.Close()
-            SMSFacility = ""
-        End Try
+        f.txtAdmNo.Text = "2"
+        f.chkSMS.Checked = True
+        Dim Got = GatewayMessages(1, Sub() Go(f, "Admission No Wise", "Mar"))
+        SMSFacility = ""
+        Assert.StartsWith("9876500002|Dear Parents, ", Got(0))
+        Assert.Contains("due of your child Sita Devi is Rs.26300.00 month Apr - Mar", Got(0))
         Assert.False(f.chkSMS.Checked)
         Assert.Equal("SMS send successfully.", LastMessage())
     End Sub

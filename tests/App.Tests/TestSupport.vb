@@ -52,6 +52,38 @@ Public Module TestSupport
         Handlers.Clear()
     End Sub
 
+    ' The company's SMS gateway pointed at a listener on a free port of this machine; Send runs, and the texts of the Count
+    ' messages it got come back as "number|text".
+    Public Function GatewayMessages(ByVal Count As Integer, ByVal Send As Action) As List(Of String)
+        Dim Free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Free.Start()
+        Dim Port = CType(Free.LocalEndpoint, Net.IPEndPoint).Port
+        Free.Stop()
+        Valrador.getSQLResult("Update tblControl set SMSURL='http://127.0.0.1:" & Port & "/send'")
+        Dim Listener As New Net.HttpListener
+        Listener.Prefixes.Add("http://127.0.0.1:" & Port & "/")
+        Listener.Start()
+        Try
+            Dim Received = Threading.Tasks.Task.Run(Function()
+                                                         Dim Got As New List(Of String)
+                                                         For i = 1 To Count
+                                                             Dim ctx = Listener.GetContext()
+                                                             Using r As New IO.StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
+                                                                 Dim Fields = r.ReadToEnd().Split("&"c).Select(Function(p) Uri.UnescapeDataString(p.Split("="c)(1).Replace("+", " ")))
+                                                                 Got.Add(Fields(0) & "|" & Fields(1))
+                                                             End Using
+                                                             ctx.Response.Close()
+                                                         Next
+                                                         Return Got
+                                                     End Function)
+            Send()
+            Assert.True(Received.Wait(10000), "the gateway did not get every message")
+            Return Received.Result
+        Finally
+            Listener.Close()
+        End Try
+    End Function
+
     ' A private member of one of the program's objects, such as a form's handler.
     Public Function Invoke(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
         Dim m = Target.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static)

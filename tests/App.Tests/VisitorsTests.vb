@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Net
 Imports Valrador
 
 ' Visitors (frmVisitors): the enquiries (tblVisitors), their follow-ups (tblFollowUp) and the
@@ -40,38 +38,6 @@ Public Class VisitorsTests
         getSQLResult("Update tblVisitors set NextDate='" & First & "' where Id='V00001'")
         getSQLResult("Update tblVisitors set NextDate='" & Second & "' where Id='V00002'")
     End Sub
-
-    ' The company's SMS gateway pointed at a listener here; Send runs, and the texts of the Count
-    ' messages it got come back as "number|text".
-    Private Function Gateway(ByVal Count As Integer, ByVal Send As Action) As List(Of String)
-        Dim Free As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        Free.Start()
-        Dim Port = CType(Free.LocalEndpoint, IPEndPoint).Port
-        Free.Stop()
-        getSQLResult("Update tblControl set SMSURL='http://127.0.0.1:" & Port & "/send'")
-        Dim Listener As New HttpListener
-        Listener.Prefixes.Add("http://127.0.0.1:" & Port & "/")
-        Listener.Start()
-        Try
-            Dim Received = Threading.Tasks.Task.Run(Function()
-                                                         Dim Got As New List(Of String)
-                                                         For i = 1 To Count
-                                                             Dim ctx = Listener.GetContext()
-                                                             Using r As New StreamReader(ctx.Request.InputStream, Text.Encoding.UTF8)
-                                                                 Dim Fields = r.ReadToEnd().Split("&"c).Select(Function(p) Uri.UnescapeDataString(p.Split("="c)(1)))
-                                                                 Got.Add(Fields(0) & "|" & Fields(1))
-                                                             End Using
-                                                             ctx.Response.Close()
-                                                         Next
-                                                         Return Got
-                                                     End Function)
-            Send()
-            Assert.True(Received.Wait(10000), "the gateway did not get every message")
-            Return Received.Result
-        Finally
-            Listener.Close()
-        End Try
-    End Function
 
     <Fact>
     Public Sub OpenShowsTheLastVisitorWithItsDates()
@@ -225,7 +191,7 @@ Public Class VisitorsTests
         Dim f = OpenForm()
         FirmName = "Green Valley School"
         FirmCity = "Jaipur"
-        Dim Got = Gateway(1, Sub() Enter(f, "Ravi Kumar", "9876543210", SMS:=True))
+        Dim Got = GatewayMessages(1, Sub() Enter(f, "Ravi Kumar", "9876543210", SMS:=True))
 
         Assert.Equal("9876543210|Dear Ravi Kumar, " & vbCrLf & vbCrLf & "Thank you for visiting " & vbCrLf & vbCrLf & "From" & vbCrLf & "Green Valley School" & vbCrLf & "Jaipur", Got(0))
         Assert.Equal("Y", Visitor("V00001")("SMS"))
@@ -241,7 +207,7 @@ Public Class VisitorsTests
         Enter(f, "Sita Devi", "9123456780")
         getSQLResult("Update tblVisitors set SMS='Y' where Id='V00001'")
         Enter(f, "Mohan Lal", "9000000001")
-        Dim Got = Gateway(2, Sub() f.cmdSMS.PerformClick())
+        Dim Got = GatewayMessages(2, Sub() f.cmdSMS.PerformClick())
 
         Assert.Equal({"9123456780|Dear Sita Devi, ", "9000000001|Dear Mohan Lal, "}, Got.Select(Function(m) m.Split(CChar(vbCr))(0)))
         Assert.Equal("Message send successfully", LastMessage())
