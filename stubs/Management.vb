@@ -53,10 +53,10 @@ Namespace System.Management
     End Class
 
     Friend Module MachineIdentity
-        ' The machine's id: /etc/machine-id, or the host name where there is none.
+        ' The machine's id: /etc/machine-id, or the host name where there is none or it is empty.
         Public Function MachineId() As String
             For Each f In {"/etc/machine-id", "/var/lib/dbus/machine-id"}
-                If File.Exists(f) Then Return File.ReadAllText(f).Trim().ToUpperInvariant()
+                If File.Exists(f) AndAlso File.ReadAllText(f).Trim() <> "" Then Return File.ReadAllText(f).Trim().ToUpperInvariant()
             Next
             Return Environment.MachineName.ToUpperInvariant()
         End Function

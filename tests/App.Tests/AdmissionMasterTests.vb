@@ -197,18 +197,24 @@ Public Class AdmissionMasterTests
         End Using
         Add(f, "Ravi Kumar", "Mohan Lal")
         f.cmdUpdate.PerformClick()
-        ' The user types the file's name in the open dialog and presses Open.
+        ' The user types the file's name in the open dialog and presses Open. The dialog starts in an
+        ' empty folder (Mono's dialog can deadlock on Open while it draws a folder's pictures), and
+        ' one still open after a few tries is closed, so that the test fails instead of waiting.
+        f.OpenFileDialog1.InitialDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "admission-dialog")).FullName
         Dim dialogType = GetType(FileDialog)
         Dim answer As New Windows.Forms.Timer With {.Interval = 100}
+        Dim tries = 0
         AddHandler answer.Tick, Sub()
                                     Dim box = CType(dialogType.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), ComboBox)
                                     If box.FindForm() Is Nothing OrElse Not box.FindForm().Visible Then Exit Sub
-                                    answer.Stop()
+                                    tries += 1
+                                    If tries > 20 Then box.FindForm().Close() : Exit Sub
                                     box.Text = picture
                                     CType(dialogType.GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
                                 End Sub
         answer.Start()
         f.cmdBrowse.PerformClick()
+        answer.Stop()
         Assert.True(f.PictureBox11.Visible)
         f.cmdSave.PerformClick()
         Assert.Equal(File.ReadAllBytes(picture), getSQLResult("SELECT Photo1 FROM tblAdmission WHERE AdmNo='A0000001'").Rows(0)(0))
