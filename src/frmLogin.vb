@@ -564,6 +564,7 @@ Public Class frmLogin
     End Sub
 
     Private Sub CmdLogin_Click(sender As Object, e As EventArgs) Handles cmdLogin.Click
+        If Panel1.Visible Then Exit Sub
         Try
             loadindividualUser("Select * from tblUserMaster where UserName='" & Replace(txtUserName.Text, "'", "''") & "'")
             If UserName = "" Then

@@ -94,6 +94,24 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub ExpiredTrialDoesNotLogInFromThePasswordField()
+        Installed()
+        getSQLResultStart("Update tblUser set VDate='" & Format(Today.AddDays(-1), "dd-MMM-yy") & "'")
+        Dim f = StartLogin()
+        Dim opened As Boolean
+        WhenShown(Of MDIForm)(Sub(m)
+                                  opened = True
+                                  m.Close()
+                              End Sub)
+        f.txtUserName.Text = "Admin"
+        f.txtPassword.Text = "admin"
+        Invoke(f, "txtPassword_KeyDown1", f.txtPassword, New KeyEventArgs(Keys.Enter))
+        ForgetPending()
+        Assert.False(opened)
+        Assert.Equal(0, getSQLResultStart("Select * from tblUserLog").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub ActivationIsRefusedAndRegisterLaterReturnsToTheLogin()
         Installed()
         Dim f = DefaultForm(Of frmLogin)()
