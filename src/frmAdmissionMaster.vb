@@ -18,6 +18,7 @@ Public Class frmAdmissionMaster
 #Region "Form Load"
     Private Sub frmAdmissionMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboClass, conSoft, "select Class from tblClass  order by Id", "Class", "")
+        FillCombo(cboArea, conSoft, "select Name from tblGeneralMaster order by Name", "Name", "")
         MaxCode()
         loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
         cmdSave.Enabled = False
@@ -282,6 +283,7 @@ Public Class frmAdmissionMaster
             msg = MessageBox.Show("Do you want to delete the record ?", "Soft", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If msg = vbNo Then Exit Sub
             ExecuteWithValuesOn(conSoft, "Delete * from tblAdmission where AdmNo=?", txtAdmNo.Text)
+            ExecuteWithValuesOn(conSoft, "Delete * from tblFeeStatus where AdmNo=?", txtAdmNo.Text)
             MaxCode()
             loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
             lblMsg.Text = "Delete successfully."

@@ -30,6 +30,7 @@ Public Class AdmissionMasterTests
         main.mnuAdmission.PerformClick()
         Dim f = main.MdiChildren.OfType(Of frmAdmissionMaster).Single()
         Assert.Equal(14, f.cboClass.Items.Count)
+        Assert.Equal({"Town"}, f.cboArea.Items.Cast(Of String)())
         f.cmdExit.PerformClick()
         Assert.True(f.IsDisposed)
         main.cmdAdmission.PerformClick()
@@ -123,6 +124,10 @@ Public Class AdmissionMasterTests
         Assert.Equal(0L, getSQLResult("Select count(*) from tblAdmission where AdmNo='A0000002'").Rows(0)(0))
         Assert.Equal("A0000001", f.txtAdmNo.Text)
         Assert.Equal("Ravi Kumar", f.txtName.Text)
+        ' The number is given again; the new student starts with one fee status row, all months due.
+        Add(f, "Gita Rani", "Shyam Lal")
+        Assert.Equal(1L, getSQLResult("Select count(*) from tblFeeStatus where AdmNo='A0000002'").Rows(0)(0))
+        Assert.Equal("Dues", getSQLResult("Select PaidApr from tblFeeStatus where AdmNo='A0000002'").Rows(0)(0))
     End Sub
 
     <Fact>
