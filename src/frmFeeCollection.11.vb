@@ -281,6 +281,7 @@ Partial Public Class frmFeeCollection
             Else
                 Conti = ""
                 txtAdmNo.Text = ""
+                cboName.Text = ""
                 cboFather.Text = ""
                 txtClass.Text = ""
                 txtSection.Text = ""
@@ -396,8 +397,8 @@ Partial Public Class frmFeeCollection
                 loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             Else
                 ' A bare number is padded into the stored format, for example "125" becomes
-                ' "A0000125". CInt raises an error on text that is not numeric.
-                txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                ' "A0000125". Text that is not numeric counts as 0, which no admission has.
+                txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
                 loadName("Select * from tblAdmission where AdmNo='" & txtAdmNo.Text & "'")
             End If
             If cboName.Text <> "" Then
@@ -465,8 +466,9 @@ Partial Public Class frmFeeCollection
 
         If e.KeyCode = Keys.Enter Then
             If txtTotal.Text <> "" Then
-                ' Example: "150" becomes "150.00". CDec raises an error on text such as "1.2.3".
-                txtTotal.Text = Format(CDec(txtTotal.Text), "0.00")
+                ' Example: "150" becomes "150.00". Val reads text such as "1..2" up to the second
+                ' point, as 1.
+                txtTotal.Text = Format(Val(txtTotal.Text), "0.00")
             Else
                 txtTotal.Text = "0.00"
             End If
@@ -562,7 +564,7 @@ Partial Public Class frmFeeCollection
     End Sub
 
     Private Sub cboM2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboM2.SelectedIndexChanged
-        If cboM2.Text <> "No" Then
+        If cboM2.Text <> "No" And cboM2.Text <> "" Then
             ' Example: "Sep" gives the column name PaidSep, which loadDues reads from the
             ' student's status row.
             FeeStatus = "Paid" & cboM2.Text

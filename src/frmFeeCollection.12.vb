@@ -86,6 +86,12 @@ Partial Public Class frmFeeCollection
             ' is checked.
             If chkPreview.Checked = True Then frm.Show()
             frm.CRV1.PrintReport()
+            ' The layouts left unbound, and without a preview the window and its layout too, are
+            ' released, so each print does not keep five report jobs open.
+            For Each objReport As ReportDocument In New ReportDocument() {objReport01, objReportOM001, objReportOM002, objReportNew, objReportNewO}
+                If chkPreview.Checked = False OrElse objReport IsNot frm.CRV1.ReportSource Then objReport.Dispose()
+            Next
+            If chkPreview.Checked = False Then frm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -321,14 +327,14 @@ Partial Public Class frmFeeCollection
                 MsgBox("Please enter Admission No.")
             Else
                 ' Text whose first character is an upper-case "A" is used as a full admission
-                ' number. Otherwise the text must be numeric and is padded to seven digits, e.g.
-                ' "42" becomes "A0000042". Non-numeric text such as "a12" makes CInt throw, and
-                ' nothing here catches it.
+                ' number. Otherwise the text is read as a number and padded to seven digits, e.g.
+                ' "42" becomes "A0000042". Non-numeric text such as "a12" counts as 0, which no
+                ' admission has.
                 var = Mid(txtAdmNo.Text, 1, 1)
                 If var = "A" Then
                     loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
                 Else
-                    txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                    txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
                     loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
                 End If
                 ' An empty name after the lookup ends the handler without moving focus. A student

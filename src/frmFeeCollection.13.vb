@@ -79,7 +79,7 @@ Partial Public Class frmFeeCollection
     Private Sub txtHead16_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead16.KeyDown
         If e.KeyCode = Keys.Enter Then
             Total()
-            txtHead16.Focus()
+            txtHead17.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             txtHead15.Focus()
         End If
@@ -140,7 +140,7 @@ Partial Public Class frmFeeCollection
             If TempStr = "E" Then
                 loadindividual("Select * from tblFeeCollection where EntryNo='" & Replace(txtSearch.Text, "'", "''") & "' and AdmissionStatus='" & AdmissionStatus & "'")
             Else
-                txtSearch.Text = Format(CInt(txtSearch.Text), "0000000")
+                txtSearch.Text = Format(Val(txtSearch.Text), "0000000")
                 txtSearch.Text = "E" & txtSearch.Text
                 loadindividual("Select * from tblFeeCollection where EntryNo='" & txtSearch.Text & "' and AdmissionStatus='" & AdmissionStatus & "' ")
             End If
@@ -250,19 +250,22 @@ Partial Public Class frmFeeCollection
         dbSqlCommand.Connection = conSoft
 
         Dim dbReader As OleDb.OleDbDataReader = dbSqlCommand.ExecuteReader
-        dbReader.Read()
+        ' A student with no row or no stored photo shows nothing.
+        If dbReader.Read() AndAlso Not IsDBNull(dbReader("Photo1")) Then
 
-        Dim imageLength As Long = dbReader.GetBytes(0, 0, Nothing, 0, 0)
-        Dim imageBuffer(imageLength) As Byte
-        dbReader.GetBytes(0, 0, imageBuffer, 0, imageLength)
+            Dim imageLength As Long = dbReader.GetBytes(0, 0, Nothing, 0, 0)
+            Dim imageBuffer(imageLength) As Byte
+            dbReader.GetBytes(0, 0, imageBuffer, 0, imageLength)
 
-        ' Create data stream To hold results And Set seek point To zero
-        Dim dataStream As New IO.MemoryStream(imageBuffer)
-        ' Create bitmap from stream and display
-        Dim bitPhoto As New Bitmap(dataStream)
-        PictureBox11.BackgroundImageLayout = ImageLayout.Stretch
-        PictureBox11.Image = bitPhoto
-        PictureBox11.Visible = True
+            ' Create data stream To hold results And Set seek point To zero
+            Dim dataStream As New IO.MemoryStream(imageBuffer)
+            ' Create bitmap from stream and display
+            Dim bitPhoto As New Bitmap(dataStream)
+            PictureBox11.BackgroundImageLayout = ImageLayout.Stretch
+            PictureBox11.Image = bitPhoto
+            PictureBox11.Visible = True
+        End If
+        dbReader.Close()
     End Sub
 
     Private Sub chkHead01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHead01.CheckedChanged

@@ -161,9 +161,9 @@ Partial Public Class frmFeeCollection
                         ServiceCharge & "", AdmissionStatus & "")
                     If SMSFacility = "True" Then
                         SMS()
+                        ExecuteWithValues("Update tblFeeCollection set SMS='Y' where EntryNo=? and AdmissionStatus=?", txtEntryNo.Text, AdmissionStatus & "")
                     End If
                 End If
-                ExecuteWithValues("Update tblFeeCollection set SMS='Y' where EntryNo=? and AdmissionStatus=?", txtEntryNo.Text, AdmissionStatus & "")
                 cmdNew.Enabled = True
                 cboM1.TabStop = False
                 cmdDelete.Enabled = True

@@ -84,6 +84,18 @@ Public Class FeeCollectionTests
         Assert.Equal("V", f.txtClass.Text)
         Assert.Equal("May", f.cboM1.Text)
 
+        ' A number no student has, or text that is no number, finds no one: the student found
+        ' before is cleared.
+        For Each Typed In {"99", "x1"}
+            f.txtAdmNo.Text = Typed
+            Key(f, "txtAdmNo_KeyDown", Keys.Enter)
+            Assert.Equal("This Admission No is not registered.", LastMessage())
+            Assert.Equal("", f.cboName.Text)
+        Next
+        f.txtAdmNo.Text = "x1"
+        Invoke(f, "txtAdmNo_LostFocus", f, EventArgs.Empty)
+        Assert.Equal("", f.cboName.Text)
+
         f.cmdNew.PerformClick()
         f.cboName.Text = "Ravi Kumar"
         f.cboFather.Text = "Mohan Lal"
@@ -204,6 +216,18 @@ Public Class FeeCollectionTests
         f.cmdPhoto.PerformClick()
         Assert.True(f.PictureBox11.Visible)
         Assert.Equal(4, f.PictureBox11.Image.Width)
+        ' A student with no photo, or no student, shows none.
+        getSQLResult("Update tblAdmission set Photo1=NULL")
+        For Each AdmNo In {"A0000001", "A0000099"}
+            f.PictureBox11.Visible = False
+            f.txtAdmNo.Text = AdmNo
+            f.cmdPhoto.PerformClick()
+            Assert.False(f.PictureBox11.Visible)
+        Next
+
+        f.txtSearch.Text = "abc"
+        Key(f, "txtSearch_KeyDown", Keys.Enter)
+        Assert.Equal("E0000000", f.txtSearch.Text)
     End Sub
 
     ' Pay modes: Monthly times the months, a month head (Apr) only when its month is paid,
@@ -220,6 +244,10 @@ Public Class FeeCollectionTests
         Assert.Equal("0.00", f.txtHead05.Text)
         f.chkHead05.Checked = True
         Assert.Equal("50.00", f.txtHead05.Text)
+        Assert.Equal("2450.00", f.txtTotal.Text)
+        ' A total typed with the decimal point twice is read up to the second one.
+        f.txtTotal.Text = "2450..5"
+        Key(f, "txtTotal_KeyDown", Keys.Enter)
         Assert.Equal("2450.00", f.txtTotal.Text)
     End Sub
 
