@@ -142,18 +142,18 @@ Partial Public Class frmFeeNotice
             ' Head03 "300" with Apr, May and Jun selected gives 300 after Apr, 600 after May, and
             ' Jun adds nothing.
             If Apr = True Then FHead03 = Head03
-            If May = True Then FHead03 = Val(FHead03) + Head03
-            If Jul = True Then FHead03 = Val(FHead03) + Head03
-            If Aug = True Then FHead03 = Val(FHead03) + Head03
-            If Sep = True Then FHead03 = Val(FHead03) + Head03
-            If Oct = True Then FHead03 = Val(FHead03) + Head03
-            If Nov = True Then FHead03 = Val(FHead03) + Head03
-            If Dec = True Then FHead03 = Val(FHead03) + Head03
-            If Jan = True Then FHead03 = Val(FHead03) + Head03
-            If Feb = True Then FHead03 = Val(FHead03) + Head03
+            If May = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Jul = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Aug = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Sep = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Oct = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Nov = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Dec = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Jan = True Then FHead03 = Val(FHead03) + Val(Head03)
+            If Feb = True Then FHead03 = Val(FHead03) + Val(Head03)
             ' With all eleven months other than Jun selected, FHead03 is eleven times Head03; for
             ' example, 300 gives 3300.
-            If Mar = True Then FHead03 = Val(FHead03) + Head03
+            If Mar = True Then FHead03 = Val(FHead03) + Val(Head03)
         ElseIf PM03 = "Apr" Then
             If Apr = True Then FHead03 = Head03
         ElseIf PM03 = "May" Then

@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports CrystalDecisions.CrystalReports.Engine
 Namespace Valrador
 Partial Public Class frmFeeNotice
     Inherits System.Windows.Forms.Form
@@ -90,6 +91,12 @@ Partial Public Class frmFeeNotice
             ' either way.
             If chkPreview.Checked = True Then objVW.Show()
             objVW.CRV1.PrintReport()
+            ' The layouts left unbound, and without a preview the window and its layout too, are
+            ' released, so each print does not keep three report jobs open.
+            For Each objReport As ReportDocument In New ReportDocument() {objRpt, objRpt1, objRpt2}
+                If chkPreview.Checked = False OrElse objReport IsNot objVW.CRV1.ReportSource Then objReport.Dispose()
+            Next
+            If chkPreview.Checked = False Then objVW.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -202,8 +209,8 @@ Partial Public Class frmFeeNotice
             If var = "A" Then
             Else
                 ' Numeric input is padded to seven digits behind an "A", so 45 becomes A0000045.
-                ' CInt throws on text that is not a number, and nothing here catches it.
-                txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                ' Text that is not a number counts as 0, which no admission has.
+                txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
             End If
         End If
         If chkSMS.Checked = True Then
@@ -282,7 +289,7 @@ Partial Public Class frmFeeNotice
             ' which prompts for the number.
             If var = "A" OrElse var = "" Then
             Else
-                txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
             End If
             ' The Go handler normalises the number again. By then the text already starts with
             ' "A", so it is not changed.

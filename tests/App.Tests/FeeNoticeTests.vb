@@ -106,6 +106,14 @@ Public Class FeeNoticeTests
         Assert.Equal({"A0000003", "VI", "Jan - Mar"}, {n.Rows(0)("T1"), n.Rows(0)("T4"), n.Rows(0)("T7")})
         Assert.Equal("4200.00", f.lnkTotal.Text)
         Assert.Equal("1", f.LnkPaybleAmount.Text)
+
+        ' Text that is no number finds no student, from Go and from Enter in the box.
+        f.txtAdmNo.Text = "x1"
+        Go(f, "Admission No Wise", "Mar")
+        Assert.Equal(0, Notices().Rows.Count)
+        f.txtAdmNo.Text = "x1"
+        Invoke(f, "txtAdmNo_KeyDown", f, New KeyEventArgs(Keys.Enter))
+        Assert.Equal("A0000000", f.txtAdmNo.Text)
     End Sub
 
     ' The notice runs from the first month marked due (a student admitted late in the session has
