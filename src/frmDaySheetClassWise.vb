@@ -38,7 +38,7 @@ Public Class frmDaySheetClassWise
             fill()
             fillgrid()
             ' Print reads this header row, so the period text follows the dates used for this run.
-            getSQLResultReports("Update tblCompany set FirmName='" & FirmName & "',FAddress1='" & FAddress1 & "',FH5='Period from " & DtpDate1.Text & " to " & dtpDate2.Text & "'", False)
+            ExecuteWithValuesOn(conSoftReports, "Update tblCompany set FirmName=?,FAddress1=?,FH5=?", FirmName & "", FAddress1 & "", "Period from " & DtpDate1.Text & " to " & dtpDate2.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -50,12 +50,14 @@ Public Class DayBookTests
     <Fact>
     Public Sub GoListsThePeriodsReceiptsAsCreditsWithTheirTotals()
         Dim f = OpenWithReceipts()
+        FirmName = "St. Mary's School"
         f.cmdGo.PerformClick()
         Assert.Equal({"E0000001 A0000001 Ravi Kumar V-A 7 (Apr)", "E0000002 A0000002 Sita Devi VI-A 7 (Apr)"}, Narrations(f))
         Assert.Equal("0.00", f.LnkPaybleAmount.Text)
         Assert.Equal("3700.00", f.LnkPaidAmount.Text)
         Assert.Equal("3700.00  Cr", f.LnkBalance.Text)
-        Dim company = getSQLResultReports("Select FH5,FF1 from tblCompany").Rows(0)
+        Dim company = getSQLResultReports("Select FirmName,FH5,FF1 from tblCompany").Rows(0)
+        Assert.Equal("St. Mary's School", company("FirmName"))
         Assert.Equal("Period from 10-Apr-26 to 12-Apr-26", company("FH5"))
         Assert.Equal(" (Total Debit Rs. 0.00   Credit Rs. 3700.00   Cr-Dr Rs. 3700.00 )", company("FF1"))
 
