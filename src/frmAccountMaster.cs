@@ -12,9 +12,9 @@ namespace Valrador
         private void cmdExcel_Click(object sender, EventArgs e)
         {
             // The timestamp becomes part of the file name, so the format uses dashes instead of
-            // colons, which Windows does not allow in file names. "hh" is a 12-hour clock with no
-            // AM/PM, so exports made twelve hours apart map to the same name.
-            ModFunction.Var1 = Strings.Format(DateAndTime.Now, "dd-MMM-yy hh-mm-ss");
+            // colons, which Windows does not allow in file names. "HH" is a 24-hour clock, so
+            // exports made twelve hours apart get different names.
+            ModFunction.Var1 = Strings.Format(DateAndTime.Now, "dd-MMM-yy HH-mm-ss");
             ModFunction.strQuery = "select Groupp,AccountName,Address1 as [Address],ContactNo1 as [MobileNo],GSTIN,State,StateCode from tblAccountMaster order by AccountName ";
             ModFunction.objDT = ModFunction.getSQLResult(ModFunction.strQuery, false);
             ModFunction.ExcelFileName = (ModConnectivity.AppPath + "\\Export\\Account List on " + ModFunction.Var1) + ".xlsx";
@@ -32,7 +32,7 @@ namespace Valrador
             // UpdateAccount runs before the query, so this export of every column sees the table
             // as it is after that update.
             ModFunction.UpdateAccount();
-            ModFunction.Var1 = Strings.Format(DateAndTime.Now, "dd-MMM-yy hh-mm-ss");
+            ModFunction.Var1 = Strings.Format(DateAndTime.Now, "dd-MMM-yy HH-mm-ss");
             ModFunction.strQuery = "select * from tblAccountMaster order by AccountName ";
             ModFunction.objDT = ModFunction.getSQLResult(ModFunction.strQuery, false);
             ModFunction.ExcelFileName = (ModConnectivity.AppPath + "\\Export\\Account List on " + ModFunction.Var1) + ".xlsx";
