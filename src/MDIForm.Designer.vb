@@ -47,7 +47,7 @@ Partial Class MDIForm
         Me.mnuFeeCertificate = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuDateOfBirthCertificate = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuExperienceCertificate = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuLiabrary = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuLibrary = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuBookCirculation = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuBookReservation = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuBookMaster = New System.Windows.Forms.ToolStripMenuItem
@@ -175,7 +175,7 @@ Partial Class MDIForm
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator4, Me.mnuAdmission, Me.mnuCashBook, Me.mnuFee, Me.ToolStripMenuItem1, Me.mnuExamination, Me.mnuEmployee, Me.mnuCertificate, Me.mnuLiabrary, Me.mnuLetterHead, Me.mnuPhotoInsert, Me.ToolStripSeparator9, Me.ExitToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator4, Me.mnuAdmission, Me.mnuCashBook, Me.mnuFee, Me.ToolStripMenuItem1, Me.mnuExamination, Me.mnuEmployee, Me.mnuCertificate, Me.mnuLibrary, Me.mnuLetterHead, Me.mnuPhotoInsert, Me.ToolStripSeparator9, Me.ExitToolStripMenuItem})
         Me.FileMenu.ImageTransparentColor = System.Drawing.SystemColors.ActiveBorder
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Size = New System.Drawing.Size(104, 20)
@@ -343,12 +343,12 @@ Partial Class MDIForm
         Me.mnuExperienceCertificate.Size = New System.Drawing.Size(220, 22)
         Me.mnuExperienceCertificate.Text = "Experience Certificate"
         '
-        'mnuLiabrary
+        'mnuLibrary
         '
-        Me.mnuLiabrary.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuBookCirculation, Me.mnuBookReservation, Me.mnuBookMaster})
-        Me.mnuLiabrary.Name = "mnuLiabrary"
-        Me.mnuLiabrary.Size = New System.Drawing.Size(219, 22)
-        Me.mnuLiabrary.Text = "Library"
+        Me.mnuLibrary.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuBookCirculation, Me.mnuBookReservation, Me.mnuBookMaster})
+        Me.mnuLibrary.Name = "mnuLibrary"
+        Me.mnuLibrary.Size = New System.Drawing.Size(219, 22)
+        Me.mnuLibrary.Text = "Library"
         '
         'mnuBookCirculation
         '
@@ -1234,7 +1234,7 @@ Partial Class MDIForm
     Friend WithEvents mnuFeeCertificate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuDateOfBirthCertificate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExperienceCertificate As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuLiabrary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLibrary As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuBookCirculation As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuBookReservation As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuBookMaster As System.Windows.Forms.ToolStripMenuItem

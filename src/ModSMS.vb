@@ -9,7 +9,7 @@ Public Module ModSMS
 
     ' The settings of the page that sends (SMSPages): the company's gateway when SMS is on for that
     ' page in tblSMSPages; no URL otherwise, and the callers fall back on the demo credit.
-    Public Sub SMSAuthetication()
+    Public Sub SMSAuthentication()
         Dim cmd As New OleDbCommand("Select count(*) from tblSMSPages where Pages=? and SMS='True'", conSoft)
         cmd.Parameters.AddWithValue("@Pages", SMSPages & "")
         If Val(cmd.ExecuteScalar().ToString) > 0 Then

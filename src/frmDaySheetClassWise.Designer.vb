@@ -25,7 +25,7 @@ Namespace Valrador
         Me.Label2 = New System.Windows.Forms.Label
         Me.cmdExit = New System.Windows.Forms.Button
         Me.cmdPrint = New System.Windows.Forms.Button
-        Me.LnkPaybleAmount = New System.Windows.Forms.LinkLabel
+        Me.LnkPayableAmount = New System.Windows.Forms.LinkLabel
         Me.LnkPaidAmount = New System.Windows.Forms.LinkLabel
         Me.LnkBalance = New System.Windows.Forms.LinkLabel
         Me.dtpDate2 = New System.Windows.Forms.DateTimePicker
@@ -110,19 +110,19 @@ Namespace Valrador
         Me.cmdPrint.Text = "&Print"
         Me.cmdPrint.UseVisualStyleBackColor = True
         '
-        'LnkPaybleAmount
+        'LnkPayableAmount
         '
-        Me.LnkPaybleAmount.AutoSize = True
-        Me.LnkPaybleAmount.BackColor = System.Drawing.SystemColors.Control
-        Me.LnkPaybleAmount.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LnkPaybleAmount.LinkColor = System.Drawing.Color.Red
-        Me.LnkPaybleAmount.Location = New System.Drawing.Point(598, 445)
-        Me.LnkPaybleAmount.Name = "LnkPaybleAmount"
-        Me.LnkPaybleAmount.Size = New System.Drawing.Size(25, 17)
-        Me.LnkPaybleAmount.TabIndex = 612
-        Me.LnkPaybleAmount.TabStop = True
-        Me.LnkPaybleAmount.Text = "Dr"
-        Me.LnkPaybleAmount.Visible = False
+        Me.LnkPayableAmount.AutoSize = True
+        Me.LnkPayableAmount.BackColor = System.Drawing.SystemColors.Control
+        Me.LnkPayableAmount.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LnkPayableAmount.LinkColor = System.Drawing.Color.Red
+        Me.LnkPayableAmount.Location = New System.Drawing.Point(598, 445)
+        Me.LnkPayableAmount.Name = "LnkPayableAmount"
+        Me.LnkPayableAmount.Size = New System.Drawing.Size(25, 17)
+        Me.LnkPayableAmount.TabIndex = 612
+        Me.LnkPayableAmount.TabStop = True
+        Me.LnkPayableAmount.Text = "Dr"
+        Me.LnkPayableAmount.Visible = False
         '
         'LnkPaidAmount
         '
@@ -246,7 +246,7 @@ Namespace Valrador
         Me.Controls.Add(Me.cmdSMS)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.dtpDate2)
-        Me.Controls.Add(Me.LnkPaybleAmount)
+        Me.Controls.Add(Me.LnkPayableAmount)
         Me.Controls.Add(Me.LnkPaidAmount)
         Me.Controls.Add(Me.LnkBalance)
         Me.Controls.Add(Me.cmdPrint)
@@ -269,7 +269,7 @@ Namespace Valrador
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cmdExit As System.Windows.Forms.Button
     Friend WithEvents cmdPrint As System.Windows.Forms.Button
-    Friend WithEvents LnkPaybleAmount As System.Windows.Forms.LinkLabel
+    Friend WithEvents LnkPayableAmount As System.Windows.Forms.LinkLabel
     Friend WithEvents LnkPaidAmount As System.Windows.Forms.LinkLabel
     Friend WithEvents LnkBalance As System.Windows.Forms.LinkLabel
     Friend WithEvents dtpDate2 As System.Windows.Forms.DateTimePicker

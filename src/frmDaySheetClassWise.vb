@@ -20,7 +20,7 @@ Public Class frmDaySheetClassWise
         cboClass.Text = ""
         LnkBalance.Text = ""
         LnkPaidAmount.Text = ""
-        LnkPaybleAmount.Text = ""
+        LnkPayableAmount.Text = ""
         ' Setting Value throws ArgumentOutOfRangeException if today falls before the MinDate set
         ' on both pickers in the designer.
         DtpDate1.Value = Today
@@ -28,7 +28,7 @@ Public Class frmDaySheetClassWise
         cboClass.Focus()
     End Sub
 
-    Private Sub cmdClick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
+    Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
         Try
             ' tblReports is emptied first because every later sum reads the whole table, so rows
             ' from an earlier run would be counted again.
@@ -84,10 +84,10 @@ Public Class frmDaySheetClassWise
                 getSQLResultReports(strQuery, False)
             End If
             mytable = getSQLResultReports("select Sum(C1),Sum(C2) from tblReports where T5='CASH'", False)
-            LnkPaybleAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
+            LnkPayableAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             LnkPaidAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
             ''''Closing Balance
-            Var1 = Val(LnkPaidAmount.Text) - Val(LnkPaybleAmount.Text)
+            Var1 = Val(LnkPaidAmount.Text) - Val(LnkPayableAmount.Text)
             If Val(Var1) < "0" Then
                 Var1 = Mid(Var1, 2, Var1.Length) & " Dr"
             Else
@@ -166,7 +166,7 @@ Public Class frmDaySheetClassWise
             gridRegister.ReadOnly = True
             gridRegister.Visible = True
             Total()
-            LnkPaybleAmount.Visible = True
+            LnkPayableAmount.Visible = True
             LnkPaidAmount.Visible = True
             LnkBalance.Visible = True
         Catch ex As Exception
@@ -179,11 +179,11 @@ Public Class frmDaySheetClassWise
             '''''''''''''''''Gross Balance''''''''''''''''''''
             mytable = getSQLResultReports("select Sum(C1),Sum(C2) from tblReports ", False)
             ' Total overwrites both amount labels with the sums of the whole table.
-            LnkPaybleAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
+            LnkPayableAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             LnkPaidAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
             ' Balance is debit minus credit. A leading minus is stripped and shown as Cr: debit
             ' 0.00 and credit 1500.00 give -1500.00, shown as "1500.00  Cr".
-            LnkBalance.Text = Format(CDec(Val(Val(LnkPaybleAmount.Text) - Val(LnkPaidAmount.Text))), "0.00")
+            LnkBalance.Text = Format(CDec(Val(Val(LnkPayableAmount.Text) - Val(LnkPaidAmount.Text))), "0.00")
             Dim A As String
             A = Mid(LnkBalance.Text, 1, 1)
             If A = "-" Then
@@ -260,7 +260,7 @@ Public Class frmDaySheetClassWise
         SMSMessage = Newsubject & vbCrLf & vbCrLf & FeeCollection & vbCrLf & Expense & vbCrLf & Income
         If SMSFacility = "True" Then
             SMSPages = "Information"
-            SMSAuthetication()
+            SMSAuthentication()
             If My.Computer.Network.IsAvailable = True Then
                 ' With an empty SMSURL nothing is sent and no message is shown.
                 If SMSURL <> "" Then

@@ -4,13 +4,13 @@ Namespace Valrador
 Partial Public Class frmFeeCollection
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmFeeBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeeCollection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'On Form Load
         LoadHead("SELECT * FROM tblFeeHead")
-        ' Visible and WriteAllow read the label text that LoadHead has just written, so they must
+        ' ShowNamedHeads and WriteAllow read the label text that LoadHead has just written, so they must
         ' run after it. Called earlier, they would act on whatever text the labels held before
         ' loading.
-        Visible()
+        ShowNamedHeads()
         WriteAllow()
         MaxCode()
         ' Each value has its single quotes doubled so a quote inside it cannot close the SQL
@@ -49,7 +49,7 @@ Partial Public Class frmFeeCollection
             ' Only the first row is used; any further rows are ignored.
             If Dataset.Tables("tblFeeHead").Rows.Count > 0 Then
                 DR = Dataset.Tables("tblFeeHead").Rows(0)
-                ' A database null becomes an empty string through ToString, and Visible treats
+                ' A database null becomes an empty string through ToString, and ShowNamedHeads treats
                 ' that as an unused head and leaves it hidden.
                 lblHead01.Text = DR("Head01").ToString
                 lblHead02.Text = DR("Head02").ToString
@@ -201,7 +201,7 @@ Partial Public Class frmFeeCollection
     ''' visible here, never hidden, so a head with an empty name keeps the visibility the form
     ''' started with.
     ''' </summary>
-    Private Sub Visible()
+    Private Sub ShowNamedHeads()
         If lblHead01.Text <> "" Then
             lblHead01.Visible = True
             txtHead01.Visible = True

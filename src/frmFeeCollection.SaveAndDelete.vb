@@ -193,7 +193,7 @@ Partial Public Class frmFeeCollection
         If My.Computer.Network.IsAvailable = True Then
             CurrentBalance()
             SMSPages = "Fee Collection"
-            SMSAuthetication()
+            SMSAuthentication()
             If SMSURL <> "" Then
                 If SMSHindi = "True" Then
                     SMSMessage = "प्रिय अभिभावक, आपके बच्चे " & cboName.Text & " के खाते में राशि " & txtPaidAmount.Text & " रुपए जमा कर दिया गया है धन्यवाद " & FirmName & " " & FirmCity

@@ -8,14 +8,14 @@ Partial Public Class frmFeeNotice
 
     Dim var As String
 
-    Friend WithEvents GridLegder As System.Windows.Forms.DataGrid
+    Friend WithEvents GridNotices As System.Windows.Forms.DataGrid
 
     Private Sub Fillgrid()
         Try
             Dim DTable As New DataTable
             ' Rows are sorted by class, then section, then roll number.
             DTable = getSQLResultReports("Select T1 as[AdmNo],T2 as [Name],T4 as [Class],T5 as [Sec],N1 as [Roll],T7 as [Against],C9 as [Total] from tblReports Order by T4,T5,N1")
-            GridLegder.DataSource = DTable
+            GridNotices.DataSource = DTable
             ' Widths are in column order: AdmNo 80, Name 280, Class 80, Sec 60, Roll 60, then 100
             ' for each later column.
             Dim stw() As Integer = {80, 280, 80, 60, 60, _
@@ -26,8 +26,8 @@ Partial Public Class frmFeeNotice
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100}
-            SetGridColWidth(DTable, GridLegder, stw, "Alex")
-            GridLegder.ReadOnly = True
+            SetGridColWidth(DTable, GridNotices, stw, "Alex")
+            GridNotices.ReadOnly = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -35,8 +35,8 @@ Partial Public Class frmFeeNotice
     Private Sub Count()
         strQuery = "select count(*) from tblReports"
         mytable = getSQLResultReports(strQuery)
-        LnkPaybleAmount.Text = mytable.Rows(0).Item(0)
-        LnkPaybleAmount.Visible = True
+        LnkNoticeCount.Text = mytable.Rows(0).Item(0)
+        LnkNoticeCount.Visible = True
 
         mytable = getSQLResultReports("Select Sum(C9) from tblReports")
         ' Val on the text turns a NULL sum from an empty table into 0, shown as "0.00". A sum of

@@ -37,10 +37,10 @@ Partial Public Class frmFeeNotice
         Me.cmdGo = New System.Windows.Forms.Button
         Me.cmdPrint = New System.Windows.Forms.Button
         Me.cmdExit = New System.Windows.Forms.Button
-        Me.GridLegder = New System.Windows.Forms.DataGrid
-        Me.LnkPaybleAmount = New System.Windows.Forms.LinkLabel
+        Me.GridNotices = New System.Windows.Forms.DataGrid
+        Me.LnkNoticeCount = New System.Windows.Forms.LinkLabel
         Me.lnkTotal = New System.Windows.Forms.LinkLabel
-        CType(Me.GridLegder, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridNotices, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label6
@@ -161,30 +161,30 @@ Partial Public Class frmFeeNotice
         Me.cmdExit.Text = "E&xit"
         Me.cmdExit.UseVisualStyleBackColor = True
         '
-        'GridLegder
+        'GridNotices
         '
-        Me.GridLegder.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.GridNotices.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridLegder.CaptionVisible = False
-        Me.GridLegder.DataMember = ""
-        Me.GridLegder.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.GridLegder.Location = New System.Drawing.Point(12, 78)
-        Me.GridLegder.Name = "GridLegder"
-        Me.GridLegder.ReadOnly = True
-        Me.GridLegder.Size = New System.Drawing.Size(876, 460)
-        Me.GridLegder.TabIndex = 13
+        Me.GridNotices.CaptionVisible = False
+        Me.GridNotices.DataMember = ""
+        Me.GridNotices.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.GridNotices.Location = New System.Drawing.Point(12, 78)
+        Me.GridNotices.Name = "GridNotices"
+        Me.GridNotices.ReadOnly = True
+        Me.GridNotices.Size = New System.Drawing.Size(876, 460)
+        Me.GridNotices.TabIndex = 13
         '
-        'LnkPaybleAmount
+        'LnkNoticeCount
         '
-        Me.LnkPaybleAmount.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.LnkPaybleAmount.Location = New System.Drawing.Point(12, 548)
-        Me.LnkPaybleAmount.Name = "LnkPaybleAmount"
-        Me.LnkPaybleAmount.Size = New System.Drawing.Size(150, 20)
-        Me.LnkPaybleAmount.TabIndex = 14
-        Me.LnkPaybleAmount.TabStop = True
-        Me.LnkPaybleAmount.Text = ""
-        Me.LnkPaybleAmount.Visible = False
+        Me.LnkNoticeCount.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.LnkNoticeCount.Location = New System.Drawing.Point(12, 548)
+        Me.LnkNoticeCount.Name = "LnkNoticeCount"
+        Me.LnkNoticeCount.Size = New System.Drawing.Size(150, 20)
+        Me.LnkNoticeCount.TabIndex = 14
+        Me.LnkNoticeCount.TabStop = True
+        Me.LnkNoticeCount.Text = ""
+        Me.LnkNoticeCount.Visible = False
         '
         'lnkTotal
         '
@@ -204,8 +204,8 @@ Partial Public Class frmFeeNotice
         Me.CancelButton = Me.cmdExit
         Me.ClientSize = New System.Drawing.Size(900, 580)
         Me.Controls.Add(Me.lnkTotal)
-        Me.Controls.Add(Me.LnkPaybleAmount)
-        Me.Controls.Add(Me.GridLegder)
+        Me.Controls.Add(Me.LnkNoticeCount)
+        Me.Controls.Add(Me.GridNotices)
         Me.Controls.Add(Me.cmdExit)
         Me.Controls.Add(Me.cmdPrint)
         Me.Controls.Add(Me.cmdGo)
@@ -222,7 +222,7 @@ Partial Public Class frmFeeNotice
         Me.Name = "frmFeeNotice"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Fee Notice"
-        CType(Me.GridLegder, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridNotices, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -77,7 +77,7 @@ Partial Public Class frmFeeNotice
     Dim HostelFacility As String
     Dim Apr, May, Jun, Jul, Aug, Sep, Oct As Boolean
     Dim Nov, Dec, Jan, Feb, Mar As Boolean
-    Dim AdmNo, Name, Address, Class1, M1, M2 As String
+    Dim AdmNo, StudentName, Address, Class1, M1, M2 As String
     Dim RebateHostel, RebateTransport As String
 
     Private Function SqlText(ByVal value As String) As String
@@ -123,7 +123,7 @@ Partial Public Class frmFeeNotice
             AdmNo = mytable1.Rows(a)(0).ToString
             Rebate = mytable1.Rows(a)(1).ToString
             Bus = mytable1.Rows(a)(2).ToString
-            Name = mytable1.Rows(a)(3).ToString
+            StudentName = mytable1.Rows(a)(3).ToString
             Father = mytable1.Rows(a)(4).ToString
             Address = mytable1.Rows(a)(5).ToString
             Sec = mytable1.Rows(a)(6).ToString
@@ -232,7 +232,7 @@ Partial Public Class frmFeeNotice
                     If Not Val(Total) = "0" Then
                         ' N2 to N5 take FHead08 to FHead11 without quotes, so those fields must
                         ' always hold numeric text. ClearText's "0.00" meets that rule.
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,N1,T6,T7,C1,C2,C3,C4,C5,C6,C7,C8,C9,T8,N2,N3,N4,N5,T9) values( '" & SqlText(AdmNo) & "','" & SqlText(Name) & "','" & SqlText(Father) & "','" & SqlText(Class1) & "','" & SqlText(Sec) & "','" & SqlText(Roll) & "','" & SqlText(Address) & "','" & SqlText(Against) & "','" & FHead01 & "','" & FHead02 & "','" & FHead03 & "','" & FHead04 & "','" & FHead05 & "','" & FHead06 & "','" & FHead07 & "','" & BackPay & "','" & Total & "','" & InWords & "'," & FHead08 & "," & FHead09 & "," & FHead10 & "," & FHead11 & ",'" & FHead12 & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,N1,T6,T7,C1,C2,C3,C4,C5,C6,C7,C8,C9,T8,N2,N3,N4,N5,T9) values( '" & SqlText(AdmNo) & "','" & SqlText(StudentName) & "','" & SqlText(Father) & "','" & SqlText(Class1) & "','" & SqlText(Sec) & "','" & SqlText(Roll) & "','" & SqlText(Address) & "','" & SqlText(Against) & "','" & FHead01 & "','" & FHead02 & "','" & FHead03 & "','" & FHead04 & "','" & FHead05 & "','" & FHead06 & "','" & FHead07 & "','" & BackPay & "','" & Total & "','" & InWords & "'," & FHead08 & "," & FHead09 & "," & FHead10 & "," & FHead11 & ",'" & FHead12 & "')"
                         getSQLResultReports(strQuery, False)
                         If chkSMS.Checked = True And SMSFacility = "True" Then
                             SMS()
@@ -284,24 +284,24 @@ Partial Public Class frmFeeNotice
 
         CurrentBalance()
         SMSPages = "Fee Notice"
-        SMSAuthetication()
+        SMSAuthentication()
         ' With no SMS URL, messages go out only while demo credit remains. Each send uses one
         ' credit, and the new count is saved before sending, so 5 credits become 4 even if the
         ' send fails.
         If Not SMSURL = "" Then
             If SMSHindi = "True" Then
-                SMSMessage = "प्रिय अभिभावक, आपके बच्चे " & Name & " का " & Against & " माह का बाकाया " & Total & " रुपए है जल्द भुगतान करें " & FirmName & " " & FirmCity
+                SMSMessage = "प्रिय अभिभावक, आपके बच्चे " & StudentName & " का " & Against & " माह का बाकाया " & Total & " रुपए है जल्द भुगतान करें " & FirmName & " " & FirmCity
 
             Else
                 ' vbCrLf splits the text into separate lines in the message.
-                SMSMessage = "Dear Parents, " & vbCrLf & "due of your child " & Name & " is Rs." & Total & " month " & Against & vbCrLf & " from " & vbCrLf & FirmName & " " & FirmCity
+                SMSMessage = "Dear Parents, " & vbCrLf & "due of your child " & StudentName & " is Rs." & Total & " month " & Against & vbCrLf & " from " & vbCrLf & FirmName & " " & FirmCity
             End If
             SendSMS()
 
         Else
             If Val(SMSCredit) > 0 Then
                 SMSCredit = Val(SMSCredit) - 1
-                SMSMessage = "Dear Parents, due of your child " & Name & " is Rs." & Total & " month " & Against & " from " & FirmName & " " & FirmCity
+                SMSMessage = "Dear Parents, due of your child " & StudentName & " is Rs." & Total & " month " & Against & " from " & FirmName & " " & FirmCity
                 getSQLResult("Update tblControl set SMSCredit='" & SMSCredit & "'", False)
                 SMSDemo = "True"
                 SendSMS()

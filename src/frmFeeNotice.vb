@@ -4,7 +4,7 @@ Partial Public Class frmFeeNotice
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents cmdGo As System.Windows.Forms.Button
-    Friend WithEvents LnkPaybleAmount As System.Windows.Forms.LinkLabel
+    Friend WithEvents LnkNoticeCount As System.Windows.Forms.LinkLabel
     Friend WithEvents cboClass As System.Windows.Forms.ComboBox
     Friend WithEvents cboMonth As System.Windows.Forms.ComboBox
     Friend WithEvents lnkTotal As System.Windows.Forms.LinkLabel
@@ -17,14 +17,14 @@ Partial Public Class frmFeeNotice
     Friend WithEvents rdoOldAdmission As System.Windows.Forms.RadioButton
     Friend WithEvents rdoNewAdmission As System.Windows.Forms.RadioButton
 
-    Private Sub frmFeeDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeeNotice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "MMM" gives the current culture's short month name, such as "Jan", so the month list
         ' must use the same form for the text to match an item.
         cboMonth.Text = Format(Today, "MMM")
         FillCombo(cboClass, conSoft, "select Class from tblClass  order by Id", "Class", "")
         ' Cleared after FillCombo fills the list, so the form opens with no class chosen.
         cboClass.Text = ""
-        LnkPaybleAmount.Text = ""
+        LnkNoticeCount.Text = ""
         cmdGo.Focus()
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class frmFeeStructure
 #Region "Form Load"
     Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadHead("SELECT * FROM tblFeeHead")
-        Visible()
+        ShowNamedHeads()
         ' The last entry is shown.
         loadindividual("select * from tblFeeStructure order by EntryNo desc")
         cmdSave.Enabled = False
@@ -461,7 +461,7 @@ Partial Public Class frmFeeStructure
                 oleDapGrid.Dispose()
                 dsGrid.Dispose()
             Else
-                ' With no heading row every label is blanked. A later call to Visible then finds
+                ' With no heading row every label is blanked. A later call to ShowNamedHeads then finds
                 ' no head to show.
                 lblHead01.Text = ""
                 lblHead02.Text = ""
@@ -536,7 +536,7 @@ Partial Public Class frmFeeStructure
     ''' earlier call stays shown even if its label is blank now. Run it after LoadHead, because it
     ''' reads the label text that LoadHead writes.
     ''' </summary>
-    Private Sub Visible()
+    Private Sub ShowNamedHeads()
         If lblHead01.Text <> "" Then
             lblHead01.Visible = True
             lblPM01.Visible = True

@@ -12,7 +12,7 @@ Public Class frmLogin
     Dim MBIdCheck As String
     Dim CPUIdCheck As String
     Dim LoginStatus As String
-    Private Sub FrmLogin2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmLogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Festival()
         dtpVDate.Location = New Point(1500, 800)
         dtpToday.Location = New Point(1500, 800)
@@ -648,7 +648,7 @@ Public Class frmLogin
     End Sub
 
 
-    Private Sub txtPassword_KeyDown1(sender As Object, e As KeyEventArgs) Handles txtPassword.KeyDown
+    Private Sub txtPassword_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPassword.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call CmdLogin_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
@@ -657,7 +657,7 @@ Public Class frmLogin
             txtSoftCode.Focus()
         End If
     End Sub
-    Private Sub txtUserName_KeyDown1(sender As Object, e As KeyEventArgs) Handles txtUserName.KeyDown
+    Private Sub txtUserName_KeyDown(sender As Object, e As KeyEventArgs) Handles txtUserName.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtUserName.Text = StrConv(txtUserName.Text, VbStrConv.ProperCase, 3)
             txtPassword.Focus()

@@ -14,7 +14,7 @@ Public Class frmVisitors
 #End Region
 
 #Region "Form Load"
-    Private Sub frmGeneralMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVisitors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         loadindividual("select * from tblVisitors where Id='" & txtId.Text & "'")
         cmdSubmit.Enabled = False
@@ -134,7 +134,7 @@ Public Class frmVisitors
             SMSMessage = "Dear " & txtName.Text & ", " & vbCrLf & vbCrLf & "Thank you for visiting " & vbCrLf & vbCrLf & "From" & vbCrLf & FirmName & vbCrLf & FirmCity
             If SMSMobileNo.Length >= 10 Then
                 SMSPages = "Visitors"
-                SMSAuthetication()
+                SMSAuthentication()
                 SendSMS()
                 Call getSQLResult("Update tblVisitors set SMS='Y' where Id='" & txtId.Text & "'", False)
                 lblMsg.Text = "SMS send successfully."

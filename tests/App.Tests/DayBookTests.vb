@@ -53,7 +53,7 @@ Public Class DayBookTests
         FirmName = "St. Mary's School"
         f.cmdGo.PerformClick()
         Assert.Equal({"E0000001 A0000001 Ravi Kumar V-A 7 (Apr)", "E0000002 A0000002 Sita Devi VI-A 7 (Apr)"}, Narrations(f))
-        Assert.Equal("0.00", f.LnkPaybleAmount.Text)
+        Assert.Equal("0.00", f.LnkPayableAmount.Text)
         Assert.Equal("3700.00", f.LnkPaidAmount.Text)
         Assert.Equal("3700.00  Cr", f.LnkBalance.Text)
         Dim company = getSQLResultReports("Select FirmName,FH5,FF1 from tblCompany").Rows(0)

@@ -68,8 +68,8 @@ Public Class FeeNoticeTests
         Assert.Equal({"Jul - Dec", "5400", "1200", "0", "0", "6600"}, {n.Rows(0)("T7"), n.Rows(0)("C1"), n.Rows(0)("C2"), n.Rows(0)("C3"), n.Rows(0)("C4"), n.Rows(0)("C9")}.Select(Function(v) v.ToString).ToArray())
         ' Apr to Dec: route (600 - 50) x 9, the Apr admission fee and 300 previous.
         Assert.Equal({"Apr - Dec", "9000", "1800", "4950", "5000", "300", "21050"}, {n.Rows(1)("T7"), n.Rows(1)("C1"), n.Rows(1)("C2"), n.Rows(1)("C3"), n.Rows(1)("C4"), n.Rows(1)("C8"), n.Rows(1)("C9")}.Select(Function(v) v.ToString).ToArray())
-        Assert.Equal(2, CType(f.GridLegder.DataSource, DataTable).Rows.Count)
-        Assert.Equal("2", f.LnkPaybleAmount.Text)
+        Assert.Equal(2, CType(f.GridNotices.DataSource, DataTable).Rows.Count)
+        Assert.Equal("2", f.LnkNoticeCount.Text)
         Assert.Equal("27650.00", f.lnkTotal.Text)
     End Sub
 
@@ -105,7 +105,7 @@ Public Class FeeNoticeTests
         Assert.Equal(1, n.Rows.Count)
         Assert.Equal({"A0000003", "VI", "Jan - Mar"}, {n.Rows(0)("T1"), n.Rows(0)("T4"), n.Rows(0)("T7")})
         Assert.Equal("4200.00", f.lnkTotal.Text)
-        Assert.Equal("1", f.LnkPaybleAmount.Text)
+        Assert.Equal("1", f.LnkNoticeCount.Text)
 
         ' Text that is no number finds no student, from Go and from Enter in the box.
         f.txtAdmNo.Text = "x1"

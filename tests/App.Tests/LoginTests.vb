@@ -105,7 +105,7 @@ Public Class LoginTests
                               End Sub)
         f.txtUserName.Text = "Admin"
         f.txtPassword.Text = "admin"
-        Invoke(f, "txtPassword_KeyDown1", f.txtPassword, New KeyEventArgs(Keys.Enter))
+        Invoke(f, "txtPassword_KeyDown", f.txtPassword, New KeyEventArgs(Keys.Enter))
         ForgetPending()
         Assert.False(opened)
         Assert.Equal(0, getSQLResultStart("Select * from tblUserLog").Rows.Count)

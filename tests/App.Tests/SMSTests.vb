@@ -15,7 +15,7 @@ Public Class SMSTests
         Dim Hindi = "प्रिय अभिभावक, राशि 500 रुपए" & vbCrLf & "Green Valley School"
         Dim Got = Gateway(Sub()
                               SMSPages = "Fee Collection"
-                              SMSAuthetication()
+                              SMSAuthentication()
                               SMSMobileNo = "9876543210, 9123456780"
                               SMSAllNumbers = False
                               SMSMessage = Hindi
@@ -33,7 +33,7 @@ Public Class SMSTests
                               CurrentBalance()
                               Assert.Equal("2", SMSCredit)
                               SMSPages = "Fee Notice"
-                              SMSAuthetication()
+                              SMSAuthentication()
                               Assert.Equal("", SMSURL)
                               ' The callers' demo branch.
                               SMSMobileNo = "9876543210"
