@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports VB = Microsoft.VisualBasic
 Namespace Valrador
 Partial Public Class frmFeeCollection
     Inherits System.Windows.Forms.Form

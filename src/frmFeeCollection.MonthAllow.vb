@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Namespace Valrador
 Partial Public Class frmFeeCollection
     Inherits System.Windows.Forms.Form

@@ -1,10 +1,5 @@
-Imports AxWMPLib.AxWindowsMediaPlayer
-Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
-Imports System.EventArgs
-Imports System.Object
-Imports System.Management
 
 Namespace Valrador
 Partial Public Class frmFeeCollection

@@ -1,7 +1,3 @@
-Imports System.Data.OleDb
-Imports Microsoft.Office.Interop
-Imports System.Data.SqlClient
-
 Namespace Valrador
 Partial Public Class frmFeeNotice
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports CrystalDecisions.CrystalReports.Engine
 Namespace Valrador
 Partial Public Class frmFeeNotice
     Inherits System.Windows.Forms.Form

@@ -3,7 +3,6 @@
 ' through Mono.Data.Sqlite; the Access SQL the program sends is turned into SQLite SQL here
 ' (#date# literals, "Delete * from"), and dates and Yes/No values written as text are stored as
 ' SQLite reads them back as Date and Boolean.
-Imports System.Data.Common
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
