@@ -3,7 +3,7 @@ Imports System.IO
 Namespace Valrador
 Public Class frmAdmissionMaster
 #Region "Variable Definition"
-    Dim var As String
+    Dim FoundAdmNo As String
     Dim flagInsert As Boolean = False
     Dim flagUpdate As Boolean = False
     Dim Photo1 As Byte()
@@ -74,9 +74,9 @@ Public Class frmAdmissionMaster
             dbSqlCommand.Parameters.AddWithValue("@p" & i, Values(i))
         Next
         Dim Table As New DataTable
-        Dim DbsqAdapter As New OleDbDataAdapter(dbSqlCommand)
-        DbsqAdapter.Fill(Table)
-        DbsqAdapter.Dispose()
+        Dim dbSqlAdapter As New OleDbDataAdapter(dbSqlCommand)
+        dbSqlAdapter.Fill(Table)
+        dbSqlAdapter.Dispose()
         Return Table
     End Function
 #End Region
@@ -84,11 +84,11 @@ Public Class frmAdmissionMaster
 #Region "AutoCode"
     ' The next admission number: "A" and seven digits, as the fee forms pad a typed number.
     Private Function AutoCode() As String
-        var = getSQLResult("Select max(AdmNo) from tblAdmission", False).Rows(0)(0).ToString
-        If var = "" Then
+        FoundAdmNo = getSQLResult("Select max(AdmNo) from tblAdmission", False).Rows(0)(0).ToString
+        If FoundAdmNo = "" Then
             txtAdmNo.Text = "A0000001"
         Else
-            txtAdmNo.Text = "A" & Format(CInt(Mid(var, 2, var.Length)) + 1, "0000000")
+            txtAdmNo.Text = "A" & Format(CInt(Mid(FoundAdmNo, 2, FoundAdmNo.Length)) + 1, "0000000")
         End If
         Return txtAdmNo.Text
     End Function
@@ -105,13 +105,13 @@ Public Class frmAdmissionMaster
 
     ' The number next to the one shown, over the numbers saved; the shown one at either end.
     Private Sub NextCode()
-        var = Rows("Select min(AdmNo) from tblAdmission where AdmNo>?", txtAdmNo.Text).Rows(0)(0).ToString
-        If var <> "" Then txtAdmNo.Text = var
+        FoundAdmNo = Rows("Select min(AdmNo) from tblAdmission where AdmNo>?", txtAdmNo.Text).Rows(0)(0).ToString
+        If FoundAdmNo <> "" Then txtAdmNo.Text = FoundAdmNo
     End Sub
 
     Private Sub PrevCode()
-        var = Rows("Select max(AdmNo) from tblAdmission where AdmNo<?", txtAdmNo.Text).Rows(0)(0).ToString
-        If var <> "" Then txtAdmNo.Text = var
+        FoundAdmNo = Rows("Select max(AdmNo) from tblAdmission where AdmNo<?", txtAdmNo.Text).Rows(0)(0).ToString
+        If FoundAdmNo <> "" Then txtAdmNo.Text = FoundAdmNo
     End Sub
 
     Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
@@ -185,42 +185,42 @@ Public Class frmAdmissionMaster
             Dim Table As DataTable = Rows(strsql, Values)
             ClearText()
             If Table.Rows.Count > 0 Then
-                Dim DsRows As DataRow = Table.Rows(0)
-                txtAdmNo.Text = DsRows("AdmNo").ToString()
-                txtAdmNo2.Text = DsRows("AdmNo2").ToString()
-                If Not IsDBNull(DsRows("Dated")) Then dtpDated.Value = DsRows("Dated")
-                txtName.Text = DsRows("Name").ToString()
-                txtFather.Text = DsRows("Father").ToString()
-                txtMother.Text = DsRows("Mother").ToString()
-                If Not IsDBNull(DsRows("DOB")) Then dtpDOB.Value = DsRows("DOB")
-                txtAge.Text = DsRows("Age").ToString()
-                cboSex.Text = DsRows("Sex").ToString()
-                cboClass.Text = DsRows("Class").ToString()
-                cboSection.Text = DsRows("Section1").ToString()
-                txtRollNo.Text = DsRows("RollNo").ToString()
-                txtAddress1.Text = DsRows("Address1").ToString()
-                txtAddress2.Text = DsRows("Address2").ToString()
-                txtMobileNo.Text = DsRows("MobileNo").ToString()
-                txtWhatsAppNo.Text = DsRows("WhatsAppNo").ToString()
-                cboCategory.Text = DsRows("Category").ToString()
-                cboReligion.Text = DsRows("Religion").ToString()
-                txtCaste.Text = DsRows("Caste").ToString()
-                cboFOccupation.Text = DsRows("FOccupation").ToString()
-                cboMOccupation.Text = DsRows("MOccupation").ToString()
-                txtAadhaarNo.Text = DsRows("AadhaarNo").ToString()
-                txtBPLNo.Text = DsRows("BPLNo").ToString()
-                txtBSAdmissionNo.Text = DsRows("BSAdmissionNo").ToString()
-                txtSecurityMoney.Text = DsRows("SecurityMoney").ToString()
-                txtPreviousSchool.Text = DsRows("PreviousSchool").ToString()
-                txtRebate.Text = DsRows("Rebate").ToString()
-                txtRebateHostel.Text = DsRows("RebateHostel").ToString()
-                txtRebateTransport.Text = DsRows("RebateTransport").ToString()
-                cboHostel.Text = DsRows("HostelFacility").ToString()
-                cboTransport.Text = DsRows("TransportFacility").ToString()
-                cboArea.Text = DsRows("Area").ToString()
-                cboStatus.Text = DsRows("Status").ToString()
-                cboAdmissionStatus.Text = DsRows("AdmissionStatus").ToString()
-                If Not IsDBNull(DsRows("Photo1")) Then Photo1 = DsRows("Photo1")
+                Dim Row As DataRow = Table.Rows(0)
+                txtAdmNo.Text = Row("AdmNo").ToString()
+                txtAdmNo2.Text = Row("AdmNo2").ToString()
+                If Not IsDBNull(Row("Dated")) Then dtpDated.Value = Row("Dated")
+                txtName.Text = Row("Name").ToString()
+                txtFather.Text = Row("Father").ToString()
+                txtMother.Text = Row("Mother").ToString()
+                If Not IsDBNull(Row("DOB")) Then dtpDOB.Value = Row("DOB")
+                txtAge.Text = Row("Age").ToString()
+                cboSex.Text = Row("Sex").ToString()
+                cboClass.Text = Row("Class").ToString()
+                cboSection.Text = Row("Section1").ToString()
+                txtRollNo.Text = Row("RollNo").ToString()
+                txtAddress1.Text = Row("Address1").ToString()
+                txtAddress2.Text = Row("Address2").ToString()
+                txtMobileNo.Text = Row("MobileNo").ToString()
+                txtWhatsAppNo.Text = Row("WhatsAppNo").ToString()
+                cboCategory.Text = Row("Category").ToString()
+                cboReligion.Text = Row("Religion").ToString()
+                txtCaste.Text = Row("Caste").ToString()
+                cboFOccupation.Text = Row("FOccupation").ToString()
+                cboMOccupation.Text = Row("MOccupation").ToString()
+                txtAadhaarNo.Text = Row("AadhaarNo").ToString()
+                txtBPLNo.Text = Row("BPLNo").ToString()
+                txtBSAdmissionNo.Text = Row("BSAdmissionNo").ToString()
+                txtSecurityMoney.Text = Row("SecurityMoney").ToString()
+                txtPreviousSchool.Text = Row("PreviousSchool").ToString()
+                txtRebate.Text = Row("Rebate").ToString()
+                txtRebateHostel.Text = Row("RebateHostel").ToString()
+                txtRebateTransport.Text = Row("RebateTransport").ToString()
+                cboHostel.Text = Row("HostelFacility").ToString()
+                cboTransport.Text = Row("TransportFacility").ToString()
+                cboArea.Text = Row("Area").ToString()
+                cboStatus.Text = Row("Status").ToString()
+                cboAdmissionStatus.Text = Row("AdmissionStatus").ToString()
+                If Not IsDBNull(Row("Photo1")) Then Photo1 = Row("Photo1")
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -7,7 +7,7 @@ Public Class frmDaySheetClassWise
     Dim flagCrAmount As Boolean = False
     Dim flagDrAmount As Boolean = False
     Dim FlagcomboInvNo As Boolean = False
-    Dim reportdaStudent As OleDb.OleDbDataAdapter
+    Dim daCompany As OleDb.OleDbDataAdapter
     Dim report1, report2 As OleDb.OleDbDataAdapter
     Dim FullPaid As String
 

@@ -15,63 +15,63 @@ Partial Public Class frmFeeCollection
             ' Months are numbered in school-year order, from Apr = 1 to Mar = 12, so a range that
             ' crosses the calendar year still counts upward.
             If Mon1 = "Apr" Then
-                Code1 = "1"
+                FromMonthNo = "1"
             ElseIf Mon1 = "May" Then
-                Code1 = "2"
+                FromMonthNo = "2"
             ElseIf Mon1 = "Jun" Then
-                Code1 = "3"
+                FromMonthNo = "3"
             ElseIf Mon1 = "Jul" Then
-                Code1 = "4"
+                FromMonthNo = "4"
             ElseIf Mon1 = "Aug" Then
-                Code1 = "5"
+                FromMonthNo = "5"
             ElseIf Mon1 = "Sep" Then
-                Code1 = "6"
+                FromMonthNo = "6"
             ElseIf Mon1 = "Oct" Then
-                Code1 = "7"
+                FromMonthNo = "7"
             ElseIf Mon1 = "Nov" Then
-                Code1 = "8"
+                FromMonthNo = "8"
             ElseIf Mon1 = "Dec" Then
-                Code1 = "9"
+                FromMonthNo = "9"
             ElseIf Mon1 = "Jan" Then
-                Code1 = "10"
+                FromMonthNo = "10"
             ElseIf Mon1 = "Feb" Then
-                Code1 = "11"
+                FromMonthNo = "11"
             ElseIf Mon1 = "Mar" Then
-                Code1 = "12"
+                FromMonthNo = "12"
             End If
 
             Mon1 = M2
             If Mon1 = "Apr" Then
-                CodeTo1 = "1"
+                ToMonthNo = "1"
             ElseIf Mon1 = "May" Then
-                CodeTo1 = "2"
+                ToMonthNo = "2"
             ElseIf Mon1 = "Jun" Then
-                CodeTo1 = "3"
+                ToMonthNo = "3"
             ElseIf Mon1 = "Jul" Then
-                CodeTo1 = "4"
+                ToMonthNo = "4"
             ElseIf Mon1 = "Aug" Then
-                CodeTo1 = "5"
+                ToMonthNo = "5"
             ElseIf Mon1 = "Sep" Then
-                CodeTo1 = "6"
+                ToMonthNo = "6"
             ElseIf Mon1 = "Oct" Then
-                CodeTo1 = "7"
+                ToMonthNo = "7"
             ElseIf Mon1 = "Nov" Then
-                CodeTo1 = "8"
+                ToMonthNo = "8"
             ElseIf Mon1 = "Dec" Then
-                CodeTo1 = "9"
+                ToMonthNo = "9"
             ElseIf Mon1 = "Jan" Then
-                CodeTo1 = "10"
+                ToMonthNo = "10"
             ElseIf Mon1 = "Feb" Then
-                CodeTo1 = "11"
+                ToMonthNo = "11"
             ElseIf Mon1 = "Mar" Then
-                CodeTo1 = "12"
+                ToMonthNo = "12"
             End If
             ' Number of months in the range, both ends included. Example: Nov (8) to Feb (11)
             ' gives 11 - 8 + 1 = 4, which is Nov, Dec, Jan and Feb. If the end month comes before
             ' the start month, the result is zero or less and the loop below marks nothing.
-            varMonth = Val(CodeTo1 - Val(Code1)) + 1
+            MonthCount = Val(ToMonthNo - Val(FromMonthNo)) + 1
             Dim intM As Integer, TempM1 As String
-            intM = Val(varMonth)
+            intM = Val(MonthCount)
             TempM1 = M1
             For intI = 0 To intM - 1
                 ' The first pass uses M1 as it is. Each later pass moves one month forward. Mar
@@ -254,18 +254,18 @@ Partial Public Class frmFeeCollection
     End Sub
     Private Sub loadName(ByVal strsql As String)
         Try
-            Dim Dsc As System.Data.DataSet
-            Dim Dar As System.Data.OleDb.OleDbDataAdapter
+            Dim ds As System.Data.DataSet
+            Dim da As System.Data.OleDb.OleDbDataAdapter
             Dim dRow As System.Data.DataRow
-            Dsc = New DataSet
-            Dsc.Clear()
-            Dar = New OleDbDataAdapter(strsql, conSoft)
-            Dar.Fill(Dsc, "tblAdmission")
-            ' Only the first matching row is used. The form fields and the shared flags (Conti,
+            ds = New DataSet
+            ds.Clear()
+            da = New OleDbDataAdapter(strsql, conSoft)
+            da.Fill(ds, "tblAdmission")
+            ' Only the first matching row is used. The form fields and the shared flags (StudentStatus,
             ' TransportAllow, HostelFacility, SMSMobileNo, AdmissionStatus) are all taken from it.
-            If Dsc.Tables("tblAdmission").Rows.Count > 0 Then
-                dRow = Dsc.Tables("tblAdmission").Rows(0)
-                Conti = dRow("Status").ToString()
+            If ds.Tables("tblAdmission").Rows.Count > 0 Then
+                dRow = ds.Tables("tblAdmission").Rows(0)
+                StudentStatus = dRow("Status").ToString()
                 txtAdmNo.Text = dRow("AdmNo").ToString()
                 cboName.Text = dRow("Name").ToString()
                 cboFather.Text = dRow("Father").ToString()
@@ -276,10 +276,10 @@ Partial Public Class frmFeeCollection
                 HostelFacility = dRow("HostelFacility").ToString()
                 SMSMobileNo = dRow("MobileNo").ToString()
                 AdmissionStatus = dRow("AdmissionStatus").ToString()
-                Dar.Dispose()
-                Dsc.Dispose()
+                da.Dispose()
+                ds.Dispose()
             Else
-                Conti = ""
+                StudentStatus = ""
                 txtAdmNo.Text = ""
                 cboName.Text = ""
                 cboFather.Text = ""
@@ -391,9 +391,9 @@ Partial Public Class frmFeeCollection
                 cboName.Focus()
                 Exit Sub
             End If
-            var = Mid(txtAdmNo.Text, 1, 1)
+            AdmNoPrefix = Mid(txtAdmNo.Text, 1, 1)
             ' The comparison is case-sensitive, so a lowercase "a" goes to the numeric branch.
-            If var = "A" Then
+            If AdmNoPrefix = "A" Then
                 loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             Else
                 ' A bare number is padded into the stored format, for example "125" becomes
@@ -404,13 +404,13 @@ Partial Public Class frmFeeCollection
             If cboName.Text <> "" Then
                 ' A closed account stops here, before month status and previous dues are loaded. A
                 ' free candidate goes on but skips the monthly fee status.
-                If Conti = "Left School" Then
+                If StudentStatus = "Left School" Then
                     MsgBox("A/c of This Candidate has been closed.")
                     Exit Sub
-                ElseIf Conti = "Free Candidate" Then
+                ElseIf StudentStatus = "Free Candidate" Then
                     MsgBox("This is Free Candidate.")
                 End If
-                If Conti = "Free Candidate" Then
+                If StudentStatus = "Free Candidate" Then
                     cboPrev.Focus()
                 Else
                     MonthStatus()
@@ -567,7 +567,7 @@ Partial Public Class frmFeeCollection
         If cboM2.Text <> "No" And cboM2.Text <> "" Then
             ' Example: "Sep" gives the column name PaidSep, which loadDues reads from the
             ' student's status row.
-            FeeStatus = "Paid" & cboM2.Text
+            PaidColumn = "Paid" & cboM2.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         Else
             txtPaidStatus.Text = "N"
@@ -576,20 +576,20 @@ Partial Public Class frmFeeCollection
 
     Private Sub loadDues(ByVal strsql As String)
         Try
-            Dim Dsc As System.Data.DataSet
-            Dim Dar As System.Data.OleDb.OleDbDataAdapter
+            Dim ds As System.Data.DataSet
+            Dim da As System.Data.OleDb.OleDbDataAdapter
             Dim dRow As System.Data.DataRow
-            Dsc = New DataSet
-            Dsc.Clear()
-            Dar = New OleDbDataAdapter(strsql, conSoft)
-            Dar.Fill(Dsc, "tblFeeStatus")
-            If Dsc.Tables("tblFeeStatus").Rows.Count > 0 Then
-                dRow = Dsc.Tables("tblFeeStatus").Rows(0)
+            ds = New DataSet
+            ds.Clear()
+            da = New OleDbDataAdapter(strsql, conSoft)
+            da.Fill(ds, "tblFeeStatus")
+            If ds.Tables("tblFeeStatus").Rows.Count > 0 Then
+                dRow = ds.Tables("tblFeeStatus").Rows(0)
                 ' If the student has no column with this name, an error is raised and shown in the
                 ' Catch.
-                txtPaidStatus.Text = dRow(FeeStatus).ToString()
-                Dar.Dispose()
-                Dsc.Dispose()
+                txtPaidStatus.Text = dRow(PaidColumn).ToString()
+                da.Dispose()
+                ds.Dispose()
             Else
                 ' With no status row, the status is blank, which the month checks treat as not
                 ' paid.
@@ -602,7 +602,7 @@ Partial Public Class frmFeeCollection
 
     Private Sub cboM1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboM1.SelectedIndexChanged
         If cboM1.Text <> "No" And cboM1.Text <> "" Then
-            FeeStatus = "Paid" & cboM1.Text
+            PaidColumn = "Paid" & cboM1.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         End If
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class frmFeeCollection
     ''' <summary>
     ''' Sets each of the thirty amount boxes, txtHead01 to txtHead30, from four inputs: its charge
     ''' label (lblPM01 to lblPM30), its amount (Head01 to Head30), the month flags Apr to Mar and
-    ''' the month count varMonth. Each head reads only its own label and amount, so the order of the
+    ''' the month count MonthCount. Each head reads only its own label and amount, so the order of the
     ''' blocks does not change any amount. Only the first head touches ServiceCharge. Labels are
     ''' compared with =, so the rule a head follows depends on the exact label text. Several
     ''' branches write nothing, so the result of a call can depend on what the boxes held before it.
@@ -14,16 +14,16 @@ Partial Public Class frmFeeCollection
         'PM01
         If lblPM01.Text = "Monthly" Then
             ' Val reads the leading number of a text and gives 0 for empty or non-numeric text, so
-            ' an empty varMonth makes this amount 0. Val takes only a period as the decimal
+            ' an empty MonthCount makes this amount 0. Val takes only a period as the decimal
             ' separator. For example, Head01 of 1200 over 3 months gives 3600. The product is
             ' written back as a plain number, so it does not have the two-decimal form of the 0.00
             ' in the Else branch.
-            txtHead01.Text = Val(Head01) * Val(varMonth)
+            txtHead01.Text = Val(Head01) * Val(MonthCount)
             ' The service charge is worked out only here, in the Monthly branch of the first head,
-            ' at 5 per month: three months give 15, and an empty or zero varMonth gives 0. When
+            ' at 5 per month: three months give 15, and an empty or zero MonthCount gives 0. When
             ' lblPM01 is not Monthly, ServiceCharge is not assigned in this method and keeps
             ' whatever value it had before. No other head changes it.
-            ServiceCharge = Val(varMonth) * 5
+            ServiceCharge = Val(MonthCount) * 5
         ElseIf lblPM01.Text = "Apr" Then
             ' A single-month head is charged once, and only when its own month is among those
             ' being paid. If that month is not chosen, nothing is written and the box keeps the
@@ -89,7 +89,7 @@ Partial Public Class frmFeeCollection
         If lblPM02.Text = "Monthly" Then
             ' Unlike the first head, a Monthly charge here adds no service charge. For example,
             ' Head02 of 250 over 4 months gives 1000.
-            txtHead02.Text = Val(Head02) * Val(varMonth)
+            txtHead02.Text = Val(Head02) * Val(MonthCount)
         ElseIf lblPM02.Text = "Apr" Then
             If Apr = True Then
                 txtHead02.Text = Head02
@@ -203,10 +203,10 @@ Partial Public Class frmFeeCollection
 
         'PM03
         If lblPM03.Text = "Monthly" Then
-            ' Monthly multiplies by varMonth whatever months are ticked, while Monthly-Jun below
-            ' counts the ticked flags. The two can differ: with varMonth 3 and Apr, May and Jun
+            ' Monthly multiplies by MonthCount whatever months are ticked, while Monthly-Jun below
+            ' counts the ticked flags. The two can differ: with MonthCount 3 and Apr, May and Jun
             ' ticked, Monthly gives three times Head03 and Monthly-Jun gives two times.
-            txtHead03.Text = Val(Head03) * Val(varMonth)
+            txtHead03.Text = Val(Head03) * Val(MonthCount)
         ElseIf lblPM03.Text = "Monthly-Jun" Then
             ' Charged once for every chosen month except Jun. With Head03 worth 300 and Apr, May
             ' and Jun chosen, the box ends at 600 because Jun adds nothing. The box is cleared
@@ -307,7 +307,7 @@ Partial Public Class frmFeeCollection
             ' From PM04 through PM30, each block recognises only Monthly, the twelve single months
             ' and Optional. Monthly-Jun and the grouped labels show 0.00 on these heads. Monthly
             ' here adds no service charge.
-            txtHead04.Text = Val(Head04) * Val(varMonth)
+            txtHead04.Text = Val(Head04) * Val(MonthCount)
         ElseIf lblPM04.Text = "Apr" Then
             ' As for the first head, an unchosen month leaves the box holding its earlier value,
             ' and the amount is written without Val.
@@ -366,7 +366,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM05
         If lblPM05.Text = "Monthly" Then
-            txtHead05.Text = Val(Head05) * Val(varMonth)
+            txtHead05.Text = Val(Head05) * Val(MonthCount)
         ElseIf lblPM05.Text = "Apr" Then
             If Apr = True Then
                 txtHead05.Text = Head05
@@ -421,7 +421,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM06
         If lblPM06.Text = "Monthly" Then
-            txtHead06.Text = Val(Head06) * Val(varMonth)
+            txtHead06.Text = Val(Head06) * Val(MonthCount)
         ElseIf lblPM06.Text = "Apr" Then
             If Apr = True Then
                 txtHead06.Text = Head06
@@ -476,7 +476,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM07
         If lblPM07.Text = "Monthly" Then
-            txtHead07.Text = Val(Head07) * Val(varMonth)
+            txtHead07.Text = Val(Head07) * Val(MonthCount)
         ElseIf lblPM07.Text = "Apr" Then
             If Apr = True Then
                 txtHead07.Text = Head07
@@ -531,7 +531,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM08
         If lblPM08.Text = "Monthly" Then
-            txtHead08.Text = Val(Head08) * Val(varMonth)
+            txtHead08.Text = Val(Head08) * Val(MonthCount)
         ElseIf lblPM08.Text = "Apr" Then
             If Apr = True Then
                 txtHead08.Text = Head08
@@ -586,7 +586,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM09
         If lblPM09.Text = "Monthly" Then
-            txtHead09.Text = Val(Head09) * Val(varMonth)
+            txtHead09.Text = Val(Head09) * Val(MonthCount)
         ElseIf lblPM09.Text = "Apr" Then
             If Apr = True Then
                 txtHead09.Text = Head09
@@ -641,7 +641,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM10
         If lblPM10.Text = "Monthly" Then
-            txtHead10.Text = Val(Head10) * Val(varMonth)
+            txtHead10.Text = Val(Head10) * Val(MonthCount)
         ElseIf lblPM10.Text = "Apr" Then
             If Apr = True Then
                 txtHead10.Text = Head10
@@ -696,7 +696,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM11
         If lblPM11.Text = "Monthly" Then
-            txtHead11.Text = Val(Head11) * Val(varMonth)
+            txtHead11.Text = Val(Head11) * Val(MonthCount)
         ElseIf lblPM11.Text = "Apr" Then
             If Apr = True Then
                 txtHead11.Text = Head11
@@ -752,7 +752,7 @@ Partial Public Class frmFeeCollection
 
         'PM12
         If lblPM12.Text = "Monthly" Then
-            txtHead12.Text = Val(Head12) * Val(varMonth)
+            txtHead12.Text = Val(Head12) * Val(MonthCount)
         ElseIf lblPM12.Text = "Apr" Then
             If Apr = True Then
                 txtHead12.Text = Head12
@@ -809,7 +809,7 @@ Partial Public Class frmFeeCollection
 
         'PM13
         If lblPM13.Text = "Monthly" Then
-            txtHead13.Text = Val(Head13) * Val(varMonth)
+            txtHead13.Text = Val(Head13) * Val(MonthCount)
         ElseIf lblPM13.Text = "Apr" Then
             If Apr = True Then
                 txtHead13.Text = Head13
@@ -865,7 +865,7 @@ Partial Public Class frmFeeCollection
 
         'PM14
         If lblPM14.Text = "Monthly" Then
-            txtHead14.Text = Val(Head14) * Val(varMonth)
+            txtHead14.Text = Val(Head14) * Val(MonthCount)
         ElseIf lblPM14.Text = "Apr" Then
             If Apr = True Then
                 txtHead14.Text = Head14
@@ -921,7 +921,7 @@ Partial Public Class frmFeeCollection
 
         'PM15
         If lblPM15.Text = "Monthly" Then
-            txtHead15.Text = Val(Head15) * Val(varMonth)
+            txtHead15.Text = Val(Head15) * Val(MonthCount)
         ElseIf lblPM15.Text = "Apr" Then
             If Apr = True Then
                 txtHead15.Text = Head15
@@ -977,7 +977,7 @@ Partial Public Class frmFeeCollection
 
         'PM16
         If lblPM16.Text = "Monthly" Then
-            txtHead16.Text = Val(Head16) * Val(varMonth)
+            txtHead16.Text = Val(Head16) * Val(MonthCount)
         ElseIf lblPM16.Text = "Apr" Then
             If Apr = True Then
                 txtHead16.Text = Head16
@@ -1033,7 +1033,7 @@ Partial Public Class frmFeeCollection
 
         'PM17
         If lblPM17.Text = "Monthly" Then
-            txtHead17.Text = Val(Head17) * Val(varMonth)
+            txtHead17.Text = Val(Head17) * Val(MonthCount)
         ElseIf lblPM17.Text = "Apr" Then
             If Apr = True Then
                 txtHead17.Text = Head17
@@ -1089,7 +1089,7 @@ Partial Public Class frmFeeCollection
 
         'PM18
         If lblPM18.Text = "Monthly" Then
-            txtHead18.Text = Val(Head18) * Val(varMonth)
+            txtHead18.Text = Val(Head18) * Val(MonthCount)
         ElseIf lblPM18.Text = "Apr" Then
             If Apr = True Then
                 txtHead18.Text = Head18
@@ -1145,7 +1145,7 @@ Partial Public Class frmFeeCollection
 
         'PM19
         If lblPM19.Text = "Monthly" Then
-            txtHead19.Text = Val(Head19) * Val(varMonth)
+            txtHead19.Text = Val(Head19) * Val(MonthCount)
         ElseIf lblPM19.Text = "Apr" Then
             If Apr = True Then
                 txtHead19.Text = Head19
@@ -1200,7 +1200,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM20
         If lblPM20.Text = "Monthly" Then
-            txtHead20.Text = Val(Head20) * Val(varMonth)
+            txtHead20.Text = Val(Head20) * Val(MonthCount)
         ElseIf lblPM20.Text = "Apr" Then
             If Apr = True Then
                 txtHead20.Text = Head20
@@ -1255,7 +1255,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM21
         If lblPM21.Text = "Monthly" Then
-            txtHead21.Text = Val(Head21) * Val(varMonth)
+            txtHead21.Text = Val(Head21) * Val(MonthCount)
         ElseIf lblPM21.Text = "Apr" Then
             If Apr = True Then
                 txtHead21.Text = Head21
@@ -1310,7 +1310,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM22
         If lblPM22.Text = "Monthly" Then
-            txtHead22.Text = Val(Head22) * Val(varMonth)
+            txtHead22.Text = Val(Head22) * Val(MonthCount)
         ElseIf lblPM22.Text = "Apr" Then
             If Apr = True Then
                 txtHead22.Text = Head22
@@ -1366,7 +1366,7 @@ Partial Public Class frmFeeCollection
 
         'PM23
         If lblPM23.Text = "Monthly" Then
-            txtHead23.Text = Val(Head23) * Val(varMonth)
+            txtHead23.Text = Val(Head23) * Val(MonthCount)
         ElseIf lblPM23.Text = "Apr" Then
             If Apr = True Then
                 txtHead23.Text = Head23
@@ -1421,7 +1421,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM24
         If lblPM24.Text = "Monthly" Then
-            txtHead24.Text = Val(Head24) * Val(varMonth)
+            txtHead24.Text = Val(Head24) * Val(MonthCount)
         ElseIf lblPM24.Text = "Apr" Then
             If Apr = True Then
                 txtHead24.Text = Head24
@@ -1477,7 +1477,7 @@ Partial Public Class frmFeeCollection
 
         'PM25
         If lblPM25.Text = "Monthly" Then
-            txtHead25.Text = Val(Head25) * Val(varMonth)
+            txtHead25.Text = Val(Head25) * Val(MonthCount)
         ElseIf lblPM25.Text = "Apr" Then
             If Apr = True Then
                 txtHead25.Text = Head25
@@ -1532,7 +1532,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM26
         If lblPM26.Text = "Monthly" Then
-            txtHead26.Text = Val(Head26) * Val(varMonth)
+            txtHead26.Text = Val(Head26) * Val(MonthCount)
         ElseIf lblPM26.Text = "Apr" Then
             If Apr = True Then
                 txtHead26.Text = Head26
@@ -1588,7 +1588,7 @@ Partial Public Class frmFeeCollection
 
         'PM27
         If lblPM27.Text = "Monthly" Then
-            txtHead27.Text = Val(Head27) * Val(varMonth)
+            txtHead27.Text = Val(Head27) * Val(MonthCount)
         ElseIf lblPM27.Text = "Apr" Then
             If Apr = True Then
                 txtHead27.Text = Head27
@@ -1643,7 +1643,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM28
         If lblPM28.Text = "Monthly" Then
-            txtHead28.Text = Val(Head28) * Val(varMonth)
+            txtHead28.Text = Val(Head28) * Val(MonthCount)
         ElseIf lblPM28.Text = "Apr" Then
             If Apr = True Then
                 txtHead28.Text = Head28
@@ -1698,7 +1698,7 @@ Partial Public Class frmFeeCollection
         End If
         'PM29
         If lblPM29.Text = "Monthly" Then
-            txtHead29.Text = Val(Head29) * Val(varMonth)
+            txtHead29.Text = Val(Head29) * Val(MonthCount)
         ElseIf lblPM29.Text = "Apr" Then
             If Apr = True Then
                 txtHead29.Text = Head29
@@ -1754,9 +1754,9 @@ Partial Public Class frmFeeCollection
 
         'PM30
         If lblPM30.Text = "Monthly" Then
-            ' Last head, same rules as PM04: Head30 times Val(varMonth), with no service charge.
+            ' Last head, same rules as PM04: Head30 times Val(MonthCount), with no service charge.
             ' For example, 150 over 2 months gives 300.
-            txtHead30.Text = Val(Head30) * Val(varMonth)
+            txtHead30.Text = Val(Head30) * Val(MonthCount)
         ElseIf lblPM30.Text = "Apr" Then
             If Apr = True Then
                 txtHead30.Text = Head30

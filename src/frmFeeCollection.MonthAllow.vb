@@ -4,7 +4,7 @@ Partial Public Class frmFeeCollection
 
 
     ''' <summary>
-    ''' Sets the twelve month flags and varMonth from the first month in cboM1 and the last month in
+    ''' Sets the twelve month flags and MonthCount from the first month in cboM1 and the last month in
     ''' cboM2. Months are counted in session order: Apr, May, Jun, Jul, Aug, Sep, Oct, Nov, Dec,
     ''' Jan, Feb, Mar. Every branch writes all twelve flags, so no flag from an earlier call
     ''' survives. Keep that true when editing any branch.
@@ -26,10 +26,10 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            ' varMonth holds the month count as a string. It equals the session position of the
+            ' MonthCount holds the month count as a string. It equals the session position of the
             ' last month minus that of the first, plus one, with Apr as 1 and Mar as 12. Here Apr
             ' to Apr gives 1 - 1 + 1 = 1.
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "May" Then
             Apr = True
             May = True
@@ -43,7 +43,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Jun" Then
             Apr = True
             May = True
@@ -57,7 +57,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Jul" Then
             Apr = True
             May = True
@@ -71,7 +71,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Aug" Then
             Apr = True
             May = True
@@ -85,7 +85,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Sep" Then
             Apr = True
             May = True
@@ -99,7 +99,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Oct" Then
             Apr = True
             May = True
@@ -113,7 +113,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Nov" Then
             Apr = True
             May = True
@@ -127,7 +127,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "8"
+            MonthCount = "8"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Dec" Then
             Apr = True
             May = True
@@ -141,7 +141,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "9"
+            MonthCount = "9"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Jan" Then
             Apr = True
             May = True
@@ -155,7 +155,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "10"
+            MonthCount = "10"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Feb" Then
             Apr = True
             May = True
@@ -169,7 +169,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "11"
+            MonthCount = "11"
         ElseIf cboM1.Text = "Apr" And cboM2.Text = "Mar" Then
             Apr = True
             May = True
@@ -183,7 +183,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "12"
+            MonthCount = "12"
         ElseIf cboM1.Text = "May" And cboM2.Text = "May" Then
             Apr = False
             May = True
@@ -197,7 +197,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Jun" Then
             Apr = False
             May = True
@@ -211,7 +211,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Jul" Then
             Apr = False
             May = True
@@ -225,7 +225,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Aug" Then
             Apr = False
             May = True
@@ -239,7 +239,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Sep" Then
             Apr = False
             May = True
@@ -253,7 +253,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Oct" Then
             Apr = False
             May = True
@@ -267,7 +267,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Nov" Then
             Apr = False
             May = True
@@ -281,7 +281,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Dec" Then
             Apr = False
             May = True
@@ -295,7 +295,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "8"
+            MonthCount = "8"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Jan" Then
             Apr = False
             May = True
@@ -309,7 +309,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "9"
+            MonthCount = "9"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Feb" Then
             Apr = False
             May = True
@@ -323,7 +323,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "10"
+            MonthCount = "10"
         ElseIf cboM1.Text = "May" And cboM2.Text = "Mar" Then
             Apr = False
             May = True
@@ -337,7 +337,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "11"
+            MonthCount = "11"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Jun" Then
             Apr = False
             May = False
@@ -351,7 +351,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Jul" Then
             Apr = False
             May = False
@@ -365,7 +365,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Aug" Then
             Apr = False
             May = False
@@ -379,7 +379,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Sep" Then
             Apr = False
             May = False
@@ -393,7 +393,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Oct" Then
             Apr = False
             May = False
@@ -407,7 +407,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -421,7 +421,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -435,7 +435,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -449,7 +449,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "8"
+            MonthCount = "8"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -463,7 +463,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "9"
+            MonthCount = "9"
         ElseIf cboM1.Text = "Jun" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -477,7 +477,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "10"
+            MonthCount = "10"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Jul" Then
             Apr = False
             May = False
@@ -491,7 +491,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Aug" Then
             Apr = False
             May = False
@@ -505,7 +505,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Sep" Then
             Apr = False
             May = False
@@ -519,7 +519,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Oct" Then
             Apr = False
             May = False
@@ -533,7 +533,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -547,7 +547,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -561,7 +561,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -575,7 +575,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -589,7 +589,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "8"
+            MonthCount = "8"
         ElseIf cboM1.Text = "Jul" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -603,7 +603,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "9"
+            MonthCount = "9"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Aug" Then
             Apr = False
             May = False
@@ -617,7 +617,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Sep" Then
             Apr = False
             May = False
@@ -631,7 +631,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Oct" Then
             Apr = False
             May = False
@@ -645,7 +645,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -659,7 +659,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -673,7 +673,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -687,7 +687,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -701,7 +701,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "Aug" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -715,7 +715,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "8"
+            MonthCount = "8"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Sep" Then
             Apr = False
             May = False
@@ -729,7 +729,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Oct" Then
             Apr = False
             May = False
@@ -743,7 +743,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -757,7 +757,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -771,7 +771,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -786,7 +786,7 @@ Partial Public Class frmFeeCollection
             Feb = False
             Mar = False
             ' Sep is position 6 and Jan is position 10, so 10 - 6 + 1 = 5 months, Sep through Jan.
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -800,7 +800,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Sep" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -814,7 +814,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "7"
+            MonthCount = "7"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Oct" Then
             Apr = False
             May = False
@@ -828,7 +828,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -842,7 +842,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -856,7 +856,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -870,7 +870,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -884,7 +884,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Oct" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -898,7 +898,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "6"
+            MonthCount = "6"
         ElseIf cboM1.Text = "Nov" And cboM2.Text = "Nov" Then
             Apr = False
             May = False
@@ -912,7 +912,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Nov" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -926,7 +926,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Nov" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -940,7 +940,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Nov" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -954,7 +954,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Nov" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -968,7 +968,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "5"
+            MonthCount = "5"
         ElseIf cboM1.Text = "Dec" And cboM2.Text = "Dec" Then
             Apr = False
             May = False
@@ -982,7 +982,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Dec" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -996,7 +996,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Dec" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -1010,7 +1010,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Dec" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -1024,7 +1024,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "4"
+            MonthCount = "4"
         ElseIf cboM1.Text = "Jan" And cboM2.Text = "Jan" Then
             Apr = False
             May = False
@@ -1038,7 +1038,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = False
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Jan" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -1052,7 +1052,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = False
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Jan" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -1066,7 +1066,7 @@ Partial Public Class frmFeeCollection
             Jan = True
             Feb = True
             Mar = True
-            varMonth = "3"
+            MonthCount = "3"
         ElseIf cboM1.Text = "Feb" And cboM2.Text = "Feb" Then
             Apr = False
             May = False
@@ -1080,7 +1080,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = True
             Mar = False
-            varMonth = "1"
+            MonthCount = "1"
         ElseIf cboM1.Text = "Feb" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -1094,7 +1094,7 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = True
             Mar = True
-            varMonth = "2"
+            MonthCount = "2"
         ElseIf cboM1.Text = "Mar" And cboM2.Text = "Mar" Then
             Apr = False
             May = False
@@ -1108,9 +1108,9 @@ Partial Public Class frmFeeCollection
             Jan = False
             Feb = False
             Mar = True
-            varMonth = "1"
+            MonthCount = "1"
         Else
-            varMonth = "0"
+            MonthCount = "0"
             Apr = False
             May = False
             Jun = False

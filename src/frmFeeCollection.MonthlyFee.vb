@@ -37,14 +37,14 @@ Partial Public Class frmFeeCollection
             Exit Sub
         End If
 
-        Dim ExistedValue As String
+        Dim PaidQuery As String
         ' The column name is built from cboM1.Text ("Apr" becomes PaidApr), so the combo items
         ' must match the Paid column suffixes exactly. Only the admission number has its single
         ' quotes doubled for the SQL literal; the month text goes in as it is.
-        ExistedValue = ("select count(Paid" & cboM1.Text & ") from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and Paid" & cboM1.Text & "=" & "'Paid' ")
+        PaidQuery = ("select count(Paid" & cboM1.Text & ") from tblFeeStatus where  AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "' " & " and Paid" & cboM1.Text & "=" & "'Paid' ")
         ' A true result from isidexist means the month is already marked 'Paid', so collection is
         ' refused.
-        If isidexist(ExistedValue) Then
+        If isidexist(PaidQuery) Then
             MsgBox("Payment of month has been already received.")
             cboM1.Focus()
             flagExit = True

@@ -129,15 +129,15 @@ Partial Public Class frmFeeCollection
         If txtSearch.Text = "" Then
             MsgBox("Please enter Receipt No.")
         Else
-            Dim TempStr As String
+            Dim Prefix As String
             txtSearch.Text = UCase(txtSearch.Text)
-            TempStr = Mid(txtSearch.Text, 1, 1)
+            Prefix = Mid(txtSearch.Text, 1, 1)
             If rdoNewAdmission.Checked = True Then
                 AdmissionStatus = "New Admission"
             Else
                 AdmissionStatus = "Old Admission"
             End If
-            If TempStr = "E" Then
+            If Prefix = "E" Then
                 loadindividual("Select * from tblFeeCollection where EntryNo='" & Replace(txtSearch.Text, "'", "''") & "' and AdmissionStatus='" & AdmissionStatus & "'")
             Else
                 txtSearch.Text = Format(Val(txtSearch.Text), "0000000")

@@ -33,9 +33,9 @@ Partial Public Class frmFeeCollection
         Dim da1 As OleDbDataAdapter
         Dim da2 As OleDbDataAdapter
         Try
-            Dim objReport01 As New CryFeeCollection001
-            Dim objReportOM001 As New CryFeeCollection002
-            Dim objReportOM002 As New CryFeeCollection003
+            Dim objReport001 As New CryFeeCollection001
+            Dim objReport002 As New CryFeeCollection002
+            Dim objReport003 As New CryFeeCollection003
             Dim objReportNew As New CryFeeNewS1
             Dim objReportNewO As New CryFeeNewO1
 
@@ -47,9 +47,9 @@ Partial Public Class frmFeeCollection
             strQuery1 = "SELECT * fROM tblCompany, tblFeeCollection  where  EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "' and AdmissionStatus='" & AdmissionStatus & "'"
             strQuery2 = "SELECT * fROM tblCompany, tblFeeHead "
             Dim data1 As DataSet = New DataSet
-            reportdaStudent = New OleDbDataAdapter(strQuery, conSoft)
-            reportdaStudent.Fill(data1, "QryCompany")
-            reportdaStudent.Dispose()
+            daCompany = New OleDbDataAdapter(strQuery, conSoft)
+            daCompany.Fill(data1, "QryCompany")
+            daCompany.Dispose()
             da1 = New OleDbDataAdapter(strQuery1, conSoft)
             da1.Fill(data1, "QryFeeCollection")
             da1.Dispose()
@@ -66,14 +66,14 @@ Partial Public Class frmFeeCollection
             If PrintNo = "3" Then
                 ' The whole DataSet goes to the report's first table, so the report reads all
                 ' three named tables from that one source.
-                objReportOM002.Database.Tables(0).SetDataSource(data1)
-                frm.CRV1.ReportSource = objReportOM002
+                objReport003.Database.Tables(0).SetDataSource(data1)
+                frm.CRV1.ReportSource = objReport003
             ElseIf PrintNo = "2" Then
-                objReportOM001.Database.Tables(0).SetDataSource(data1)
-                frm.CRV1.ReportSource = objReportOM001
+                objReport002.Database.Tables(0).SetDataSource(data1)
+                frm.CRV1.ReportSource = objReport002
             Else
-                objReport01.Database.Tables(0).SetDataSource(data1)
-                frm.CRV1.ReportSource = objReport01
+                objReport001.Database.Tables(0).SetDataSource(data1)
+                frm.CRV1.ReportSource = objReport001
             End If
 
             frm.CRV1.RefreshReport()
@@ -83,7 +83,7 @@ Partial Public Class frmFeeCollection
             frm.CRV1.PrintReport()
             ' The layouts left unbound, and without a preview the window and its layout too, are
             ' released, so each print does not keep five report jobs open.
-            For Each objReport As ReportDocument In New ReportDocument() {objReport01, objReportOM001, objReportOM002, objReportNew, objReportNewO}
+            For Each objReport As ReportDocument In New ReportDocument() {objReport001, objReport002, objReport003, objReportNew, objReportNewO}
                 If chkPreview.Checked = False OrElse objReport IsNot frm.CRV1.ReportSource Then objReport.Dispose()
             Next
             If chkPreview.Checked = False Then frm.Dispose()
@@ -238,9 +238,9 @@ Partial Public Class frmFeeCollection
 
     Private Sub cboAnnual_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAnnual.SelectedIndexChanged
         If cboAnnual.Text <> "No" Then
-            ' FeeStatus is built from the chosen text: a choice "T" gives "PaidT". It is assigned
+            ' PaidColumn is built from the chosen text: a choice "T" gives "PaidT". It is assigned
             ' before loadDues is called, so it already holds the current choice during that call.
-            FeeStatus = "Paid" & cboAnnual.Text
+            PaidColumn = "Paid" & cboAnnual.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         Else
             txtPaidStatus.Text = "N"
@@ -248,7 +248,7 @@ Partial Public Class frmFeeCollection
     End Sub
     Private Sub cboEx1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEx1.SelectedIndexChanged
         If cboEx1.Text <> "No" Then
-            FeeStatus = "Paid" & cboEx1.Text
+            PaidColumn = "Paid" & cboEx1.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         Else
             txtPaidStatus.Text = "N"
@@ -257,7 +257,7 @@ Partial Public Class frmFeeCollection
 
     Private Sub cboEx2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEx2.SelectedIndexChanged
         If cboEx2.Text <> "No" Then
-            FeeStatus = "Paid" & cboEx2.Text
+            PaidColumn = "Paid" & cboEx2.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         Else
             txtPaidStatus.Text = "N"
@@ -265,7 +265,7 @@ Partial Public Class frmFeeCollection
     End Sub
     Private Sub cboEx3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEx3.SelectedIndexChanged
         If cboEx3.Text <> "No" Then
-            FeeStatus = "Paid" & cboEx3.Text
+            PaidColumn = "Paid" & cboEx3.Text
             loadDues("Select * from tblFeestatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
         Else
             txtPaidStatus.Text = "N"
@@ -284,7 +284,7 @@ Partial Public Class frmFeeCollection
         ElseIf e.KeyCode = Keys.Left Then
             ' Free candidates skip the month boxes, matching the jump straight to cboPrev after
             ' the admission number lookup, so Left goes back to the admission number instead.
-            If Conti = "Free Candidate" Then
+            If StudentStatus = "Free Candidate" Then
                 txtAdmNo.Focus()
             Else
                 cboM2.Focus()
@@ -325,8 +325,8 @@ Partial Public Class frmFeeCollection
                 ' number. Otherwise the text is read as a number and padded to seven digits, e.g.
                 ' "42" becomes "A0000042". Non-numeric text such as "a12" counts as 0, which no
                 ' admission has.
-                var = Mid(txtAdmNo.Text, 1, 1)
-                If var = "A" Then
+                AdmNoPrefix = Mid(txtAdmNo.Text, 1, 1)
+                If AdmNoPrefix = "A" Then
                     loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
                 Else
                     txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
@@ -336,9 +336,9 @@ Partial Public Class frmFeeCollection
                 ' marked "Left School" also stops here. Free candidates skip MonthStatus and go to
                 ' previous dues.
                 If cboName.Text <> "" Then
-                    If Conti = "Left School" Then
+                    If StudentStatus = "Left School" Then
                         Exit Sub
-                    ElseIf Conti = "Free Candidate" Then
+                    ElseIf StudentStatus = "Free Candidate" Then
                         cboPrev.Focus()
                     Else
                         MonthStatus()

@@ -5,14 +5,14 @@ Partial Public Class frmFeeCollection
 
     Private Sub DeleteMode()
         Dim a As DialogResult
-        Dim DateTime As String
+        Dim DeletedAt As String
         Try
             a = MessageBox.Show("Do you want to delete the record ?", "Soft", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If a = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
-            DateTime = Now
-            strQuery = "update tblFeeCollection set DeleteMode='Y',DateTime1='" & DateTime & "' where EntryNo=? and AdmissionStatus=? "
+            DeletedAt = Now
+            strQuery = "update tblFeeCollection set DeleteMode='Y',DateTime1='" & DeletedAt & "' where EntryNo=? and AdmissionStatus=? "
             dbSqlCommand = New OleDbCommand
             dbSqlCommand.Connection = conSoft
             dbSqlCommand.CommandText = strQuery
@@ -57,11 +57,11 @@ Partial Public Class frmFeeCollection
         If Rec = "" Then
             txtEntryNo.Text = "E0000001"
         Else
-            Dim joint As String
+            Dim NextNumber As String
             mypk = Rec
             pk1 = Mid(mypk, 2, mypk.Length)
-            joint = pk1 + 1
-            pk1 = Format(CInt(joint), "0000000")
+            NextNumber = pk1 + 1
+            pk1 = Format(CInt(NextNumber), "0000000")
             txtEntryNo.Text = "E" & pk1
         End If
         da.Dispose()
@@ -223,7 +223,7 @@ Partial Public Class frmFeeCollection
         Dim Months As String
         Dim i As Integer
         If cboM1.Text <> "No" And cboM1.Text <> "" Then
-            mon = Val(varMonth)
+            mon = Val(MonthCount)
             Months = cboM1.Text
             For i = 0 To mon - 1
                 If i <> 0 Then

@@ -195,7 +195,7 @@ Partial Public Class frmFeeCollection
    ''' of resetting. Each one starts at 0.
    ''' </summary>
    Private rowcounter, i, j As Integer
-   Private var, FeeMonth As String
+   Private AdmNoPrefix, FeeMonth As String
    ''' <summary>
    ''' Dim at class level declares a Private field, the same as Private. This command starts as
    ''' Nothing and must be assigned before it is used.
@@ -222,7 +222,7 @@ Partial Public Class frmFeeCollection
    ''' throws a NullReferenceException until the field has been assigned.
    ''' </summary>
    Private Tut1, Tut2, Tut3, Tut4 As String
-   Private Ex1, Ex2, Ex3, FeeStatus, M1, M2, M3, M4 As String
+   Private Ex1, Ex2, Ex3, PaidColumn, M1, M2, M3, M4 As String
    Private Ann As String
    Private Exa1, Exa2, Exa3 As String
    Private PrevBal, Prev, PreviousDues As String
@@ -230,11 +230,11 @@ Partial Public Class frmFeeCollection
    Dim nonNumberEntered As Boolean = False
    Dim flagExit As Boolean = False
    ''' <summary>
-   ''' reportdaStudent stays Nothing until an adapter is created and assigned to it.
+   ''' daCompany stays Nothing until an adapter is created and assigned to it.
    ''' </summary>
-   Dim reportdaStudent As System.Data.OleDb.OleDbDataAdapter
-   Private Conti, Mon1, CodeTo1, Code1, TutionFee, ComputerFee, Electric, Medical As String
-   Private Sports, Library, varMonth, TransportAllow, HostelFacility, Against As String
+   Dim daCompany As System.Data.OleDb.OleDbDataAdapter
+   Private StudentStatus, Mon1, ToMonthNo, FromMonthNo, TutionFee, ComputerFee, Electric, Medical As String
+   Private Sports, Library, MonthCount, TransportAllow, HostelFacility, Against As String
    ''' <summary>
    ''' There is one flag per month, declared in April-to-March order. All of them start as False.
    ''' </summary>

@@ -6,7 +6,7 @@ Partial Public Class frmFeeNotice
     Dim strQuery1 As String
     Dim strQuery2 As String
 
-    Dim var As String
+    Dim AdmNoPrefix As String
 
     Friend WithEvents GridNotices As System.Windows.Forms.DataGrid
 
@@ -18,7 +18,7 @@ Partial Public Class frmFeeNotice
             GridNotices.DataSource = DTable
             ' Widths are in column order: AdmNo 80, Name 280, Class 80, Sec 60, Roll 60, then 100
             ' for each later column.
-            Dim stw() As Integer = {80, 280, 80, 60, 60, _
+            Dim ColWidth() As Integer = {80, 280, 80, 60, 60, _
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100, _
@@ -26,7 +26,7 @@ Partial Public Class frmFeeNotice
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100, _
                 100, 100, 100, 100, 100}
-            SetGridColWidth(DTable, GridNotices, stw, "Alex")
+            SetGridColWidth(DTable, GridNotices, ColWidth, "Alex")
             GridNotices.ReadOnly = True
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -60,18 +60,18 @@ Partial Public Class frmFeeNotice
             strQuery2 = "SELECT * fROM tblCompany, tblFeeHead "
             Dim ds As New DataSet
 
-            reportdaStudent = New OleDbDataAdapter(strQuery, conSoftReports)
-            reportdaStudent.Fill(ds, "QryCompany")
-            reportdaStudent.Dispose()
+            daCompany = New OleDbDataAdapter(strQuery, conSoftReports)
+            daCompany.Fill(ds, "QryCompany")
+            daCompany.Dispose()
 
 
-            Dim reportdaStudent1 As New OleDbDataAdapter(strQuery1, conSoftReports)
-            reportdaStudent1.Fill(ds, "QryReports")
-            reportdaStudent1.Dispose()
+            Dim daReports As New OleDbDataAdapter(strQuery1, conSoftReports)
+            daReports.Fill(ds, "QryReports")
+            daReports.Dispose()
 
-            Dim reportdaStudent2 As New OleDbDataAdapter(strQuery2, conSoftReports)
-            reportdaStudent2.Fill(ds, "QryFeeHead")
-            reportdaStudent2.Dispose()
+            Dim daFeeHead As New OleDbDataAdapter(strQuery2, conSoftReports)
+            daFeeHead.Fill(ds, "QryFeeHead")
+            daFeeHead.Dispose()
             ds.Dispose()
             ' "3" selects layout 003 and "2" selects 002. Any other value, including "1" or
             ' unrecognised input, prints layout 001.
@@ -205,8 +205,8 @@ Partial Public Class frmFeeNotice
             ' The text is uppercased first, so "a123" counts as already prefixed and is left as
             ' "A123".
             txtAdmNo.Text = UCase(txtAdmNo.Text)
-            var = Mid(txtAdmNo.Text, 1, 1)
-            If var = "A" Then
+            AdmNoPrefix = Mid(txtAdmNo.Text, 1, 1)
+            If AdmNoPrefix = "A" Then
             Else
                 ' Numeric input is padded to seven digits behind an "A", so 45 becomes A0000045.
                 ' Text that is not a number counts as 0, which no admission has.
@@ -284,10 +284,10 @@ Partial Public Class frmFeeNotice
     Private Sub txtAdmNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdmNo.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtAdmNo.Text = UCase(txtAdmNo.Text)
-            var = Mid(txtAdmNo.Text, 1, 1)
+            AdmNoPrefix = Mid(txtAdmNo.Text, 1, 1)
             ' Empty text skips the padding, so Enter on a blank box still reaches the Go check,
             ' which prompts for the number.
-            If var = "A" OrElse var = "" Then
+            If AdmNoPrefix = "A" OrElse AdmNoPrefix = "" Then
             Else
                 txtAdmNo.Text = "A" & Format(Val(txtAdmNo.Text), "0000000")
             End If
@@ -297,7 +297,7 @@ Partial Public Class frmFeeNotice
         End If
     End Sub
 
-    Dim reportdaStudent As OleDb.OleDbDataAdapter
+    Dim daCompany As OleDb.OleDbDataAdapter
 
     Dim PM01 As String
     Dim PM02 As String

@@ -194,17 +194,17 @@ Partial Public Class frmFeeNotice
         Dim safeAdmNo As String = Replace(AdmNo, "'", "''")
         strQuery = "select Sum(Previous) from tblFeeStatus  where AdmNo='" & safeAdmNo & "'"
         mytable = getSQLResult(strQuery, False)
-        Dim x As String
-        Dim y As String
+        Dim PreviousSum As String
+        Dim DuesSum As String
         ' An aggregate without GROUP BY always returns one row. With no matching rows the sum is
         ' NULL, ToString gives an empty string, and Val turns that into 0.
-        x = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
+        PreviousSum = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         mytable = getSQLResult("select Sum(Dues),Sum(BackPay) from tblFeeCollection  where AdmNo='" & safeAdmNo & "'", False)
-        y = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
+        DuesSum = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         BackPay = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         ' Balance = previous + dues - back payments. Example: previous 500, dues 1200 and back
         ' payments 300 give 1400.
-        BackPay = Val(Val(x) + y) - Val(BackPay)
+        BackPay = Val(Val(PreviousSum) + DuesSum) - Val(BackPay)
         mytable = getSQLResult("Select Sum(Amount) from tblFeeDues where AdmNo='" & safeAdmNo & "'", False)
         ' Var1 is the student's total miscellaneous dues across all rows in tblFeeDues.
         Var1 = mytable.Rows(0)(0).ToString

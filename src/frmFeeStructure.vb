@@ -382,15 +382,15 @@ Partial Public Class frmFeeStructure
     ''' </summary>
     Private Sub LoadHead(ByVal strsql As String)
         Try
-            Dim dsGrid As New System.Data.DataSet
-            dsGrid.Clear()
-            Dim oleDapGrid As System.Data.OleDb.OleDbDataAdapter
+            Dim dsFeeHead As New System.Data.DataSet
+            dsFeeHead.Clear()
+            Dim daFeeHead As System.Data.OleDb.OleDbDataAdapter
 
-            oleDapGrid = New System.Data.OleDb.OleDbDataAdapter(strsql, conSoft)
-            oleDapGrid.Fill(dsGrid, "tblFeeHead")
+            daFeeHead = New System.Data.OleDb.OleDbDataAdapter(strsql, conSoft)
+            daFeeHead.Fill(dsFeeHead, "tblFeeHead")
 
-            If (dsGrid.Tables("tblFeeHead").Rows.Count > 0) Then
-                Dim dRow As System.Data.DataRow = dsGrid.Tables("tblFeeHead").Rows(0)
+            If (dsFeeHead.Tables("tblFeeHead").Rows.Count > 0) Then
+                Dim dRow As System.Data.DataRow = dsFeeHead.Tables("tblFeeHead").Rows(0)
                 lblHead01.Text = dRow.Item("Head01").ToString
                 lblHead02.Text = dRow.Item("Head02").ToString
                 lblHead03.Text = dRow.Item("Head03").ToString
@@ -458,8 +458,8 @@ Partial Public Class frmFeeStructure
                 lblPM29.Text = dRow.Item("PayMode29").ToString
                 lblPM30.Text = dRow.Item("PayMode30").ToString
 
-                oleDapGrid.Dispose()
-                dsGrid.Dispose()
+                daFeeHead.Dispose()
+                dsFeeHead.Dispose()
             Else
                 ' With no heading row every label is blanked. A later call to ShowNamedHeads then finds
                 ' no head to show.

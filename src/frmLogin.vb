@@ -3,7 +3,7 @@ Imports System.Management
 Imports System.IO
 Namespace Valrador
 Public Class frmLogin
-    Dim LoginTime As Integer = 0
+    Dim FailedLogins As Integer = 0
     Dim Lock As String
     Dim OpeningDate As String
     Dim SaveLastUser As String
@@ -595,12 +595,12 @@ Public Class frmLogin
                 SecurityAlert = "No"
             ElseIf txtPassword.Text = HighSecurityPassword Then
                 SecurityAlert = "Yes"
-            ElseIf LoginTime = 2 Then
+            ElseIf FailedLogins = 2 Then
                 MsgBox("You have entered password out of chance.", MsgBoxStyle.Critical)
                 End
             Else
                 MsgBox("Invalid Password")
-                LoginTime = LoginTime + 1
+                FailedLogins = FailedLogins + 1
                 txtPassword.Text = ""
                 txtPassword.Focus()
                 Exit Sub

@@ -3,14 +3,14 @@ Namespace Valrador
 Public Class frmVisitors
 #Region "Variable Definition"
     Dim rowcounter As Integer
-    Dim var, ContactNo As String
+    Dim LastId, ContactNo As String
     Dim dbSqlCommand As OleDbCommand
     Dim flagInsert As Boolean = False
     Dim flagUpdate As Boolean = False
     Dim FullPaid As String
     Dim DuplicateValue As Decimal
     Dim Id, GroupId As String
-    Dim mytable3 As DataTable
+    Dim PendingVisitors As DataTable
 #End Region
 
 #Region "Form Load"
@@ -34,14 +34,14 @@ Public Class frmVisitors
         Dim dbSqlCommand As New OleDbCommand(strQuery, conSoft)
         Dim myDataAdapter As New OleDbDataAdapter(dbSqlCommand)
         myDataAdapter.Fill(mytable)
-        var = IIf(IsDBNull(dbSqlCommand.ExecuteScalar), "", dbSqlCommand.ExecuteScalar)
-        If var = "" Then
+        LastId = IIf(IsDBNull(dbSqlCommand.ExecuteScalar), "", dbSqlCommand.ExecuteScalar)
+        If LastId = "" Then
             txtId.Text = "V00001"
             Exit Function
         End If
-        Dim k As String = Mid(var, 2, var.Length)
-        var = CDbl(k) + 1
-        k = Format(CInt(var), "00000")
+        Dim k As String = Mid(LastId, 2, LastId.Length)
+        LastId = CDbl(k) + 1
+        k = Format(CInt(LastId), "00000")
         txtId.Text = "V" & k
 
 
@@ -200,27 +200,27 @@ Public Class frmVisitors
 #Region "LoadIndividual"
     Private Sub loadindividual(ByVal strsql As String)
         Try
-            Dim DbsqData As New System.Data.DataSet
-            Dim DsRows As DataRow
-            DbsqData.Clear()
-            Dim DbsqAdapter As New OleDbDataAdapter(strsql, conSoft)
-            DbsqAdapter.Fill(DbsqData, "tblVisitors")
-            If DbsqData.Tables("tblVisitors").Rows.Count > 0 Then
-                DsRows = DbsqData.Tables("tblVisitors").Rows(0)
-                txtId.Text = DsRows("Id").ToString()
+            Dim dsVisitors As New System.Data.DataSet
+            Dim Row As DataRow
+            dsVisitors.Clear()
+            Dim dbSqlAdapter As New OleDbDataAdapter(strsql, conSoft)
+            dbSqlAdapter.Fill(dsVisitors, "tblVisitors")
+            If dsVisitors.Tables("tblVisitors").Rows.Count > 0 Then
+                Row = dsVisitors.Tables("tblVisitors").Rows(0)
+                txtId.Text = Row("Id").ToString()
                 ' The dates go in as values: Mono's picker reads Text only in its own custom format.
-                dtpDated.Value = DsRows("Dated")
-                txtTime.Text = DsRows("Time1").ToString()
-                txtName.Text = DsRows("Name").ToString()
-                txtAddress.Text = DsRows("Address").ToString()
-                txtMobileNo.Text = DsRows("MobileNo").ToString()
-                txtEmail.Text = DsRows("EmailId").ToString()
-                txtClass.Text = DsRows("Class1").ToString()
-                cboEnquiryFor.Text = DsRows("EnquiryFor").ToString()
-                txtRemarks.Text = DsRows("Remarks").ToString()
-                dtpNextDate2.Value = DsRows("NextDate")
-                DbsqAdapter.Dispose()
-                DbsqData.Dispose()
+                dtpDated.Value = Row("Dated")
+                txtTime.Text = Row("Time1").ToString()
+                txtName.Text = Row("Name").ToString()
+                txtAddress.Text = Row("Address").ToString()
+                txtMobileNo.Text = Row("MobileNo").ToString()
+                txtEmail.Text = Row("EmailId").ToString()
+                txtClass.Text = Row("Class1").ToString()
+                cboEnquiryFor.Text = Row("EnquiryFor").ToString()
+                txtRemarks.Text = Row("Remarks").ToString()
+                dtpNextDate2.Value = Row("NextDate")
+                dbSqlAdapter.Dispose()
+                dsVisitors.Dispose()
             Else
                 txtTime.Text = ""
                 txtName.Text = ""
@@ -400,10 +400,10 @@ Public Class frmVisitors
             MsgBox("Internet is not connected.")
             Exit Sub
         End If
-        mytable3 = getSQLResult("Select * from tblVisitors where SMS='N' order by Id ", False)
+        PendingVisitors = getSQLResult("Select * from tblVisitors where SMS='N' order by Id ", False)
         Dim i As Integer
-        For i = 0 To mytable3.Rows.Count - 1
-            txtId.Text = mytable3.Rows(i)(0)
+        For i = 0 To PendingVisitors.Rows.Count - 1
+            txtId.Text = PendingVisitors.Rows(i)(0)
             loadindividual("select * from tblVisitors where Id='" & txtId.Text & "'")
             SMS()
         Next i
