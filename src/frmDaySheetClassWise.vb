@@ -79,7 +79,7 @@ Public Class frmDaySheetClassWise
                 Dr = Mid(Var5, 2, Var5.Length)
                 Cr = "0"
             End If
-            If Val(Var5) <> "0" Then
+            If Val(Var5) <> 0 Then
                 strQuery = "Insert into tblReports(T1,T3, D1, C1,C2,T5) values('','Opening Balance (Cash In Hand)','" & DtpDate1.Text & "','" & Dr & "','" & Cr & "','Cash')"
                 getSQLResultReports(strQuery, False)
             End If
@@ -88,7 +88,7 @@ Public Class frmDaySheetClassWise
             LnkPaidAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
             ''''Closing Balance
             Var1 = Val(LnkPaidAmount.Text) - Val(LnkPayableAmount.Text)
-            If Val(Var1) < "0" Then
+            If Val(Var1) < 0 Then
                 Var1 = Mid(Var1, 2, Var1.Length) & " Dr"
             Else
                 Var1 = Var1 & " Cr "
@@ -157,8 +157,7 @@ Public Class frmDaySheetClassWise
     Private Sub fillgrid()
         Try
             strQuery = "Select T5 as [Mode],T1 as [RefNo],D1 as [Dated],T3 as [Narration], C1 as [Debit],C2 as [Credit] from tblReports order by T5,T1,T6,T3"
-            Dim dtGrid As Object = New DataTable
-            dtGrid = getSQLResultReports(strQuery, False)
+            Dim dtGrid As DataTable = getSQLResultReports(strQuery, False)
             gridRegister.DataSource = dtGrid
             ' There is one width per selected column, in the same order as the SELECT list.
             Dim ColWidth() As Integer = {80, 85, 80, 350, 75, 75}
@@ -183,7 +182,7 @@ Public Class frmDaySheetClassWise
             LnkPaidAmount.Text = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
             ' Balance is debit minus credit. A leading minus is stripped and shown as Cr: debit
             ' 0.00 and credit 1500.00 give -1500.00, shown as "1500.00  Cr".
-            LnkBalance.Text = Format(CDec(Val(Val(LnkPayableAmount.Text) - Val(LnkPaidAmount.Text))), "0.00")
+            LnkBalance.Text = Format(CDec(Val(LnkPayableAmount.Text) - Val(LnkPaidAmount.Text)), "0.00")
             Dim A As String
             A = Mid(LnkBalance.Text, 1, 1)
             If A = "-" Then

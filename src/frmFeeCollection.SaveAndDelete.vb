@@ -97,11 +97,7 @@ Partial Public Class frmFeeCollection
                 Exit Sub
             End If
             If flagExit = False Then
-                If cboM1.Text <> "No" Then
-                End If
-            End If
-            If flagExit = False Then
-                If Val(txtTotal.Text) = "0" Then
+                If Val(txtTotal.Text) = 0 Then
                     MsgBox("Please verify")
                 End If
             End If

@@ -2,9 +2,6 @@ Imports System.Data.OleDb
 Namespace Valrador
 Partial Public Class frmFeeCollection
 	Inherits System.Windows.Forms.Form
-    'VARIABLES USED
-
-    'METHODS USED
     Private Sub Total()
         'Calculates Sum Of Fee Heads and Displayes
         'Formats Empty Strings to [0.00] Before Calculation
@@ -133,7 +130,7 @@ Partial Public Class frmFeeCollection
                 ' CheckBox1 must be set before Total runs. When it is unchecked, Total copies the
                 ' total into the paid box, so a saved partial payment would be lost. Any nonzero
                 ' stored dues, negative ones included, mark the receipt as partial.
-                If Val(txtDuesAmount.Text) <> "0" Then
+                If Val(txtDuesAmount.Text) <> 0 Then
                     CheckBox1.Checked = True
                 Else
                     CheckBox1.Checked = False

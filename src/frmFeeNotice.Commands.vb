@@ -12,9 +12,8 @@ Partial Public Class frmFeeNotice
 
     Private Sub Fillgrid()
         Try
-            Dim DTable As New DataTable
             ' Rows are sorted by class, then section, then roll number.
-            DTable = getSQLResultReports("Select T1 as[AdmNo],T2 as [Name],T4 as [Class],T5 as [Sec],N1 as [Roll],T7 as [Against],C9 as [Total] from tblReports Order by T4,T5,N1")
+            Dim DTable As DataTable = getSQLResultReports("Select T1 as[AdmNo],T2 as [Name],T4 as [Class],T5 as [Sec],N1 as [Roll],T7 as [Against],C9 as [Total] from tblReports Order by T4,T5,N1")
             GridNotices.DataSource = DTable
             ' Widths are in column order: AdmNo 80, Name 280, Class 80, Sec 60, Roll 60, then 100
             ' for each later column.

@@ -225,7 +225,7 @@ Partial Public Class frmFeeNotice
                     TotalNew()
                     Against = M1 & " - " & M2
                     ' A student whose Total works out to zero gets no report row and no SMS.
-                    If Not Val(Total) = "0" Then
+                    If Val(Total) <> 0 Then
                         ' N2 to N5 take FHead08 to FHead11 without quotes, so those fields must
                         ' always hold numeric text. ClearText's "0.00" meets that rule.
                         strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,N1,T6,T7,C1,C2,C3,C4,C5,C6,C7,C8,C9,T8,N2,N3,N4,N5,T9) values( '" & SqlText(AdmNo) & "','" & SqlText(StudentName) & "','" & SqlText(Father) & "','" & SqlText(Class1) & "','" & SqlText(Sec) & "','" & SqlText(Roll) & "','" & SqlText(Address) & "','" & SqlText(Against) & "','" & FHead01 & "','" & FHead02 & "','" & FHead03 & "','" & FHead04 & "','" & FHead05 & "','" & FHead06 & "','" & FHead07 & "','" & BackPay & "','" & Total & "','" & InWords & "'," & FHead08 & "," & FHead09 & "," & FHead10 & "," & FHead11 & ",'" & FHead12 & "')"

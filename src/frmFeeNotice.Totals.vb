@@ -2,8 +2,6 @@ Namespace Valrador
 Partial Public Class frmFeeNotice
     Inherits System.Windows.Forms.Form
 
-    'Declaration--
-
     ''' <summary>
     ''' Normalises every fee head and the carried-forward balance to two-decimal strings, then
     ''' totals them and produces the amount in words. A blank value becomes "0.00", so a missing
@@ -204,7 +202,7 @@ Partial Public Class frmFeeNotice
         BackPay = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         ' Balance = previous + dues - back payments. Example: previous 500, dues 1200 and back
         ' payments 300 give 1400.
-        BackPay = Val(Val(PreviousSum) + DuesSum) - Val(BackPay)
+        BackPay = Val(PreviousSum) + Val(DuesSum) - Val(BackPay)
         mytable = getSQLResult("Select Sum(Amount) from tblFeeDues where AdmNo='" & safeAdmNo & "'", False)
         ' Var1 is the student's total miscellaneous dues across all rows in tblFeeDues.
         Var1 = mytable.Rows(0)(0).ToString
