@@ -1,8 +1,6 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Diagnostics;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 
 namespace Valrador
@@ -47,7 +45,7 @@ namespace Valrador
             gridView.DataSource = ModFunction.getSQLResult("select * from tblAccountMaster order by AccountName ", false);
         }
 
-        private void gridView_Navigate(object sender, NavigateEventArgs ne)
+        private void gridView_Navigate(object sender, NavigateEventArgs e)
         {
         }
     }

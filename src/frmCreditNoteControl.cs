@@ -1,6 +1,4 @@
 using System;
-using System.Windows.Forms;
-
 
 namespace Valrador
 {
@@ -9,7 +7,7 @@ namespace Valrador
 		/// <summary>
 		/// Toggles pages: visible Panel2 means page 1; hidden Panel2 reveals page 2.
 		/// </summary>
-		private void lblPage_Click(System.Object eventSender, System.EventArgs eventArgs)
+		private void lblPage_Click(object sender, EventArgs e)
 		{
 			
 			// Label text is set alongside visibility so the two never disagree.

@@ -12,7 +12,7 @@ namespace Valrador
 			{
 				return this._mnuTradingAc;
 			}
-			// The setter is synchronized, so assignments to this field lock the form instance.
+			// The setter is synchronized, so assigning this property locks the form instance.
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set

@@ -2,7 +2,7 @@ namespace Valrador
 {
     public partial class frmUserRights
     {
-        // The backing fields of the menu items declared in frmUserRights.2.Designer.cs.
+        // The backing fields of the menu items declared in frmUserRights.MenuItemProperties.Designer.cs.
         private System.Windows.Forms.ToolStripMenuItem _mnuGeneralUpdate;
         private System.Windows.Forms.ToolStripMenuItem _mnuGeneralDelete;
         private System.Windows.Forms.ToolStripMenuItem _mnuGeneralGrid;
@@ -97,7 +97,7 @@ namespace Valrador
         private System.Windows.Forms.ToolStripMenuItem EmployeeAttendanceToolStripMenuItem;
         private System.Windows.Forms.ToolStripMenuItem EmployeeLeaveToolStripMenuItem;
         private System.Windows.Forms.ToolStripMenuItem EmployeeSalaryToolStripMenuItem;
-        private System.Windows.Forms.ToolStripMenuItem EmployeeInsentiveToolStripMenuItem;
+        private System.Windows.Forms.ToolStripMenuItem EmployeeIncentiveToolStripMenuItem;
         private System.Windows.Forms.ToolStripMenuItem OthersToolStripMenuItem;
 
         public frmUserRights()
@@ -129,7 +129,7 @@ namespace Valrador
             this.EmployeeAttendanceToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
             this.EmployeeLeaveToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
             this.EmployeeSalaryToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
-            this.EmployeeInsentiveToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
+            this.EmployeeIncentiveToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
             this.OthersToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
             this.mnuSales2Delete = new System.Windows.Forms.ToolStripMenuItem();
             this.mnuSales2Print = new System.Windows.Forms.ToolStripMenuItem();
@@ -291,7 +291,7 @@ namespace Valrador
             this.AccountToolStripMenuItem, this.AccountOpeningToolStripMenuItem, this.GeneralToolStripMenuItem, this.ProductToolStripMenuItem,
             this.ProductBatchToolStripMenuItem, this.StockStatementToolStripMenuItem, this.GodownToolStripMenuItem, this.AdjustmentToolStripMenuItem,
             this.LetterHeadToolStripMenuItem, this.EmployeeAttendanceToolStripMenuItem, this.EmployeeLeaveToolStripMenuItem, this.EmployeeSalaryToolStripMenuItem,
-            this.EmployeeInsentiveToolStripMenuItem, this.OthersToolStripMenuItem});
+            this.EmployeeIncentiveToolStripMenuItem, this.OthersToolStripMenuItem});
             this.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow;
             this.MenuStrip1.Name = "MenuStrip1";
             //
@@ -844,13 +844,13 @@ namespace Valrador
             this.mnuEmployeeSalarySearch.Name = "mnuEmployeeSalarySearch";
             this.mnuEmployeeSalarySearch.Text = "Employee Salary Search";
             //
-            // EmployeeInsentiveToolStripMenuItem
+            // EmployeeIncentiveToolStripMenuItem
             //
-            this.EmployeeInsentiveToolStripMenuItem.DropDownItems.AddRange(new System.Windows.Forms.ToolStripItem[] {
+            this.EmployeeIncentiveToolStripMenuItem.DropDownItems.AddRange(new System.Windows.Forms.ToolStripItem[] {
             this.mnuEmployeeInsentive, this.mnuEmployeeInsentiveNew, this.mnuEmployeeInsentiveUpdate,
             this.mnuEmployeeInsentiveDelete, this.mnuEmployeeInsentiveGrid, this.mnuEmployeeInsentiveSearch});
-            this.EmployeeInsentiveToolStripMenuItem.Name = "EmployeeInsentiveToolStripMenuItem";
-            this.EmployeeInsentiveToolStripMenuItem.Text = "Employee Incentive";
+            this.EmployeeIncentiveToolStripMenuItem.Name = "EmployeeIncentiveToolStripMenuItem";
+            this.EmployeeIncentiveToolStripMenuItem.Text = "Employee Incentive";
             this.mnuEmployeeInsentive.CheckOnClick = true;
             this.mnuEmployeeInsentive.Name = "mnuEmployeeInsentive";
             this.mnuEmployeeInsentive.Text = "Employee Incentive";
