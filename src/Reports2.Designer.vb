@@ -40,32 +40,6 @@ Namespace Valrador
         End Property
     End Class
     
-    Public Class CryFeeNewS1
-        Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
-        
-        Public Overrides Property ResourceName() As String
-            Get
-                Return "CryFeeNewS1.rpt"
-            End Get
-            Set
-                'Do nothing
-            End Set
-        End Property
-    End Class
-    
-    Public Class CryFeeNewO1
-        Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
-        
-        Public Overrides Property ResourceName() As String
-            Get
-                Return "CryFeeNewO1.rpt"
-            End Get
-            Set
-                'Do nothing
-            End Set
-        End Property
-    End Class
-    
     Public Class CryFeeNotice001
         Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
         

@@ -36,8 +36,6 @@ Partial Public Class frmFeeCollection
             Dim objReport001 As New CryFeeCollection001
             Dim objReport002 As New CryFeeCollection002
             Dim objReport003 As New CryFeeCollection003
-            Dim objReportNew As New CryFeeNewS1
-            Dim objReportNewO As New CryFeeNewO1
 
             Dim frm As New frmReport
             strQuery = "SELECT * FROM tblCompany"
@@ -82,8 +80,8 @@ Partial Public Class frmFeeCollection
             If chkPreview.Checked = True Then frm.Show()
             frm.CRV1.PrintReport()
             ' The layouts left unbound, and without a preview the window and its layout too, are
-            ' released, so each print does not keep five report jobs open.
-            For Each objReport As ReportDocument In New ReportDocument() {objReport001, objReport002, objReport003, objReportNew, objReportNewO}
+            ' released, so each print does not keep three report jobs open.
+            For Each objReport As ReportDocument In New ReportDocument() {objReport001, objReport002, objReport003}
                 If chkPreview.Checked = False OrElse objReport IsNot frm.CRV1.ReportSource Then objReport.Dispose()
             Next
             If chkPreview.Checked = False Then frm.Dispose()
