@@ -114,7 +114,7 @@ Partial Public Class frmFeeCollection
     End Sub
 #End Region
 
-#Region "Monthly"
+#Region "Annual and Exam Fees"
     ''' <summary>
     ''' Opening the list on focus lets the clerk choose by keyboard alone.
     ''' </summary>
@@ -271,7 +271,7 @@ Partial Public Class frmFeeCollection
     End Sub
 #End Region
 
-#Region "Previ"
+#Region "Previous Dues"
     Private Sub cboPrev_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPrev.GotFocus
         cboPrev.DroppedDown = True
     End Sub
